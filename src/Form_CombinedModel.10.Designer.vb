@@ -1,0 +1,53 @@
+Partial Class Form_CombinedModel
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Label33 As System.Windows.Forms.Label
+    Friend WithEvents Label34 As System.Windows.Forms.Label
+    Friend WithEvents dgv_CMNPumpingFOMCosts As System.Windows.Forms.DataGridView
+    Friend WithEvents dgv_CMNLargeHydroFOMCosts As System.Windows.Forms.DataGridView
+    Friend WithEvents dgv_CMNWindFOMCosts As System.Windows.Forms.DataGridView
+    Friend WithEvents Label35 As System.Windows.Forms.Label
+    Friend WithEvents Label36 As System.Windows.Forms.Label
+    Friend WithEvents Panel7 As System.Windows.Forms.Panel
+    Friend WithEvents Label37 As System.Windows.Forms.Label
+    Friend WithEvents btn_CMNWindVOMCostsSave As System.Windows.Forms.Button
+    Friend WithEvents btn_CMNWindVOMCostsClear As System.Windows.Forms.Button
+    Friend WithEvents btn_CMNPumpingVOMCostsSave As System.Windows.Forms.Button
+    Friend WithEvents btn_CMNPumpingVOMCostsClear As System.Windows.Forms.Button
+    Friend WithEvents btn_CMNRunofriverVOMCostsSave As System.Windows.Forms.Button
+    Friend WithEvents btn_CMNRunofriverVOMCostsClear As System.Windows.Forms.Button
+    Friend WithEvents btn_CMNHydroVOMCostsSave As System.Windows.Forms.Button
+    Friend WithEvents btn_CMNHydroVOMCostsClear As System.Windows.Forms.Button
+    Friend WithEvents dgv_CMNRunofriverVOMCosts As System.Windows.Forms.DataGridView
+    Friend WithEvents Label38 As System.Windows.Forms.Label
+    Friend WithEvents Label39 As System.Windows.Forms.Label
+    Friend WithEvents dgv_CMNPumpingVOMCosts As System.Windows.Forms.DataGridView
+    Friend WithEvents dgv_CMNLargeHydroVOMCosts As System.Windows.Forms.DataGridView
+    Friend WithEvents dgv_CMNWindVOMCosts As System.Windows.Forms.DataGridView
+    Friend WithEvents Label40 As System.Windows.Forms.Label
+    Friend WithEvents Label41 As System.Windows.Forms.Label
+    Friend WithEvents TabPage7 As System.Windows.Forms.TabPage
+    Friend WithEvents Panel22 As System.Windows.Forms.Panel
+    Friend WithEvents LinkLabel1 As System.Windows.Forms.LinkLabel
+    Friend WithEvents btn_CMPotentialSave As System.Windows.Forms.Button
+    Friend WithEvents Label98 As System.Windows.Forms.Label
+    Friend WithEvents Label95 As System.Windows.Forms.Label
+    Friend WithEvents Label94 As System.Windows.Forms.Label
+    Friend WithEvents txt_CMHydroPotential As System.Windows.Forms.TextBox
+    Friend WithEvents txt_CMWindOffshorePotential As System.Windows.Forms.TextBox
+    Friend WithEvents txt_CMWindOnshorePotential As System.Windows.Forms.TextBox
+    Friend WithEvents Label93 As System.Windows.Forms.Label
+    Friend WithEvents Panel20 As System.Windows.Forms.Panel
+    Friend WithEvents Label92 As System.Windows.Forms.Label
+    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents Button3 As System.Windows.Forms.Button
+    Friend WithEvents dgv_CMSRPInstalledPower As System.Windows.Forms.DataGridView
+    Friend WithEvents Panel18 As System.Windows.Forms.Panel
+    Friend WithEvents Label86 As System.Windows.Forms.Label
+    Friend WithEvents btn_CMEWindInstalledCapacitySave As System.Windows.Forms.Button
+    Friend WithEvents btn_CMEWindInstalledCapacityClear As System.Windows.Forms.Button
+    Friend WithEvents btn_CMEPumpingInstalledCapacitySave As System.Windows.Forms.Button
+    Friend WithEvents btn_CMEPumpingInstalledCapacityClear As System.Windows.Forms.Button
+    Friend WithEvents btn_CMERunofriverInstalledCapacitySave As System.Windows.Forms.Button
+    Friend WithEvents btn_CMERunofriverInstalledCapacityClear As System.Windows.Forms.Button
+End Class

@@ -1,0 +1,52 @@
+Partial Class Form_CombinedModel
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents btn_CMEHydroInstalledCapacitySave As System.Windows.Forms.Button
+    Friend WithEvents btn_CMEHydroInstalledCapacityClear As System.Windows.Forms.Button
+    Friend WithEvents dgv_CMRunofRiverInstalledCapacity As System.Windows.Forms.DataGridView
+    Friend WithEvents Label87 As System.Windows.Forms.Label
+    Friend WithEvents Label88 As System.Windows.Forms.Label
+    Friend WithEvents dgv_CMPumpingInstalledCapacity As System.Windows.Forms.DataGridView
+    Friend WithEvents dgv_CMHydroInstalledCapacity As System.Windows.Forms.DataGridView
+    Friend WithEvents dgv_CMWindInstalledCapacity As System.Windows.Forms.DataGridView
+    Friend WithEvents Label89 As System.Windows.Forms.Label
+    Friend WithEvents Label90 As System.Windows.Forms.Label
+    Friend WithEvents Panel17 As System.Windows.Forms.Panel
+    Friend WithEvents Label81 As System.Windows.Forms.Label
+    Friend WithEvents btn_CMNWindLifetimeSave As System.Windows.Forms.Button
+    Friend WithEvents btn_CMNWindLifetimeClear As System.Windows.Forms.Button
+    Friend WithEvents btn_CMNPumpingLifetimeSave As System.Windows.Forms.Button
+    Friend WithEvents btn_CMNPumpingLifetimeClear As System.Windows.Forms.Button
+    Friend WithEvents btn_CMNRunofriverLifetimeSave As System.Windows.Forms.Button
+    Friend WithEvents btn_CMNRunofriverLifetimeClear As System.Windows.Forms.Button
+    Friend WithEvents btn_CMNHydroLifetimeSave As System.Windows.Forms.Button
+    Friend WithEvents btn_CMNHydroLifetimeClear As System.Windows.Forms.Button
+    Friend WithEvents dgv_CMNRunofriverLifetime As System.Windows.Forms.DataGridView
+    Friend WithEvents Label82 As System.Windows.Forms.Label
+    Friend WithEvents Label83 As System.Windows.Forms.Label
+    Friend WithEvents dgv_CMNPumpingLifetime As System.Windows.Forms.DataGridView
+    Friend WithEvents dgv_CMNHydroLifetime As System.Windows.Forms.DataGridView
+    Friend WithEvents dgv_CMNWindLifetime As System.Windows.Forms.DataGridView
+    Friend WithEvents Label84 As System.Windows.Forms.Label
+    Friend WithEvents Label85 As System.Windows.Forms.Label
+    Friend WithEvents TabPage5 As System.Windows.Forms.TabPage
+    Friend WithEvents Panel28 As System.Windows.Forms.Panel
+    Friend WithEvents btn_CMHydroReservoirsSave As System.Windows.Forms.Button
+    Friend WithEvents Label112 As System.Windows.Forms.Label
+    Friend WithEvents Label113 As System.Windows.Forms.Label
+    Friend WithEvents txt_CMPumpingInitialReserve As System.Windows.Forms.TextBox
+    Friend WithEvents txt_CMHydroInitialReserve As System.Windows.Forms.TextBox
+    Friend WithEvents txt_CMMaxHydroReservelevel As System.Windows.Forms.TextBox
+    Friend WithEvents Label114 As System.Windows.Forms.Label
+    Friend WithEvents Label111 As System.Windows.Forms.Label
+    Friend WithEvents Panel27 As System.Windows.Forms.Panel
+    Friend WithEvents btn_OtherConsiderationsSave As System.Windows.Forms.Button
+    Friend WithEvents Label106 As System.Windows.Forms.Label
+    Friend WithEvents btn_CMReferenceMarginCalculation As System.Windows.Forms.Button
+    Friend WithEvents txt_CMSpinReserve As System.Windows.Forms.TextBox
+    Friend WithEvents Label99 As System.Windows.Forms.Label
+    Friend WithEvents Label110 As System.Windows.Forms.Label
+    Friend WithEvents Label108 As System.Windows.Forms.Label
+    Friend WithEvents Label109 As System.Windows.Forms.Label
+    Friend WithEvents txt_CMEmissionsCost As System.Windows.Forms.TextBox
+End Class

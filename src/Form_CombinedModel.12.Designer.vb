@@ -1,0 +1,57 @@
+Partial Class Form_CombinedModel
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents txt_CMDiscountRate As System.Windows.Forms.TextBox
+    Friend WithEvents txt_CMPumpingCosts As System.Windows.Forms.TextBox
+    Friend WithEvents Label107 As System.Windows.Forms.Label
+    Friend WithEvents Panel24 As System.Windows.Forms.Panel
+    Friend WithEvents btn_CMPeakLoadSave As System.Windows.Forms.Button
+    Friend WithEvents btn_CMPeakLoadClear As System.Windows.Forms.Button
+    Friend WithEvents Label105 As System.Windows.Forms.Label
+    Friend WithEvents dgv_CMPeakLoad As System.Windows.Forms.DataGridView
+    Friend WithEvents Panel25 As System.Windows.Forms.Panel
+    Friend WithEvents Label102 As System.Windows.Forms.Label
+    Friend WithEvents btn_CMInflowsSave As System.Windows.Forms.Button
+    Friend WithEvents btn_CMInflowsClear As System.Windows.Forms.Button
+    Friend WithEvents dgv_CMInflows As System.Windows.Forms.DataGridView
+    Friend WithEvents Panel26 As System.Windows.Forms.Panel
+    Friend WithEvents btn_CMWindAvailabilitySave As System.Windows.Forms.Button
+    Friend WithEvents btn_CMWindAvailabilityClear As System.Windows.Forms.Button
+    Friend WithEvents btn_CMRoRAvailabilitySave As System.Windows.Forms.Button
+    Friend WithEvents btn_CMRoRAvailabilityClear As System.Windows.Forms.Button
+    Friend WithEvents dgv_CMWindAvailability As System.Windows.Forms.DataGridView
+    Friend WithEvents dgv_CMRoRAvailability As System.Windows.Forms.DataGridView
+    Friend WithEvents Label103 As System.Windows.Forms.Label
+    Friend WithEvents Label104 As System.Windows.Forms.Label
+    Friend WithEvents TabPage1 As System.Windows.Forms.TabPage
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents Button4 As System.Windows.Forms.Button
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents btn_CMECoalClear As System.Windows.Forms.Button
+    Friend WithEvents btn_CMEGasClear As System.Windows.Forms.Button
+    Friend WithEvents btn_CMExistentUnitsValidation As System.Windows.Forms.Button
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents btn_CMExistentUnitsSave As System.Windows.Forms.Button
+    Friend WithEvents dgv_CMEHydro As System.Windows.Forms.DataGridView
+    Friend WithEvents dgv_CMEPumping As System.Windows.Forms.DataGridView
+    Friend WithEvents dgv_CMERunofriver As System.Windows.Forms.DataGridView
+    Friend WithEvents dgv_CMEWind As System.Windows.Forms.DataGridView
+    Friend WithEvents dgv_CMEGas As System.Windows.Forms.DataGridView
+    Friend WithEvents dgv_CMECoal As System.Windows.Forms.DataGridView
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents btn_CMNCoalClear As System.Windows.Forms.Button
+    Friend WithEvents btn_CMNGasClear As System.Windows.Forms.Button
+    Friend WithEvents btn_CMNewUnitsValidation As System.Windows.Forms.Button
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+End Class

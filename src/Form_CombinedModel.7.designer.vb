@@ -1,0 +1,50 @@
+Partial Class Form_CombinedModel
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents TabPage12 As TabPage
+    Friend WithEvents Panel23 As Panel
+    Friend WithEvents btn_CMSRPSave As Button
+    Friend WithEvents btn_CMSRPClear As Button
+    Friend WithEvents btn_CMDemandSave As Button
+    Friend WithEvents btn_CMDemandClear As Button
+    Friend WithEvents Label101 As Label
+    Friend WithEvents Label100 As Label
+    Friend WithEvents dgv_CMSRP As DataGridView
+    Friend WithEvents dgv_CMDemand As DataGridView
+    Friend WithEvents TP_CostsUnitsCapacity As TabPage
+    Friend WithEvents TabControl1 As TabControl
+    Friend WithEvents TabPage3 As TabPage
+    Friend WithEvents TabControl3 As TabControl
+    Friend WithEvents TabPage9 As TabPage
+    Friend WithEvents Panel3 As Panel
+    Friend WithEvents btn_CMNCoalInvestmentCostsSave As Button
+    Friend WithEvents btn_CMNCoalInvestmentCostsClear As Button
+    Friend WithEvents btn_CMNGasInvestmentCostsSave As Button
+    Friend WithEvents btn_CMNGasInvestmentCostsClear As Button
+    Friend WithEvents Label27 As Label
+    Friend WithEvents dgv_CMNCoalInvestmentcosts As DataGridView
+    Friend WithEvents Label22 As Label
+    Friend WithEvents dgv_CMNGasInvestmentcosts As DataGridView
+    Friend WithEvents Label21 As Label
+    Friend WithEvents Panel9 As Panel
+    Friend WithEvents btn_CMECoalVOMCostsSave As Button
+    Friend WithEvents btn_CMECoalVOMCostsClear As Button
+    Friend WithEvents btn_CMEGasVOMCostsSave As Button
+    Friend WithEvents btn_CMEGasVOMCostsClear As Button
+    Friend WithEvents Label45 As Label
+    Friend WithEvents dgv_CMECoalVOMcosts As DataGridView
+    Friend WithEvents Label46 As Label
+    Friend WithEvents dgv_CMEGasVOMcosts As DataGridView
+    Friend WithEvents Label47 As Label
+    Friend WithEvents Panel5 As Panel
+    Friend WithEvents btn_CMNCoalFOMCostsSave As Button
+    Friend WithEvents btn_CMNCoalFOMCostsClear As Button
+    Friend WithEvents btn_CMNGasFOMCostsSave As Button
+    Friend WithEvents btn_CMNGasFOMCostsClear As Button
+    Friend WithEvents Label29 As Label
+    Friend WithEvents dgv_CMNCoalFOMcosts As DataGridView
+    Friend WithEvents Label30 As Label
+    Friend WithEvents dgv_CMNGasFOMcosts As DataGridView
+    Friend WithEvents Label31 As Label
+End Class

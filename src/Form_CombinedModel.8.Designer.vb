@@ -1,0 +1,55 @@
+Partial Class Form_CombinedModel
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Panel15 As System.Windows.Forms.Panel
+    Friend WithEvents btn_CMNGasFuelCostsClear As System.Windows.Forms.Button
+    Friend WithEvents btn_CMNGasFuelCostsSave As System.Windows.Forms.Button
+    Friend WithEvents btn_CMEGasFuelCostsClear As System.Windows.Forms.Button
+    Friend WithEvents btn_CMEGasFuelCostsSave As System.Windows.Forms.Button
+    Friend WithEvents Label69 As System.Windows.Forms.Label
+    Friend WithEvents Label68 As System.Windows.Forms.Label
+    Friend WithEvents Label67 As System.Windows.Forms.Label
+    Friend WithEvents dgv_CMNGasFuelCost As System.Windows.Forms.DataGridView
+    Friend WithEvents dgv_CMEGasFuelCost As System.Windows.Forms.DataGridView
+    Friend WithEvents Panel14 As System.Windows.Forms.Panel
+    Friend WithEvents Label73 As System.Windows.Forms.Label
+    Friend WithEvents Label74 As System.Windows.Forms.Label
+    Friend WithEvents Label75 As System.Windows.Forms.Label
+    Friend WithEvents Label76 As System.Windows.Forms.Label
+    Friend WithEvents Label77 As System.Windows.Forms.Label
+    Friend WithEvents Label78 As System.Windows.Forms.Label
+    Friend WithEvents Label79 As System.Windows.Forms.Label
+    Friend WithEvents Label80 As System.Windows.Forms.Label
+    Friend WithEvents txt_CMGasEmissionsCoeficientB As System.Windows.Forms.TextBox
+    Friend WithEvents txt_CMGasEmissionsCoeficientC As System.Windows.Forms.TextBox
+    Friend WithEvents txt_CMGasEmissionsCoeficientA As System.Windows.Forms.TextBox
+    Friend WithEvents txt_CMCoalEmissionsCoeficientB As System.Windows.Forms.TextBox
+    Friend WithEvents txt_CMCoalEmissionsCoeficientC As System.Windows.Forms.TextBox
+    Friend WithEvents txt_CMCoalEmissionsCoeficientA As System.Windows.Forms.TextBox
+    Friend WithEvents Label66 As System.Windows.Forms.Label
+    Friend WithEvents Label65 As System.Windows.Forms.Label
+    Friend WithEvents Label64 As System.Windows.Forms.Label
+    Friend WithEvents Label63 As System.Windows.Forms.Label
+    Friend WithEvents Label62 As System.Windows.Forms.Label
+    Friend WithEvents Label61 As System.Windows.Forms.Label
+    Friend WithEvents btn_CMCoefficientsSave As System.Windows.Forms.Button
+    Friend WithEvents Label60 As System.Windows.Forms.Label
+    Friend WithEvents Label59 As System.Windows.Forms.Label
+    Friend WithEvents PictureBox3 As System.Windows.Forms.PictureBox
+    Friend WithEvents txt_CMGasFuelCoeficientB As System.Windows.Forms.TextBox
+    Friend WithEvents txt_CMGasFuelCoeficientC As System.Windows.Forms.TextBox
+    Friend WithEvents txt_CMGasFuelCoeficientA As System.Windows.Forms.TextBox
+    Friend WithEvents txt_CMCoalFuelCoeficientB As System.Windows.Forms.TextBox
+    Friend WithEvents txt_CMCoalFuelCoeficientC As System.Windows.Forms.TextBox
+    Friend WithEvents txt_CMCoalFuelCoeficientA As System.Windows.Forms.TextBox
+    Friend WithEvents Label58 As System.Windows.Forms.Label
+    Friend WithEvents PictureBox2 As System.Windows.Forms.PictureBox
+    Friend WithEvents TabPage4 As System.Windows.Forms.TabPage
+    Friend WithEvents TabControl2 As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage6 As System.Windows.Forms.TabPage
+    Friend WithEvents Panel10 As System.Windows.Forms.Panel
+    Friend WithEvents Label48 As System.Windows.Forms.Label
+    Friend WithEvents btn_CMEWindVOMCostsSave As System.Windows.Forms.Button
+    Friend WithEvents btn_CMEWindVOMCostsClear As System.Windows.Forms.Button
+    Friend WithEvents btn_CMEPumpingVOMCostsSave As System.Windows.Forms.Button
+End Class

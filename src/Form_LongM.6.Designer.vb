@@ -1,0 +1,4 @@
+Partial Class Form_LongM
+    Inherits System.Windows.Forms.Form
+
+End Class
