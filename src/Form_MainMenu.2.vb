@@ -342,6 +342,13 @@ Partial Public Class Form_MainMenu
             My.Computer.FileSystem.WriteAllBytes(Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments) + "\gamsdir\projdir\IntegratedModel_Onshore_GraphicalInterface.gms", My.Resources.GAMSfiles_CM.IntegratedModel_Onshore_GraphicalInterface, False)
         End If
 
+        fileExists = File.Exists(Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments) + "\gamsdir\projdir\IntegratedModel_Onshore_week_GraphicalInterface.gms")
+
+        If fileExists = True Then
+        Else
+            My.Computer.FileSystem.WriteAllBytes(Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments) + "\gamsdir\projdir\IntegratedModel_Onshore_week_GraphicalInterface.gms", My.Resources.GAMSfiles_CM.IntegratedModel_Onshore_week_GraphicalInterface, False)
+        End If
+
         fileExists = File.Exists(Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments) + "\gamsdir\projdir\IntegratedModel_OnshoreOffshore_CoefficientsVariation_GraphicalInterface.gms")
 
         If fileExists = True Then

@@ -1,0 +1,1 @@
+* IntegratedModel_Co2Variation_Offshore_CoefficientsVariation_GraphicalInterface

@@ -1,0 +1,1 @@
+* IntegratedModel_Co2Variation_OnshoreOffshore_CoefficientsVariation_week_GraphicalInterface

@@ -1,0 +1,1 @@
+* IntegratedModel_Co2Variations_Offshore_GraphicalInterface

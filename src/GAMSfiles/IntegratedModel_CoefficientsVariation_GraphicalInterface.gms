@@ -1,0 +1,1 @@
+* IntegratedModel_CoefficientsVariation_GraphicalInterface

@@ -1,0 +1,1 @@
+* IntegratedModel_CoefficientsVariation_week_GraphicalInterface

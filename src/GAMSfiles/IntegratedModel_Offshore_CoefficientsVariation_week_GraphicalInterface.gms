@@ -1,0 +1,1 @@
+* IntegratedModel_Offshore_CoefficientsVariation_week_GraphicalInterface

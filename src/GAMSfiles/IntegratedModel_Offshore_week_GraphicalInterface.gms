@@ -1,0 +1,1 @@
+* IntegratedModel_Offshore_week_GraphicalInterface

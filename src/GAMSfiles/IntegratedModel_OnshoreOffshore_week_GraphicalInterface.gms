@@ -1,0 +1,1 @@
+* IntegratedModel_OnshoreOffshore_week_GraphicalInterface

@@ -1,0 +1,1 @@
+* IntegratedModel_Onshore_CoefficientsVariation_week_GraphicalInterface

@@ -1,0 +1,1 @@
+* IntegratedModel_Onshore_week_GraphicalInterface

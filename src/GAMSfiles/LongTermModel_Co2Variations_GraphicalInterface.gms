@@ -1,0 +1,1 @@
+* LongTermModel_Co2Variations_GraphicalInterface

@@ -1,0 +1,1 @@
+* LongTermModel_GraphicalInterface

@@ -1,0 +1,1 @@
+* LongTermModel_WindVariations_Offshore_GraphicalInterface

@@ -1,0 +1,1 @@
+* LongTermModel_WindVariations_Onshore_CO2_GraphicalInterface

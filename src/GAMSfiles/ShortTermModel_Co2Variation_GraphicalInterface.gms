@@ -1,0 +1,1 @@
+* ShortTermModel_Co2Variation_GraphicalInterface

@@ -1,0 +1,1 @@
+* ShortTermModel_simplified_coefficients_Co2Variation_GraphicalInterface

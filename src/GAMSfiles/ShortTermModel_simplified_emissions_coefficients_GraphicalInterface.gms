@@ -1,0 +1,1 @@
+* ShortTermModel_simplified_emissions_coefficients_GraphicalInterface

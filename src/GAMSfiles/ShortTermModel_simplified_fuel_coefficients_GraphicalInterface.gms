@@ -1,0 +1,1 @@
+* ShortTermModel_simplified_fuel_coefficients_GraphicalInterface
