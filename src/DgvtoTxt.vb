@@ -406,13 +406,10 @@ FimEscrita:
                                 strText = .Item(contadorColuna, contadorLinha).Value
 
                             ElseIf (contadorColuna = .ColumnCount - 2) Then
-                                strText = .Item(contadorColuna, contadorLinha).Value + separador2
+                                strText = .Item(contadorColuna, contadorLinha).Value & separador2
 
                             Else
-                                ' The + operator joins text only while the cell Value is a String.
-                                ' A numeric Value makes Visual Basic attempt an addition with the
-                                ' separator instead.
-                                strText = .Item(contadorColuna, contadorLinha).Value + separador
+                                strText = .Item(contadorColuna, contadorLinha).Value & separador
                             End If
 
                             str2Text += strText
@@ -467,7 +464,7 @@ FimEscrita:
                                 strText = Convert.ToString(.Item(contadorColuna, contadorLinha).Value) & separador2
 
                             Else
-                                strText = .Item(contadorColuna, contadorLinha).Value + separador
+                                strText = .Item(contadorColuna, contadorLinha).Value & separador
                             End If
 
                             str2Text += strText
@@ -678,10 +675,10 @@ FimEscrita:
                                 strtemp = Replace(strText, ",", ".")
 
                             ElseIf (contadorColuna = .ColumnCount - 2) Then
-                                strText = .Item(contadorColuna, contadorLinha).Value + separador2
+                                strText = .Item(contadorColuna, contadorLinha).Value & separador2
                                 strtemp = Replace(strText, ",", ".")
                             Else
-                                strText = .Item(contadorColuna, contadorLinha).Value + separador
+                                strText = .Item(contadorColuna, contadorLinha).Value & separador
                                 strtemp = Replace(strText, ",", ".")
                             End If
 
@@ -737,10 +734,10 @@ FimEscrita:
                                 strtemp = Replace(strText, ",", ".")
 
                             ElseIf (contadorColuna = .ColumnCount - 2) Then
-                                strText = .Item(contadorColuna, contadorLinha).Value + separador2
+                                strText = .Item(contadorColuna, contadorLinha).Value & separador2
                                 strtemp = Replace(strText, ",", ".")
                             Else
-                                strText = .Item(contadorColuna, contadorLinha).Value + separador
+                                strText = .Item(contadorColuna, contadorLinha).Value & separador
                                 strtemp = Replace(strText, ",", ".")
                             End If
 
@@ -789,7 +786,7 @@ FimEscrita:
                         ' header, giving one line per cell. Key "A", header "t1", value "3,5",
                         ' separador "." and separador2 " " give "A.t1 3.5". Two rows and four
                         ' columns give six lines. Commas in the key and header also become dots.
-                        strText = dgv.Item(0, contadorLinha).Value + separador + dgv.Columns(contadorColuna).HeaderText + separador2 + dgv.Item(contadorColuna, contadorLinha).Value
+                        strText = dgv.Item(0, contadorLinha).Value & separador & dgv.Columns(contadorColuna).HeaderText & separador2 & dgv.Item(contadorColuna, contadorLinha).Value
                         strtemp = Replace(strText, ",", ".")
 
                         str2Text += strtemp
