@@ -1,3 +1,5 @@
+Imports System.Reflection
+
 Public Class MainMenuTests
 
     <Fact>
@@ -8,6 +10,56 @@ Public Class MainMenuTests
         Assert.Contains("IntegratedModel_Onshore_week_GraphicalInterface.gms", modelos)
         Assert.True(File.Exists(Path.Combine(Projdir, "Modelo_Longo_Prazo.xlsx")))
         Assert.True(File.Exists(Path.Combine(Projdir, "Modelo_Combinado.xlsx")))
+    End Sub
+
+    <Fact>
+    Public Sub Contacts_and_About_open_their_windows()
+        NaJanela(Sub()
+                     Forms.Form_MainMenu.IxtenorUniversityToolStripMenuItem.PerformClick()
+                     Forms.Form_MainMenu.DirectionsToolStripMenuItem.PerformClick()
+                     Forms.Form_MainMenu.SEPPProjectToolStripMenuItem.PerformClick()
+                     Assert.True(Forms.Form_UMContacts.Visible)
+                     Assert.Equal("Directions", Forms.Form_UMDirections.Text)
+                     Assert.True(Forms.Form_SEPP.Visible)
+                 End Sub)
+    End Sub
+
+    ' Ctrl+V on a ramp grid pastes the copied cells from the current cell down, adding the rows it
+    ' needs; Clear then empties the values and keeps the unit names.
+    <Fact>
+    Public Sub Ramps_paste_and_clear_through_their_handlers()
+        NaJanela(Sub()
+                     Dim f = Forms.Form_Ramps
+                     f.Show()
+                     f.dgv_SMRampUp.Rows.Clear()
+                     f.dgv_SMRampUp.Rows.Add("Sines1")
+                     f.dgv_SMRampUp.CurrentCell = f.dgv_SMRampUp(0, 0)
+                     Clipboard.SetText("Sines1" & vbTab & "120,5" & vbCrLf & "Sines2" & vbTab & "130" & vbCrLf)
+                     GetType(Form_Ramps).GetMethod("dgv_SMRampUp_KeyDown", BindingFlags.NonPublic Or BindingFlags.Instance) _
+                         .Invoke(f, {f.dgv_SMRampUp, New KeyEventArgs(Keys.Control Or Keys.V)})
+                     f.btn_SaveRampUp.PerformClick()
+                     Assert.StartsWith("Sines1 120.5" & vbLf & "Sines2 130" & vbLf, Ler("SM_RampUp.inc"))
+
+                     f.btn_ClearRampUp.PerformClick()
+                     Assert.Equal("Sines2", f.dgv_SMRampUp(0, 1).Value)
+                     Assert.True(String.IsNullOrEmpty(f.dgv_SMRampUp(1, 1).Value))
+                 End Sub)
+    End Sub
+
+    ' The integrated demand Clear keeps Year, Trimester and Hour and empties only the demand.
+    <Fact>
+    Public Sub Demand_clear_keeps_its_three_key_columns()
+        NaJanela(Sub()
+                     Dim f = Forms.Form_CombinedModel
+                     f.Show()
+                     Dim pagina = CType(f.dgv_CMDemand.Parent.Parent, TabPage)
+                     CType(pagina.Parent, TabControl).SelectedTab = pagina
+                     f.dgv_CMDemand.Rows.Clear()
+                     f.dgv_CMDemand.Rows.Add("2014", "1", "1", "5000")
+                     f.btn_CMDemandClear.PerformClick()
+                     Assert.Equal({"2014", "1", "1"}, Enumerable.Range(0, 3).Select(Function(c) CStr(f.dgv_CMDemand(c, 0).Value)))
+                     Assert.Null(f.dgv_CMDemand(3, 0).Value)
+                 End Sub)
     End Sub
 
 End Class

@@ -37,6 +37,22 @@ Friend Module Programa
         t.IsBackground = True
         t.Start()
         pronto.WaitOne()
+        AddHandler AppDomain.CurrentDomain.ProcessExit, Sub() Encerrar(t)
+    End Sub
+
+    ' At the end of the run the forms are disposed and the UI thread ends while the display is still
+    ' open, so that no control is finalized after it.
+    Private Sub Encerrar(t As Thread)
+        janela.Invoke(Sub()
+                          For Each f In Application.OpenForms.Cast(Of Form).ToList()
+                              f.Dispose()
+                          Next
+                          janela.Dispose()
+                          Application.ExitThread()
+                      End Sub)
+        t.Join()
+        GC.Collect()
+        GC.WaitForPendingFinalizers()
     End Sub
 
     ' Runs the action on the UI thread and returns the texts of the message boxes it showed, each
