@@ -14,6 +14,7 @@ Partial Public Class Form_MainMenu
         'Original Power Units
         'Coal Units
         Form_ShortM.dgv_CoalUnits.Rows.Add()
+        Form_ShortM.dgv_CoalUnits.Rows.Add()
         ' Rows are added blank and named by index afterwards. The number of Add calls and the
         ' highest index written must stay in step, because writing past the last row throws
         ' ArgumentOutOfRangeException.
@@ -34,6 +35,7 @@ Partial Public Class Form_MainMenu
         Form_ShortM.dgv_CoalUnits.Rows(6).Cells(0).Value = "Pego3"
         Form_ShortM.dgv_CoalUnits.Rows(7).Cells(0).Value = "Pego4"
         'Gas Units
+        Form_ShortM.dgv_GasUnits.Rows.Add()
         Form_ShortM.dgv_GasUnits.Rows.Add()
         ' Gas rows are also added blank first and named by index below, so the count of Add calls
         ' must cover the highest index written.
@@ -226,14 +228,14 @@ Partial Public Class Form_MainMenu
         Form_ShortM.dgv_SMFuelCosts.Rows.Clear()
         ' Coal names go in first, then gas names in the next loop. The fixed indexes 0–7 and 8–22
         ' used later to write the cost and emission values depend on this order.
-        For i As Integer = 0 To Form_ShortM.dgv_CoalUnits.RowCount - 1
+        For i As Integer = 0 To Form_ShortM.dgv_CoalUnits.RowCount - 2
 
             ' Only the name column is filled here; column 1 is written by index further down.
             Form_ShortM.dgv_SMFuelCosts.Rows.Add(Form_ShortM.dgv_CoalUnits.Rows(i).Cells(0).Value)
 
         Next
 
-        For i As Integer = 0 To Form_ShortM.dgv_GasUnits.RowCount - 1
+        For i As Integer = 0 To Form_ShortM.dgv_GasUnits.RowCount - 2
 
             Form_ShortM.dgv_SMFuelCosts.Rows.Add(Form_ShortM.dgv_GasUnits.Rows(i).Cells(0).Value)
 
@@ -243,13 +245,13 @@ Partial Public Class Form_MainMenu
         Form_ShortM.dgv_SMThermalVariableCosts.Rows.Clear()
         ' Built the same way as the fuel cost grid, coal first, so the by-index writes for
         ' variable costs land on matching units.
-        For i As Integer = 0 To Form_ShortM.dgv_CoalUnits.RowCount - 1
+        For i As Integer = 0 To Form_ShortM.dgv_CoalUnits.RowCount - 2
 
             Form_ShortM.dgv_SMThermalVariableCosts.Rows.Add(Form_ShortM.dgv_CoalUnits.Rows(i).Cells(0).Value)
 
         Next
 
-        For i As Integer = 0 To Form_ShortM.dgv_GasUnits.RowCount - 1
+        For i As Integer = 0 To Form_ShortM.dgv_GasUnits.RowCount - 2
 
             Form_ShortM.dgv_SMThermalVariableCosts.Rows.Add(Form_ShortM.dgv_GasUnits.Rows(i).Cells(0).Value)
 
@@ -261,13 +263,13 @@ Partial Public Class Form_MainMenu
         Form_ShortM.dgv_SMCO2Emissions.Rows.Clear()
         ' Built the same way again; the CO2 values written later by index rely on this
         ' coal-then-gas order.
-        For i As Integer = 0 To Form_ShortM.dgv_CoalUnits.RowCount - 1
+        For i As Integer = 0 To Form_ShortM.dgv_CoalUnits.RowCount - 2
 
             Form_ShortM.dgv_SMCO2Emissions.Rows.Add(Form_ShortM.dgv_CoalUnits.Rows(i).Cells(0).Value)
 
         Next
 
-        For i As Integer = 0 To Form_ShortM.dgv_GasUnits.RowCount - 1
+        For i As Integer = 0 To Form_ShortM.dgv_GasUnits.RowCount - 2
 
             Form_ShortM.dgv_SMCO2Emissions.Rows.Add(Form_ShortM.dgv_GasUnits.Rows(i).Cells(0).Value)
 
@@ -762,7 +764,7 @@ Partial Public Class Form_MainMenu
         Form_ShortM.dgv_SMShutdownDowntime.Rows.Clear()
         ' These rows read the numeric controls assigned above, so those assignments must run
         ' first. Editing a control afterwards does not update rows already added here.
-        For i As Integer = 0 To Form_ShortM.dgv_CoalUnits.RowCount - 1
+        For i As Integer = 0 To Form_ShortM.dgv_CoalUnits.RowCount - 2
 
             ' For coal, the shutdown period takes the cold startup value (9), not the minimum
             ' downtime value.
@@ -770,7 +772,7 @@ Partial Public Class Form_MainMenu
 
         Next
 
-        For i As Integer = 0 To Form_ShortM.dgv_GasUnits.RowCount - 1
+        For i As Integer = 0 To Form_ShortM.dgv_GasUnits.RowCount - 2
 
             ' For gas, the shutdown period takes NumericColdStartupGas, which is 6.
             Form_ShortM.dgv_SMShutdownDowntime.Rows.Add(Form_ShortM.dgv_GasUnits.Rows(i).Cells(0).Value, Form_ShortM.NumericColdStartupGas.Value)
@@ -779,14 +781,14 @@ Partial Public Class Form_MainMenu
 
         'Original Downtime
         Form_ShortM.dgv_SMDowntime.Rows.Clear()
-        For i As Integer = 0 To Form_ShortM.dgv_CoalUnits.RowCount - 1
+        For i As Integer = 0 To Form_ShortM.dgv_CoalUnits.RowCount - 2
 
             ' Minimum downtime is 4 for coal rows and 3 for the gas rows added in the next loop.
             Form_ShortM.dgv_SMDowntime.Rows.Add(Form_ShortM.dgv_CoalUnits.Rows(i).Cells(0).Value, Form_ShortM.NumericMinDownTimeCoal.Value)
 
         Next
 
-        For i As Integer = 0 To Form_ShortM.dgv_GasUnits.RowCount - 1
+        For i As Integer = 0 To Form_ShortM.dgv_GasUnits.RowCount - 2
 
             Form_ShortM.dgv_SMDowntime.Rows.Add(Form_ShortM.dgv_GasUnits.Rows(i).Cells(0).Value, Form_ShortM.NumericMinDownTimeGas.Value)
 
@@ -794,14 +796,14 @@ Partial Public Class Form_MainMenu
 
         'Original Uptime
         Form_ShortM.dgv_SMUptime.Rows.Clear()
-        For i As Integer = 0 To Form_ShortM.dgv_CoalUnits.RowCount - 1
+        For i As Integer = 0 To Form_ShortM.dgv_CoalUnits.RowCount - 2
 
             ' Minimum uptime is 8 for coal rows and 4 for the gas rows added in the next loop.
             Form_ShortM.dgv_SMUptime.Rows.Add(Form_ShortM.dgv_CoalUnits.Rows(i).Cells(0).Value, Form_ShortM.NumericMinUpTimeCoal.Value)
 
         Next
 
-        For i As Integer = 0 To Form_ShortM.dgv_GasUnits.RowCount - 1
+        For i As Integer = 0 To Form_ShortM.dgv_GasUnits.RowCount - 2
 
             Form_ShortM.dgv_SMUptime.Rows.Add(Form_ShortM.dgv_GasUnits.Rows(i).Cells(0).Value, Form_ShortM.NumericMinUpTimeGas.Value)
 

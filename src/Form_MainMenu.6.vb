@@ -13,10 +13,9 @@ Partial Public Class Form_MainMenu
         ' original model.
         Form_ShortM.rb_OriginalModel.Enabled = False
 
-        ' Seven rows are added here but eight names are written below, up to Rows(7). Rows(7) only
-        ' exists if the grid holds one row beyond these seven, such as the new-row entry a
-        ' DataGridView keeps while AllowUserToAddRows is True. With exactly seven rows that index
-        ' throws ArgumentOutOfRangeException.
+        ' Eight rows are added for the eight names written below, up to Rows(7). The grid keeps its
+        ' new-row entry after them while AllowUserToAddRows is True.
+        Form_ShortM.dgv_CoalUnits.Rows.Add()
         Form_ShortM.dgv_CoalUnits.Rows.Add()
         Form_ShortM.dgv_CoalUnits.Rows.Add()
         Form_ShortM.dgv_CoalUnits.Rows.Add()
@@ -35,8 +34,8 @@ Partial Public Class Form_MainMenu
         Form_ShortM.dgv_CoalUnits.Rows(6).Cells(0).Value = "Pego3"
         Form_ShortM.dgv_CoalUnits.Rows(7).Cells(0).Value = "Pego4"
 
-        ' Fourteen rows are added and fifteen names are written, up to Rows(14), so one extra row
-        ' must already exist here as well.
+        ' Fifteen rows are added for the fifteen names written, up to Rows(14).
+        Form_ShortM.dgv_GasUnits.Rows.Add()
         Form_ShortM.dgv_GasUnits.Rows.Add()
         Form_ShortM.dgv_GasUnits.Rows.Add()
         Form_ShortM.dgv_GasUnits.Rows.Add()
@@ -215,11 +214,11 @@ Partial Public Class Form_MainMenu
 
 
         ' Clearing first keeps one row per gas unit even if this handler runs more than once. Only
-        ' gas units get a fuel-cost row. The loop runs to RowCount - 1, and RowCount counts every
-        ' row in the source grid, including any extra row noted above.
+        ' gas units get a fuel-cost row. The loop stops at RowCount - 2, leaving out the grid's
+        ' new-row entry noted above.
         Form_ShortM.dgv_SMFuelCosts.Rows.Clear()
 
-        For i = 0 To (Form_ShortM.dgv_GasUnits.RowCount - 1)
+        For i = 0 To (Form_ShortM.dgv_GasUnits.RowCount - 2)
 
             ' Only the name cell is filled here; the fuel-cost values are written by row index
             ' further down.
@@ -232,13 +231,13 @@ Partial Public Class Form_MainMenu
         ' rows 0–7 for coal and 8–22 for gas. The variable-cost values below rely on this split.
         Form_ShortM.dgv_SMThermalVariableCosts.Rows.Clear()
 
-        For i = 0 To (Form_ShortM.dgv_CoalUnits.RowCount - 1)
+        For i = 0 To (Form_ShortM.dgv_CoalUnits.RowCount - 2)
 
             Form_ShortM.dgv_SMThermalVariableCosts.Rows.Add(Form_ShortM.dgv_CoalUnits.Rows(i).Cells(0).Value)
 
         Next
 
-        For i = 0 To (Form_ShortM.dgv_GasUnits.RowCount - 1)
+        For i = 0 To (Form_ShortM.dgv_GasUnits.RowCount - 2)
 
             Form_ShortM.dgv_SMThermalVariableCosts.Rows.Add(Form_ShortM.dgv_GasUnits.Rows(i).Cells(0).Value)
 
@@ -249,13 +248,13 @@ Partial Public Class Form_MainMenu
         ' values below are written against those indices.
         Form_ShortM.dgv_SMCO2Emissions.Rows.Clear()
 
-        For i = 0 To (Form_ShortM.dgv_CoalUnits.RowCount - 1)
+        For i = 0 To (Form_ShortM.dgv_CoalUnits.RowCount - 2)
 
             Form_ShortM.dgv_SMCO2Emissions.Rows.Add(Form_ShortM.dgv_CoalUnits.Rows(i).Cells(0).Value)
 
         Next
 
-        For i = 0 To (Form_ShortM.dgv_GasUnits.RowCount - 1)
+        For i = 0 To (Form_ShortM.dgv_GasUnits.RowCount - 2)
 
             Form_ShortM.dgv_SMCO2Emissions.Rows.Add(Form_ShortM.dgv_GasUnits.Rows(i).Cells(0).Value)
 
@@ -684,13 +683,13 @@ Partial Public Class Form_MainMenu
         ' value is copied when the row is added, so changing the control later does not update
         ' these rows.
         Form_ShortM.dgv_SMShutdownDowntime.Rows.Clear()
-        For i = 0 To (Form_ShortM.dgv_CoalUnits.RowCount - 1)
+        For i = 0 To (Form_ShortM.dgv_CoalUnits.RowCount - 2)
 
             Form_ShortM.dgv_SMShutdownDowntime.Rows.Add(Form_ShortM.dgv_CoalUnits.Rows(i).Cells(0).Value, Form_ShortM.NumericColdStartupCoal.Value)
 
         Next
 
-        For i = 0 To (Form_ShortM.dgv_GasUnits.RowCount - 1)
+        For i = 0 To (Form_ShortM.dgv_GasUnits.RowCount - 2)
 
             Form_ShortM.dgv_SMShutdownDowntime.Rows.Add(Form_ShortM.dgv_GasUnits.Rows(i).Cells(0).Value, Form_ShortM.NumericColdStartupGas.Value)
 
@@ -699,13 +698,13 @@ Partial Public Class Form_MainMenu
         ' Same rebuild for minimum down time: coal rows get 4 and gas rows get 3, copied from the
         ' controls set above.
         Form_ShortM.dgv_SMDowntime.Rows.Clear()
-        For i = 0 To (Form_ShortM.dgv_CoalUnits.RowCount - 1)
+        For i = 0 To (Form_ShortM.dgv_CoalUnits.RowCount - 2)
 
             Form_ShortM.dgv_SMDowntime.Rows.Add(Form_ShortM.dgv_CoalUnits.Rows(i).Cells(0).Value, Form_ShortM.NumericMinDownTimeCoal.Value)
 
         Next
 
-        For i = 0 To (Form_ShortM.dgv_GasUnits.RowCount - 1)
+        For i = 0 To (Form_ShortM.dgv_GasUnits.RowCount - 2)
 
             Form_ShortM.dgv_SMDowntime.Rows.Add(Form_ShortM.dgv_GasUnits.Rows(i).Cells(0).Value, Form_ShortM.NumericMinDownTimeGas.Value)
 
@@ -714,13 +713,13 @@ Partial Public Class Form_MainMenu
         ' Same rebuild for minimum up time: coal rows get 8 and gas rows get 4, copied from the
         ' controls set above.
         Form_ShortM.dgv_SMUptime.Rows.Clear()
-        For i = 0 To (Form_ShortM.dgv_CoalUnits.RowCount - 1)
+        For i = 0 To (Form_ShortM.dgv_CoalUnits.RowCount - 2)
 
             Form_ShortM.dgv_SMUptime.Rows.Add(Form_ShortM.dgv_CoalUnits.Rows(i).Cells(0).Value, Form_ShortM.NumericMinUpTimeCoal.Value)
 
         Next
 
-        For i = 0 To (Form_ShortM.dgv_GasUnits.RowCount - 1)
+        For i = 0 To (Form_ShortM.dgv_GasUnits.RowCount - 2)
 
             Form_ShortM.dgv_SMUptime.Rows.Add(Form_ShortM.dgv_GasUnits.Rows(i).Cells(0).Value, Form_ShortM.NumericMinUpTimeGas.Value)
 

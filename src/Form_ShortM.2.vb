@@ -473,6 +473,10 @@ Partial Public Class Form_ShortM
         Datagridview_ColumnClear(dgv_SMSRP)
     End Sub
 
+    Private Sub btn_ClearDemand_Click(sender As System.Object, e As System.EventArgs) Handles btn_ClearDemand.Click
+        Datagridview_ColumnClear(dgv_SMDemand)
+    End Sub
+
     ''' <summary>
     ''' This runs each time any cell is left, not only after an edit. All seven cost, emission and
     ''' ramp grids are cleared and rebuilt with one row per thermal unit, so values typed into them

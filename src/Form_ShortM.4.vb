@@ -18,6 +18,60 @@ Partial Public Class Form_ShortM
         DgvtoTxt.Guardar_textbox_TXT_sem_opendialog(txt_ECcosts, Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments) + "\gamsdir\projdir\SM_EmissionCosts.inc")
     End Sub
 
+    Private Sub btn_SaveEmissionsVariation_Click(sender As Object, e As EventArgs) Handles btn_SaveEmissionsVariation.Click
+        DgvtoTxt.Guardar_textbox_TXT_sem_opendialog(txt_SMEmissionsChoice, Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments) + "\gamsdir\projdir\SM_EmissionsAmount.inc")
+    End Sub
+
+    ''' <summary>
+    ''' The emissions cap box is enabled only while Emissions Variation is checked.
+    ''' </summary>
+    Private Sub rdb_SMEmissionsVariations_CheckedChanged(sender As Object, e As EventArgs) Handles rdb_SMEmissionsVariations.CheckedChanged
+        If rdb_SMEmissionsVariations.Checked = False Then
+            txt_SMEmissionsChoice.Enabled = False
+        Else : txt_SMEmissionsChoice.Enabled = True
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Picks the model file from the model choice (original or simplified) and the emissions cap
+    ''' choice and, for the simplified model, from the fuel and emissions coefficient options
+    ''' (original or other). Nothing is saved here, so the model reads whichever .inc files were
+    ''' last written by the Save buttons.
+    ''' </summary>
+    Private Sub btn_SMGamsRun_Click(sender As Object, e As EventArgs) Handles btn_SMGamsRun.Click
+        If rb_OriginalModel.Checked = True And rdb_SMEmissionsVCancel.Checked = True Then
+            'ShortTermModel_GraphicalInterface.gms
+            Gams.ExecutarGAMS(Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments) & "\gamsdir\projdir\ShortTermModel_GraphicalInterface.gms")
+        ElseIf rb_OriginalModel.Checked = True And rdb_SMEmissionsVariations.Checked = True Then
+            'ShortTermModel_Co2Variation_GraphicalInterface.gms
+            Gams.ExecutarGAMS(Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments) & "\gamsdir\projdir\ShortTermModel_Co2Variation_GraphicalInterface.gms")
+        ElseIf rb_SimplifiedModel.Checked = True And rbtn_SMFuelOriginalConsiderations.Checked = True And rbtn_SMEmissionsOriginalConsiderations.Checked = True And rdb_SMEmissionsVCancel.Checked = True Then
+            'ShortTermModel_simplified_GraphicalInterface.gms
+            Gams.ExecutarGAMS(Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments) & "\gamsdir\projdir\ShortTermModel_simplified_GraphicalInterface.gms")
+        ElseIf rb_SimplifiedModel.Checked = True And rbtn_SMFuelOriginalConsiderations.Checked = True And rbtn_SMEmissionsOriginalConsiderations.Checked = True And rdb_SMEmissionsVariations.Checked = True Then
+            'ShortTermModel_simplified_Co2Variation_GraphicalInterface.gms
+            Gams.ExecutarGAMS(Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments) & "\gamsdir\projdir\ShortTermModel_simplified_Co2Variation_GraphicalInterface.gms")
+        ElseIf rb_SimplifiedModel.Checked = True And rbtn_SMFuelOtherConsiderations.Checked = True And rbtn_SMEmissionsOtherConsiderations.Checked = True And rdb_SMEmissionsVCancel.Checked = True Then
+            'ShortTermModel_simplified_coefficients_GraphicalInterface.gms
+            Gams.ExecutarGAMS(Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments) & "\gamsdir\projdir\ShortTermModel_simplified_coefficients_GraphicalInterface.gms")
+        ElseIf rb_SimplifiedModel.Checked = True And rbtn_SMFuelOtherConsiderations.Checked = True And rbtn_SMEmissionsOtherConsiderations.Checked = True And rdb_SMEmissionsVariations.Checked = True Then
+            'ShortTermModel_simplified_coefficients_Co2Variation_GraphicalInterface.gms
+            Gams.ExecutarGAMS(Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments) & "\gamsdir\projdir\ShortTermModel_simplified_coefficients_Co2Variation_GraphicalInterface.gms")
+        ElseIf rb_SimplifiedModel.Checked = True And rbtn_SMFuelOriginalConsiderations.Checked = True And rbtn_SMEmissionsOtherConsiderations.Checked = True And rdb_SMEmissionsVCancel.Checked = True Then
+            'ShortTermModel_simplified_emissions_coefficients_GraphicalInterface.gms
+            Gams.ExecutarGAMS(Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments) & "\gamsdir\projdir\ShortTermModel_simplified_emissions_coefficients_GraphicalInterface.gms")
+        ElseIf rb_SimplifiedModel.Checked = True And rbtn_SMFuelOriginalConsiderations.Checked = True And rbtn_SMEmissionsOtherConsiderations.Checked = True And rdb_SMEmissionsVariations.Checked = True Then
+            'ShortTermModel_simplified_emissions_coefficients_Co2Variation_GraphicalInterface.gms
+            Gams.ExecutarGAMS(Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments) & "\gamsdir\projdir\ShortTermModel_simplified_emissions_coefficients_Co2Variation_GraphicalInterface.gms")
+        ElseIf rb_SimplifiedModel.Checked = True And rbtn_SMFuelOtherConsiderations.Checked = True And rbtn_SMEmissionsOriginalConsiderations.Checked = True And rdb_SMEmissionsVCancel.Checked = True Then
+            'ShortTermModel_simplified_fuel_coefficients_GraphicalInterface.gms
+            Gams.ExecutarGAMS(Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments) & "\gamsdir\projdir\ShortTermModel_simplified_fuel_coefficients_GraphicalInterface.gms")
+        ElseIf rb_SimplifiedModel.Checked = True And rbtn_SMFuelOtherConsiderations.Checked = True And rbtn_SMEmissionsOriginalConsiderations.Checked = True And rdb_SMEmissionsVariations.Checked = True Then
+            'ShortTermModel_simplified_fuel_coefficients_Co2Variation_GraphicalInterface.gms
+            Gams.ExecutarGAMS(Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments) & "\gamsdir\projdir\ShortTermModel_simplified_fuel_coefficients_Co2Variation_GraphicalInterface.gms")
+        End If
+    End Sub
+
     Private Sub btn_SaveFuelCosts_Click(sender As Object, e As EventArgs) Handles btn_SaveFuelCosts.Click
         Dim caminho As String = Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments) + "\gamsdir\projdir\SM_ThermalUnitsFuelCosts.inc"
         Dim substituir As String = "."

@@ -152,11 +152,23 @@ Partial Public Class Form_ShortM
 #End Region
 
 #Region "2"
-    Private Sub dgv_SMCoalUnitsCapacity_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub dgv_SMCoalUnitsCapacity_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles dgv_SMCoalUnitsCapacity.KeyDown
         If e.Control = True And e.KeyCode = Keys.V Then CopyPaste.pastefromclipboardtodatagridview_column(dgv_SMCoalUnitsCapacity)
     End Sub
-    Private Sub dgv_SMGasUnitsCapacity_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub dgv_SMGasUnitsCapacity_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles dgv_SMGasUnitsCapacity.KeyDown
         If e.Control = True And e.KeyCode = Keys.V Then CopyPaste.pastefromclipboardtodatagridview(dgv_SMGasUnitsCapacity)
+    End Sub
+    Private Sub dgv_SMCoalUnitsCapacity_CellEndEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgv_SMCoalUnitsCapacity.CellEndEdit
+        If IsNumeric(dgv_SMCoalUnitsCapacity(e.ColumnIndex, e.RowIndex).Value) = True Then Exit Sub Else dgv_SMCoalUnitsCapacity(e.ColumnIndex, e.RowIndex).Value = ""
+    End Sub
+    Private Sub dgv_SMGasUnitsCapacity_CellEndEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgv_SMGasUnitsCapacity.CellEndEdit
+        If IsNumeric(dgv_SMGasUnitsCapacity(e.ColumnIndex, e.RowIndex).Value) = True Then Exit Sub Else dgv_SMGasUnitsCapacity(e.ColumnIndex, e.RowIndex).Value = ""
+    End Sub
+    Private Sub dgv_SMCoalUnitsMinCapacity_CellEndEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgv_SMCoalUnitsMinCapacity.CellEndEdit
+        If IsNumeric(dgv_SMCoalUnitsMinCapacity(e.ColumnIndex, e.RowIndex).Value) = True Then Exit Sub Else dgv_SMCoalUnitsMinCapacity(e.ColumnIndex, e.RowIndex).Value = ""
+    End Sub
+    Private Sub dgv_SMGasUnitsMinCapacity_CellEndEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgv_SMGasUnitsMinCapacity.CellEndEdit
+        If IsNumeric(dgv_SMGasUnitsMinCapacity(e.ColumnIndex, e.RowIndex).Value) = True Then Exit Sub Else dgv_SMGasUnitsMinCapacity(e.ColumnIndex, e.RowIndex).Value = ""
     End Sub
 #End Region
 
@@ -315,8 +327,57 @@ Partial Public Class Form_ShortM
     End Sub
     Private Sub btn_ClearCoalCapacity_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btn_ClearCoalCapacity.Click
         ' Only the coal capacity grid is cleared here. The combined thermal table is left as
-        ' it is until btn_SaveGasCapacity rebuilds it.
+        ' it is until btn_SaveCoalCapacity or btn_SaveGasCapacity rebuilds it.
         DatagridviewClear.Datagridview_ColumnClear(dgv_SMCoalUnitsCapacity)
+    End Sub
+    Private Sub btn_SaveCoalCapacity_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_SaveCoalCapacity.Click
+        DgvtoTxt.Guardar_dgvmultiplecolumns_TXT_sem_opendialog_virgula_por_ponto(Environment.GetFolderPath(Environment.SpecialFolder.Personal) & "\gamsdir\projdir\SM_CoalUnitsCapacity.inc", ".", " ", dgv_SMCoalUnitsCapacity)
+
+        dgv_SMAllThermalUnitsCapacity.Rows.Clear()
+        For index As Integer = 0 To dgv_SMCoalUnitsCapacity.RowCount - 1
+            dgv_SMAllThermalUnitsCapacity.Rows.Add(dgv_SMCoalUnitsCapacity.Rows(index).Cells(0).Value, dgv_SMCoalUnitsCapacity.Rows(index).Cells(1).Value)
+        Next
+        For index As Integer = 0 To dgv_SMGasUnitsCapacity.RowCount - 1
+            dgv_SMAllThermalUnitsCapacity.Rows.Add(dgv_SMGasUnitsCapacity.Rows(index).Cells(0).Value, dgv_SMGasUnitsCapacity.Rows(index).Cells(1).Value)
+        Next
+        DgvtoTxt.Guardar_dgvmultiplecolumns_TXT_sem_opendialog_sem_aviso_virgula_por_ponto(Environment.GetFolderPath(Environment.SpecialFolder.Personal) & "\gamsdir\projdir\SM_ThermalUnitsCapacity.inc", ".", " ", dgv_SMAllThermalUnitsCapacity)
+    End Sub
+    Private Sub btn_ClearGasCapacity_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btn_ClearGasCapacity.Click
+        DatagridviewClear.Datagridview_ColumnClear(dgv_SMGasUnitsCapacity)
+    End Sub
+    ''' <summary>
+    ''' The minimum capacity saves work as the maximum ones: each writes its own grid, then
+    ''' rebuilds dgv_SMThermalUnitsMinCapacity from both grids, coal first, and writes it.
+    ''' </summary>
+    Private Sub btn_SaveCoalMinCapacity_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_SaveCoalMinCapacity.Click
+        DgvtoTxt.Guardar_dgvmultiplecolumns_TXT_sem_opendialog_virgula_por_ponto(Environment.GetFolderPath(Environment.SpecialFolder.Personal) & "\gamsdir\projdir\SM_CoalUnitsMinCapacity.inc", ".", " ", dgv_SMCoalUnitsMinCapacity)
+
+        dgv_SMThermalUnitsMinCapacity.Rows.Clear()
+        For index As Integer = 0 To dgv_SMCoalUnitsMinCapacity.RowCount - 1
+            dgv_SMThermalUnitsMinCapacity.Rows.Add(dgv_SMCoalUnitsMinCapacity.Rows(index).Cells(0).Value, dgv_SMCoalUnitsMinCapacity.Rows(index).Cells(1).Value)
+        Next
+        For index As Integer = 0 To dgv_SMGasUnitsMinCapacity.RowCount - 1
+            dgv_SMThermalUnitsMinCapacity.Rows.Add(dgv_SMGasUnitsMinCapacity.Rows(index).Cells(0).Value, dgv_SMGasUnitsMinCapacity.Rows(index).Cells(1).Value)
+        Next
+        DgvtoTxt.Guardar_dgvmultiplecolumns_TXT_sem_opendialog_sem_aviso_virgula_por_ponto(Environment.GetFolderPath(Environment.SpecialFolder.Personal) & "\gamsdir\projdir\SM_ThermalUnitsMinCapacity.inc", ".", " ", dgv_SMThermalUnitsMinCapacity)
+    End Sub
+    Private Sub btn_SaveGasMinCapacity_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_SaveGasMinCapacity.Click
+        DgvtoTxt.Guardar_dgvmultiplecolumns_TXT_sem_opendialog_virgula_por_ponto(Environment.GetFolderPath(Environment.SpecialFolder.Personal) & "\gamsdir\projdir\SM_GasUnitsMinCapacity.inc", ".", " ", dgv_SMGasUnitsMinCapacity)
+
+        dgv_SMThermalUnitsMinCapacity.Rows.Clear()
+        For index As Integer = 0 To dgv_SMCoalUnitsMinCapacity.RowCount - 1
+            dgv_SMThermalUnitsMinCapacity.Rows.Add(dgv_SMCoalUnitsMinCapacity.Rows(index).Cells(0).Value, dgv_SMCoalUnitsMinCapacity.Rows(index).Cells(1).Value)
+        Next
+        For index As Integer = 0 To dgv_SMGasUnitsMinCapacity.RowCount - 1
+            dgv_SMThermalUnitsMinCapacity.Rows.Add(dgv_SMGasUnitsMinCapacity.Rows(index).Cells(0).Value, dgv_SMGasUnitsMinCapacity.Rows(index).Cells(1).Value)
+        Next
+        DgvtoTxt.Guardar_dgvmultiplecolumns_TXT_sem_opendialog_sem_aviso_virgula_por_ponto(Environment.GetFolderPath(Environment.SpecialFolder.Personal) & "\gamsdir\projdir\SM_ThermalUnitsMinCapacity.inc", ".", " ", dgv_SMThermalUnitsMinCapacity)
+    End Sub
+    Private Sub btn_ClearCoalMinCapacity_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btn_ClearCoalMinCapacity.Click
+        DatagridviewClear.Datagridview_ColumnClear(dgv_SMCoalUnitsMinCapacity)
+    End Sub
+    Private Sub btn_ClearGasMinCapacity_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btn_ClearGasMinCapacity.Click
+        DatagridviewClear.Datagridview_ColumnClear(dgv_SMGasUnitsMinCapacity)
     End Sub
 #End Region
 

@@ -5,7 +5,7 @@ Partial Public Class Form_ShortM
     ''' Sets the starting state of the form: empty thermal totals, simplified model chosen,
     ''' emissions input off, fixed resource labels, horizon choices and locked first columns.
     ''' </summary>
-    Private Sub Form_ShortM_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Form_ShortM_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ' The total thermal units table starts with no rows.
         dgv_TotalThermalUnits.Rows.Clear()
