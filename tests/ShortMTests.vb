@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 ' The scheduling screen (Form_ShortM) and its ramps form (Form_Ramps), driven from the main menu.
 Public Class ShortMTests
 
@@ -34,7 +32,7 @@ Public Class ShortMTests
 
     ' Raises a protected On... event method of a control, as the control does for the user's keys.
     Private Shared Sub Disparar(c As Control, metodo As String, e As EventArgs)
-        c.GetType().GetMethod(metodo, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {e.GetType()}, Nothing).Invoke(c, {e})
+        c.GetType().GetMethod(metodo, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance, Nothing, {e.GetType()}, Nothing).Invoke(c, {e})
     End Sub
 
     ' Types a value into a cell and leaves it, so that the grid's CellEndEdit runs.
