@@ -578,4 +578,32 @@ Partial Public Class Form_CombinedModel
 
     End Sub
 
+    Private Sub btn_CMDemandImport_Click(sender As Object, e As EventArgs) Handles btn_CMDemandImport.Click
+
+        Dim folha As New DataGridView
+        ExceltoDatagrid.EXCEL_TO_DATAGRIDVIEW1(folha, "Folha1$", Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments) & "\gamsdir\projdir\Modelo_Combinado.xlsx")
+        If folha.DataSource Is Nothing Then Exit Sub
+        dgv_CMDemand.Columns.Clear()
+        dgv_CMDemand.DataSource = folha.DataSource
+        dgv_CMDemand.Columns(0).HeaderText = "Year"
+        dgv_CMDemand.Columns(1).HeaderText = "Trimester"
+        dgv_CMDemand.Columns(2).HeaderText = "Hour"
+        dgv_CMDemand.Columns(3).HeaderText = "MWh"
+
+    End Sub
+
+    Private Sub btn_CMSRPImport_Click(sender As Object, e As EventArgs) Handles btn_CMSRPImport.Click
+
+        Dim folha As New DataGridView
+        ExceltoDatagrid.EXCEL_TO_DATAGRIDVIEW1(folha, "Folha2$", Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments) & "\gamsdir\projdir\Modelo_Combinado.xlsx")
+        If folha.DataSource Is Nothing Then Exit Sub
+        dgv_CMSRP.Columns.Clear()
+        dgv_CMSRP.DataSource = folha.DataSource
+        dgv_CMSRP.Columns(0).HeaderText = "Year"
+        dgv_CMSRP.Columns(1).HeaderText = "Trimester"
+        dgv_CMSRP.Columns(2).HeaderText = "Hour"
+        dgv_CMSRP.Columns(3).HeaderText = "MWh"
+
+    End Sub
+
 End Class

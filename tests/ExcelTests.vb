@@ -1,0 +1,72 @@
+' The Excel imports of the two screens, read from the workbooks that the main menu writes into
+' projdir, and the saves after them.
+Public Class ExcelTests
+
+    <Fact>
+    Public Sub LongM_demand_import_fills_both_demand_grids_and_the_saves_write_them()
+        NaJanela(Sub()
+                     Dim f = Forms.Form_LongM
+                     f.Show()
+                     f.Tab_LongModel.SelectedTab = f.TabPage3
+                     f.btn_LMDemandImport.PerformClick()
+                     f.btn_LMMonthlyDemandSave.PerformClick()
+                     f.btn_LMAnnualDemandSave.PerformClick()
+                 End Sub)
+        Dim mensal = Ler("LM_MonthlyDemand.inc").Split({vbLf}, StringSplitOptions.RemoveEmptyEntries)
+        Assert.Equal(120, mensal.Length)
+        Assert.Equal({"2014.January 4510000", "2014.February 4182000"}, mensal.Take(2))
+        Assert.Equal("2023.December 5005280", mensal.Last())
+        Dim anual = Ler("LM_AnnualDemand.inc")
+        Assert.StartsWith("2014 49200000" & vbLf & "2015 49692000" & vbLf, anual)
+        Assert.EndsWith("2023 53628000" & vbLf, anual)
+    End Sub
+
+    <Fact>
+    Public Sub CombinedModel_demand_and_SRP_imports_fill_their_grids_and_the_saves_write_them()
+        NaJanela(Sub()
+                     Dim f = Forms.Form_CombinedModel
+                     f.Show()
+                     f.Tab_combinedmodel.SelectedTab = f.TabPage12
+                     f.btn_CMDemandImport.PerformClick()
+                     f.btn_CMSRPImport.PerformClick()
+                     Assert.Equal({"Year", "Trimester", "Hour", "MWh"}, f.dgv_CMDemand.Columns.Cast(Of DataGridViewColumn).Select(Function(c) c.HeaderText))
+                     f.btn_CMDemandSave.PerformClick()
+                     f.btn_CMSRPSave.PerformClick()
+                 End Sub)
+        ' Trimester, then year, then hour 0 to 23, as the horizon change lays the grid out.
+        Dim procura = Ler("CM_Demand.inc").Split({vbLf}, StringSplitOptions.RemoveEmptyEntries)
+        Assert.Equal(960, procura.Length)
+        Assert.Equal({"2014.1.0 4717.4", "2014.1.1 4354.6"}, procura.Take(2))
+        Assert.Equal("2015.1.0 4764.6", procura(24))
+        Assert.Equal("2023.4.23 5354.4", procura.Last())
+        Assert.StartsWith("2014.1.0 2375" & vbLf & "2014.1.1 2375" & vbLf, Ler("CM_SRP.inc"))
+    End Sub
+
+    <Fact>
+    Public Sub A_workbook_without_the_sheet_leaves_the_grid_as_it_was()
+        NaJanela(Sub() Forms.Form_MainMenu.Show())
+        Dim livro = Path.Combine(Projdir, "Modelo_Longo_Prazo.xlsx")
+        Dim guardado = File.ReadAllBytes(livro)
+        ' Modelo_Combinado.xlsx has only Folha1 and Folha2, so the SRP import finds no Folha6.
+        File.Copy(Path.Combine(Projdir, "Modelo_Combinado.xlsx"), livro, True)
+        Try
+            Dim mensagens = NaJanela(Sub()
+                                         Dim f = Forms.Form_LongM
+                                         f.Show()
+                                         f.Tab_LongModel.SelectedTab = f.TabPage3
+                                         f.dgv_LMSRP.DataSource = Nothing
+                                         f.dgv_LMSRP.Columns.Clear()
+                                         f.dgv_LMSRP.Columns.Add("Years", "Year")
+                                         f.dgv_LMSRP.Columns.Add("January", "January")
+                                         f.dgv_LMSRP.Rows.Add("2014", "1250")
+                                         f.btn_LMSRPImport.PerformClick()
+                                         Assert.Equal(2, f.dgv_LMSRP.ColumnCount)
+                                         Assert.Equal({"2014", "1250"}, f.dgv_LMSRP.Rows.Cast(Of DataGridViewRow).Single().Cells.Cast(Of DataGridViewCell).Select(Function(c) c.Value))
+                                     End Sub)
+            Assert.Equal({"Erro na Leitura do Arquivo."}, mensagens)
+        Finally
+            File.WriteAllBytes(livro, guardado)
+        End Try
+    End Sub
+
+End Class
