@@ -33,7 +33,7 @@ Partial Public Class Form_LongM
 
     End Sub
 
-    Private Sub Form_LongM_Load(sender As System.Object, e As System.EventArgs)
+    Private Sub Form_LongM_Load(sender As System.Object, e As System.EventArgs) Handles Me.Load
 
         ' Controls that are not used on this screen are hidden, and the computed tables are made
         ' read-only.

@@ -10,6 +10,7 @@ Partial Public Class Form_MainMenu
         Form_LongM.dgv_LMNewThermalUnits.Rows.Add()
         Form_LongM.dgv_LMNewThermalUnits.Rows.Add()
         Form_LongM.dgv_LMNewThermalUnits.Rows.Add()
+        Form_LongM.dgv_LMNewThermalUnits.Rows.Add()
         ' In these two thermal grids the unit name goes in column 1, unlike the other lists, which
         ' put it in column 0.
         Form_LongM.dgv_LMNewThermalUnits.Rows(0).Cells(1).Value = "coal_a"
@@ -18,7 +19,7 @@ Partial Public Class Form_MainMenu
         Form_LongM.dgv_LMNewThermalUnits.Rows(3).Cells(1).Value = "ccgt_a"
         Form_LongM.dgv_LMNewThermalUnits.Rows(4).Cells(1).Value = "ccgt_b"
 
-        ' Only one row is added here while two rows are written.
+        Form_LongM.dgv_LMExistentThermalUnits.Rows.Add()
         Form_LongM.dgv_LMExistentThermalUnits.Rows.Add()
         Form_LongM.dgv_LMExistentThermalUnits.Rows(0).Cells(1).Value = "coal"
         Form_LongM.dgv_LMExistentThermalUnits.Rows(1).Cells(1).Value = "ccgt"

@@ -87,7 +87,7 @@ Module HorizonTime
             If Convert.ToInt32(numericstar.Text) < numericstar.Value Then
                 ' Raising the start removes the row just before the row that holds the new start,
                 ' e.g. 2020 when the start goes from 2020 to 2021.
-                If numericstar.Value = dgv.Rows(row.Index).Cells(0).Value Then dgv.Rows.RemoveAt(row.Index - 1) 'Remove previous row
+                If numericstar.Value = dgv.Rows(row.Index).Cells(0).Value Then dgv.Rows.RemoveAt(row.Index - 1) : Exit For 'Remove previous row
 
             End If
         Next
@@ -132,7 +132,7 @@ Module HorizonTime
         For Each row As DataGridViewRow In dgv.Rows 'Search in the dgv 
             If Convert.ToInt32(numericend.Text) > numericend.Value Then
                 ' Lowering the end removes the row just after the row that holds the new end.
-                If numericend.Value = dgv.Rows(row.Index).Cells(0).Value Then dgv.Rows.RemoveAt(row.Index + 1) 'Remove previous row
+                If numericend.Value = dgv.Rows(row.Index).Cells(0).Value Then dgv.Rows.RemoveAt(row.Index + 1) : Exit For 'Remove previous row
             End If
         Next
 
@@ -149,7 +149,7 @@ Module HorizonTime
         For Each row As DataGridViewRow In dgv.Rows 'Search in the dgv 
             ' Same rule as numericstart_change: Text must still hold the previous value.
             If Convert.ToInt32(numericstar.Text) < numericstar.Value Then
-                If numericstar.Value = dgv.Rows(row.Index).Cells(0).Value Then dgv.Rows.RemoveAt(row.Index - 1) 'Remove previous row
+                If numericstar.Value = dgv.Rows(row.Index).Cells(0).Value Then dgv.Rows.RemoveAt(row.Index - 1) : Exit For 'Remove previous row
 
             End If
         Next
@@ -189,7 +189,7 @@ Module HorizonTime
 
         For Each row As DataGridViewRow In dgv.Rows 'Search in the dgv 
             If Convert.ToInt32(numericend.Text) > numericend.Value Then
-                If numericend.Value = dgv.Rows(row.Index).Cells(0).Value Then dgv.Rows.RemoveAt(row.Index + 1) 'Remove previous row
+                If numericend.Value = dgv.Rows(row.Index).Cells(0).Value Then dgv.Rows.RemoveAt(row.Index + 1) : Exit For 'Remove previous row
             End If
         Next
     End Sub
