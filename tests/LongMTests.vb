@@ -20,39 +20,50 @@ Public Class LongMTests
         Return Forms.Form_LongM
     End Function
 
-    ' Brings the button's tab forward, as the user does before clicking it.
-    Private Sub Clicar(botao As Object)
-        Dim c As Control = CType(botao, Control)
+    ' Brings forward the tab that holds the control, as the user does before using it.
+    Private Sub Mostrar(controlo As Control)
+        Dim c = controlo
         While c IsNot Nothing
             If TypeOf c Is TabPage Then CType(c.Parent, TabControl).SelectedTab = CType(c, TabPage)
             c = c.Parent
         End While
+    End Sub
+
+    Private Sub Clicar(botao As Object)
+        Mostrar(botao)
         botao.PerformClick()
     End Sub
 
-    ' Runs the action answering its message boxes with the button named resposta.
-    Private Sub Responder(resposta As String, acao As Action)
-        Dim relogio As New System.Windows.Forms.Timer With {.Interval = 1}
-        AddHandler relogio.Tick, Sub()
-                                     For Each caixa In Application.OpenForms.Cast(Of Form).Where(Function(f) f.GetType().Name = "MessageBoxForm").ToList()
-                                         caixa.Controls.OfType(Of Button).First(Function(b) b.Text.Replace("&", "") = resposta).PerformClick()
-                                     Next
-                                 End Sub
-        relogio.Start()
-        Try
-            acao()
-        Finally
-            relogio.Stop()
-        End Try
-    End Sub
+    ' Runs the action on the UI thread answering each message box with the button named resposta
+    ' (or its only button), and returns their texts. It runs outside NaJanela, whose own timer
+    ' would answer Cancel first.
+    Private Function Responder(resposta As String, acao As Action) As List(Of String)
+        Dim menu As Form = Nothing
+        Dim mensagens As New List(Of String)
+        NaJanela(Sub() menu = Forms.Form_MainMenu)
+        menu.Invoke(Sub()
+                        Dim relogio As New System.Windows.Forms.Timer With {.Interval = 1}
+                        AddHandler relogio.Tick, Sub()
+                                                     For Each caixa In Application.OpenForms.Cast(Of Form).Where(Function(f) f.GetType().Name = "MessageBoxForm").ToList()
+                                                         mensagens.Add(CStr(caixa.GetType().GetField("msgbox_text", Privado).GetValue(caixa)))
+                                                         Dim botoes = caixa.Controls.OfType(Of Button)()
+                                                         If botoes.Any(Function(b) b.Text = resposta) Then botoes.First(Function(b) b.Text = resposta).PerformClick() Else botoes.First().PerformClick()
+                                                     Next
+                                                 End Sub
+                        relogio.Start()
+                        Try
+                            acao()
+                        Finally
+                            relogio.Stop()
+                            relogio.Dispose()
+                        End Try
+                    End Sub)
+        Return mensagens
+    End Function
 
     ' Types the text into a cell and ends the edit (CellEndEdit).
     Private Sub Escrever(dgv As DataGridView, coluna As Integer, linha As Integer, texto As String)
-        Dim tab = dgv.Parent
-        While Not TypeOf tab Is TabPage
-            tab = tab.Parent
-        End While
-        CType(tab.Parent, TabControl).SelectedTab = CType(tab, TabPage)
+        Mostrar(dgv)
         dgv.CurrentCell = dgv(coluna, linha)
         dgv.BeginEdit(False)
         dgv.EditingControl.Text = texto
@@ -63,6 +74,7 @@ Public Class LongMTests
     ' Ctrl+V on the grid with the text on the clipboard, from the given cell.
     Private Sub Colar(dgv As DataGridView, coluna As Integer, linha As Integer, texto As String)
         Clipboard.SetText(texto)
+        Mostrar(dgv)
         dgv.CurrentCell = dgv(coluna, linha)
         GetType(Control).GetMethod("OnKeyDown", Privado).Invoke(dgv, {New KeyEventArgs(Keys.Control Or Keys.V)})
     End Sub
@@ -165,6 +177,147 @@ Public Class LongMTests
         Assert.Equal({"elhydro", "elhydro_fa", "elhydro_pumping"}, Linhas("LM_AllExistentHydroUnits.inc"))
         Assert.Equal({"nlhydro_pumping", "elhydro_pumping"}, Linhas("LM_AllPumpingUnits.inc"))
         Assert.Equal({"nlhydro", "elhydro"}, Linhas("LM_AllHydroUnitsReservoir.inc"))
+    End Sub
+
+    <Fact>
+    Public Sub Cost_lifetime_and_modular_grids_save_what_was_typed()
+        NaJanela(Sub()
+                     Dim f = Abrir()
+                     Escrever(f.dgv_LMNewThermalUnits, 1, 0, "coal_a")
+                     Escrever(f.dgv_LMExistentThermalUnits, 1, 0, "coal")
+                     Clicar(f.btn_LMAllUnitsValidate)
+                     Escrever(f.dgv_LMInvestmentCosts, 1, 0, "1576975.29")
+                     Escrever(f.dgv_LMFOeMCosts, 1, 0, "42600")
+                     Escrever(f.dgv_LMlifetimeYears, 1, 0, "40")
+                     Escrever(f.dgv_LMModularCapacity, 1, 0, "300")
+                     Escrever(f.dgv_LMVOeMCosts, 1, 0, "2")
+                     Escrever(f.dgv_LMCO2Costs, 1, 0, "0.677")
+                     Dim coal = f.dgv_LMVOeMCosts.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells(0).Value) = "coal").Index
+                     Escrever(f.dgv_LMVOeMCosts, 1, coal, "2.2")
+                     Escrever(f.dgv_LMCO2Costs, 1, coal, "0.8441")
+                     For Each b In {f.btn_LMNewUnitsInvestmentCostsSave, f.btn_LMNewUnitsFixedCostsSave, f.btn_LMlifetimeYearsSave, f.btn_LMModularCapacitySave, f.btn_LMAllUnitsVariableCostsSave, f.btn_LMAllUnitsCo2CostsSave}
+                         Clicar(b)
+                     Next
+                 End Sub)
+        Assert.Equal("coal_a 1576975.29", Linhas("LM_InvestmentCosts.inc")(0))
+        Assert.Equal("coal_a 42600", Linhas("LM_FixedOperationMaintenanceCosts.inc")(0))
+        Assert.Equal("coal_a 40", Linhas("LM_UnitsLiftime.inc")(0))
+        Assert.Equal({"coal_a 300"}, Linhas("LM_ModularCapacity.inc"))
+        Assert.Equal({"coal_a 2", "coal 2.2"}, Linhas("LM_VariableOperationMaintenanceCosts.inc").Where(Function(l) l.Contains(" ")))
+        Assert.Equal({"coal_a 0.677", "coal 0.8441"}, Linhas("LM_EmissionsCosts.inc").Where(Function(l) l.Contains(" ")))
+        Assert.Equal(6, Linhas("LM_InvestmentCosts.inc").Length)
+    End Sub
+
+    <Fact>
+    Public Sub Box_saves_write_potentials_reservoirs_other_considerations_and_general_settings()
+        NaJanela(Sub()
+                     Dim f = Abrir()
+                     Teclar(f.TextBox20, "4646")
+                     Teclar(f.TextBox21, "4429")
+                     Teclar(f.TextBox22, "1100")
+                     Teclar(f.TextBox12, "39")
+                     Teclar(f.TextBox13, "45")
+                     Teclar(f.TextBox2, "1.5")
+                     Teclar(f.TextBox16, "3500000")
+                     Teclar(f.TextBox3, "2445000")
+                     Teclar(f.TextBox18, "1000000")
+                     Teclar(f.TextBox19, "240000")
+                     Teclar(f.TextBox4, "489000")
+                     Teclar(f.txt_LMDiscountRate, "5")
+                     Teclar(f.txt_LMEmissionsCost, "22.25")
+                     For Each b In {f.btn_LMRenewablePotentialSave, f.btn_LMOtherConsiderationsSave, f.btn_LMReservoirLevelSave, f.btn_LMGeneralSave}
+                         Clicar(b)
+                     Next
+                 End Sub)
+        Assert.Equal("4646" & vbLf, Ler("LM_HydroPotential.inc"))
+        Assert.Equal("4429" & vbLf, Ler("LM_OnshorePotential.inc"))
+        Assert.Equal("1100" & vbLf, Ler("LM_OffshorePotential.inc"))
+        Assert.Equal("0.39" & vbLf, Ler("LM_MinRunofRiverInstalledPower.inc"))
+        Assert.Equal("0.45" & vbLf, Ler("LM_MinRenewableProduction.inc"))
+        Assert.Equal({"nlhydro_pumping 1.5", "elhydro_pumping 1.5"}, Linhas("LM_PumpingCosts.inc"))
+        Assert.Equal("3500000" & vbLf, Ler("LM_MaxHydroReservoir.inc"))
+        Assert.Equal(vbLf, Ler("LM_MinHydroReservoir.inc"))
+        Assert.Equal("2445000" & vbLf, Ler("LM_InitialReserveHydro.inc"))
+        Assert.Equal("1000000" & vbLf, Ler("LM_MaxPumpingReservoir.inc"))
+        Assert.Equal("240000" & vbLf, Ler("LM_MinPumpingReservoir.inc"))
+        Assert.Equal("489000" & vbLf, Ler("LM_InitialReservePumping.inc"))
+        Assert.Equal("0.05" & vbLf, Ler("LM_DiscountRate.inc"))
+        Assert.Equal("22.25" & vbLf, Ler("LM_EmissionsAllowanceCosts.inc"))
+        Assert.Equal(vbLf, Ler("LM_EmissionsValue.inc"))
+    End Sub
+
+    <Fact>
+    Public Sub Year_grids_save_peak_load_month_hours_srp_power_demand_srp_and_inflows()
+        NaJanela(Sub()
+                     Dim f = Abrir()
+                     Escrever(f.dgv_LMPeakLoad, 1, 0, "8400")
+                     Escrever(f.dgv_LMSRPInstalledPower, 1, 9, "2731")
+                     Escrever(f.dgv_LMDemand, 1, 0, "4000")
+                     Escrever(f.dgv_LMDemand, 12, 0, "4100.5")
+                     Validar(f.dgv_LMDemand)
+                     Escrever(f.dgv_LMSRP, 2, 1, "700")
+                     Escrever(f.dgv_LMInflows, 3, 9, "1.25")
+                     For Each b In {f.btn_LMPeackLoadMHoursSave, f.btn_LMSRPInstalledPowerSave, f.btn_LMAnnualDemandSave, f.btn_LMMonthlyDemandSave, f.btn_LMMonthlySRPSave, f.btn_LMInflowsSave}
+                         Clicar(b)
+                     Next
+                 End Sub)
+        Assert.Equal({"2014 8400", "2015"}, Linhas("LM_AnnualPeakLoad.inc").Take(2))
+        Assert.Equal("January 744|February 672|March 744|April 720|May 744|June 720|July 744|August 744|September 720|October 744|November 720|December 744", String.Join("|", Linhas("LM_MonthHours.inc")))
+        Assert.Equal("2023 2731", Linhas("LM_SRPInstalledPower.inc").Last())
+        Assert.Equal({"2014 8100.5", "2015 0"}, Linhas("LM_AnnualDemand.inc").Take(2))
+        Assert.Equal({"2014.January 4000", "2014.February"}, Linhas("LM_MonthlyDemand.inc").Take(2))
+        Assert.Equal("2014.December 4100.5", Linhas("LM_MonthlyDemand.inc")(11))
+        Assert.Equal(120, Linhas("LM_MonthlyDemand.inc").Length)
+        Assert.Equal("2015.February 700", Linhas("LM_SRP.inc")(13))
+        Assert.Equal("2023.March 1.25", Linhas("LM_inflows.inc")(110))
+    End Sub
+
+    <Fact>
+    Public Sub Unit_grids_by_month_and_year_save_availability_fuel_costs_and_installed_capacity()
+        NaJanela(Sub()
+                     Dim f = Abrir()
+                     Escrever(f.dgv_LMNewThermalUnits, 1, 0, "coal_a")
+                     Escrever(f.dgv_LMExistentThermalUnits, 1, 0, "coal")
+                     Clicar(f.btn_LMAllUnitsValidate)
+                     Clicar(f.btn_LMMonthAvailabilitySave)
+                     Dim coluna = Function(g As DataGridView, u As String) g.Columns.Cast(Of DataGridViewColumn).First(Function(c) c.HeaderText = u).Index
+                     Escrever(f.dgv_LMMonthAvailability, coluna(f.dgv_LMMonthAvailability, "coal_a"), 0, "0.9")
+                     Escrever(f.dgv_LMFuelCosts, coluna(f.dgv_LMFuelCosts, "coal"), 9, "2.5")
+                     Escrever(f.dgv_LMAllInstalledCapacity, coluna(f.dgv_LMAllInstalledCapacity, "Wind"), 0, "4300")
+                     For Each b In {f.btn_LMMonthAvailabilitySave, f.btn_LMAllUnitsFuelCostsSave, f.btn_LMAllInstalledCapacitySave}
+                         Clicar(b)
+                     Next
+                 End Sub)
+        Assert.Contains("January.coal_a 0.9", Linhas("LM_MonthAvailability.inc"))
+        Assert.Equal(12 * 11, Linhas("LM_MonthAvailability.inc").Length)
+        Assert.Contains("2023.coal 2.5", Linhas("LM_FuelCosts.inc"))
+        Assert.Equal(10 * 11, Linhas("LM_FuelCosts.inc").Length)
+        Assert.Contains("2014.Wind 4300", Linhas("LM_AllInstalledCapacity.inc"))
+        Assert.Equal(10 * 5, Linhas("LM_AllInstalledCapacity.inc").Length)
+    End Sub
+
+    <Fact>
+    Public Sub Grids_take_a_paste_blank_a_non_numeric_cell_and_clear_their_values()
+        Dim mensagens As List(Of String)
+        NaJanela(Sub()
+                     Dim f = Abrir()
+                     Colar(f.dgv_LMSRP, 1, 0, "10" & vbTab & "11" & vbCrLf & "20" & vbTab & "21" & vbCrLf)
+                     Escrever(f.dgv_LMSRP, 2, 0, "abc")
+                     Clicar(f.btn_LMMonthlySRPSave)
+                     Colar(f.dgv_LMDemand, 1, 0, "300" & vbTab & "400")
+                     Clicar(f.btn_LMMonthlyDemandSave)
+                     Clicar(f.btn_LMMonthlySRPClear)
+                     Assert.Equal("2014", CStr(f.dgv_LMSRP(0, 0).Value))
+                     Assert.Null(f.dgv_LMSRP(1, 0).Value)
+                 End Sub)
+        mensagens = NaJanela(Sub() Clicar(Forms.Form_LongM.btn_LMMonthlyDemandClear))
+        NaJanela(Sub() Assert.Equal("300", CStr(Forms.Form_LongM.dgv_LMDemand(1, 0).Value)))
+        Responder("Yes", Sub() Forms.Form_LongM.btn_LMMonthlyDemandClear.PerformClick())
+        NaJanela(Sub() Assert.Null(Forms.Form_LongM.dgv_LMDemand(1, 0).Value))
+        Assert.Equal({"All entry data will be removed. Do you wish to continue?"}, mensagens)
+        Assert.Equal({"2014.January 10", "2014.February", "2014.March"}, Linhas("LM_SRP.inc").Take(3))
+        Assert.Equal({"2015.January 20", "2015.February 21"}, Linhas("LM_SRP.inc").Skip(12).Take(2))
+        Assert.Equal({"2014.January 300", "2014.February 400"}, Linhas("LM_MonthlyDemand.inc").Take(2))
     End Sub
 
 End Class
