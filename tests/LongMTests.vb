@@ -320,4 +320,126 @@ Public Class LongMTests
         Assert.Equal({"2014.January 300", "2014.February 400"}, Linhas("LM_MonthlyDemand.inc").Take(2))
     End Sub
 
+    <Fact>
+    Public Sub Number_boxes_refuse_other_keys_and_percentages_refuse_the_point()
+        Dim mensagens = NaJanela(Sub()
+                                     Dim f = Abrir()
+                                     Teclar(f.TextBox20, "1a2.5")
+                                     Teclar(f.txt_LMDiscountRate, "5.5")
+                                     Clicar(f.btn_LMRenewablePotentialSave)
+                                     Clicar(f.btn_LMGeneralSave)
+                                 End Sub)
+        Assert.Equal(2, mensagens.Where(Function(m) m = "Only numbers are allowed").Count())
+        Assert.Equal("12.5" & vbLf, Ler("LM_HydroPotential.inc"))
+        Assert.Equal("0.55" & vbLf, Ler("LM_DiscountRate.inc"))
+    End Sub
+
+    <Fact>
+    Public Sub Saving_an_empty_grid_writes_an_empty_file_and_an_empty_percentage_an_error()
+        Dim mensagens = NaJanela(Sub()
+                                     Dim f = Abrir()
+                                     Clicar(f.btn_LMModularCapacitySave)
+                                     Clicar(f.btn_LMGeneralSave)
+                                 End Sub)
+        Assert.Equal("", Ler("LM_ModularCapacity.inc"))
+        Assert.Equal("", Ler("LM_DiscountRate.inc"))
+        Assert.Equal("Include (.inc) file(s) successfully saved.", mensagens(1))
+        Assert.StartsWith("An error occurred while writing the file.", mensagens(2))
+    End Sub
+
+    <Fact>
+    Public Sub Reference_margin_data_example_and_save_write_its_thirteen_files()
+        Dim margem As String = Nothing
+        NaJanela(Sub()
+                     Dim f = Abrir()
+                     Clicar(f.btn_LMReferenceMargin)
+                     Dim r = Forms.Form_ReferenceMargin
+                     r.btn_LMReferenceMarginDataExample.PerformClick()
+                     margem = f.txt_LMReferenceMargin.Text
+                     r.btn_FormRMSave.PerformClick()
+                 End Sub)
+        Assert.Equal(((14877 - 5315.14 - 9400) / 14877).ToString(), margem)
+        Dim esperado = {"LossHydroGroups 350", "LackHydro 0.3", "LackWind 0.73", "LackSRP 0.5", "LossThermalGroups 450", "SystemCapacity 14877", "PeakLoad 9400", "ThermalCapacity 5585", "HydroCapacity 4539", "WindCapacity 3378", "SRPCapacity 1375", "UnabalableCapacity 5315.14", "ReferenceMargin " & margem}
+        Assert.Equal(esperado, esperado.Select(Function(x) x.Split(" "c)(0) & " " & Ler("LM_" & x.Split(" "c)(0) & ".inc").TrimEnd(ControlChars.Lf)))
+    End Sub
+
+    <Fact>
+    Public Sub Reference_margin_typed_is_calculated_and_back_copies_it_into_the_screen()
+        NaJanela(Sub()
+                     Dim f = Abrir()
+                     Clicar(f.btn_LMReferenceMargin)
+                     Dim r = Forms.Form_ReferenceMargin
+                     r.btn_LMReferenceMarginClearData.PerformClick()
+                     Teclar(r.txt_LMLBHG, "30")
+                     Teclar(r.txt_LMLH, "20")
+                     Teclar(r.txt_LMLW, "80")
+                     Teclar(r.txt_LMLSRP, "50")
+                     Teclar(r.txt_LMLBTG, "40")
+                     Teclar(r.txt_LMReferenceYearThermalGroups, "8000")
+                     Teclar(r.txt_LMReferenceYearHydroGroups, "500")
+                     Teclar(r.txt_LMReferenceYearWindGroups, "1000")
+                     Teclar(r.txt_LMReferenceYearSRPGroups, "500")
+                     Teclar(r.txt_LMPeakL, "7000")
+                     Assert.Equal("1220", r.txt_LMUnavailableC.Text)
+                     Assert.Equal("10000", r.txt_LMSystemC.Text)
+                     r.btn_LMFormRMBack.PerformClick()
+                     Assert.False(r.Visible)
+                     Assert.True(f.Visible)
+                     Assert.Equal((0.178).ToString(), f.txt_LMReferenceMargin.Text)
+                 End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Back_asks_first_and_on_ok_closes_the_screen_for_the_main_menu()
+        Dim mensagens = NaJanela(Sub()
+                                     Dim f = Abrir()
+                                     Clicar(f.btn_LMtab2back)
+                                 End Sub)
+        Assert.Equal("All inserted data will be lost. Do you want to proceed to MainMenu?", mensagens.Last())
+        NaJanela(Sub() Assert.True(Application.OpenForms.OfType(Of Form_LongM).Any()))
+        Responder("OK", Sub() Clicar(Forms.Form_LongM.btn_LMtab1back))
+        NaJanela(Sub()
+                     Assert.False(Application.OpenForms.OfType(Of Form_LongM).Any())
+                     Assert.True(Forms.Form_MainMenu.Visible)
+                 End Sub)
+    End Sub
+
+    ' Every Save of the screen after the case-study fill.
+    Private Sub GuardarTudo(f As Form_LongM)
+        For Each b In {f.btn_LMHorizontimeSave, f.btn_LMNewUnitsSave, f.btn_LMExistentUnitsSave, f.btn_LMAllUnitsSave, f.btn_LMModularCapacitySave, f.btn_LMRenewablePotentialSave, f.btn_LMOtherConsiderationsSave, f.btn_LMReservoirLevelSave, f.btn_LMGeneralSave, f.btn_LMlifetimeYearsSave, f.btn_LMPeackLoadMHoursSave, f.btn_LMSRPInstalledPowerSave, f.btn_LMNewUnitsInvestmentCostsSave, f.btn_LMNewUnitsFixedCostsSave, f.btn_LMAllUnitsVariableCostsSave, f.btn_LMAllUnitsCo2CostsSave, f.btn_LMAnnualDemandSave, f.btn_LMAllInstalledCapacitySave, f.btn_LMInflowsSave, f.btn_LMAllUnitsFuelCostsSave, f.btn_LMMonthAvailabilitySave, f.btn_LMMonthlyDemandSave, f.btn_LMMonthlySRPSave}
+            Clicar(b)
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub Case_study_fill_then_every_save_writes_its_values()
+        NaJanela(Sub() GuardarTudo(CasoDeEstudo()))
+        Assert.Equal({"coal_a", "coal_b", "coal_c", "ccgt_a", "ccgt_b", "coal", "ccgt", "Onshore", "Offshore", "Wind", "nlhydro", "elhydro", "nlhydro_fa", "elhydro_fa", "nlhydro_pumping", "elhydro_pumping"}, Linhas("LM_AllUnits.inc"))
+        Assert.Equal("2014 2015 2016 2017 2018 2019 2020 2021 2022 2023", String.Join(" ", Linhas("LM_HorizonTime.inc")))
+        Assert.Equal({"coal_a", "coal_b", "coal_c", "ccgt_a", "ccgt_b"}, Linhas("LM_NewThermalUnits.inc"))
+        Assert.Equal({"coal", "ccgt"}, Linhas("LM_ExistentThermalUnits.inc"))
+        Assert.Equal(14, Linhas("LM_AllUnitsExPumping.inc").Length)
+        Assert.Equal({"coal", "ccgt", "elhydro", "elhydro_fa", "elhydro_pumping", "wind"}, Linhas("LM_ExistentUnits.inc"))
+        Assert.Equal(10, Linhas("LM_NewUnits.inc").Length)
+        Assert.Equal({"coal_a 300", "coal_b 400", "coal_c 750", "ccgt_a 505", "ccgt_b 848"}, Linhas("LM_ModularCapacity.inc"))
+        Assert.Equal("nlhydro_fa 1527096.5", Linhas("LM_InvestmentCosts.inc")(9))
+        Assert.Equal("ccgt_b 19000", Linhas("LM_FixedOperationMaintenanceCosts.inc")(4))
+        Assert.Equal("elhydro_fa 2.71", Linhas("LM_VariableOperationMaintenanceCosts.inc")(15))
+        Assert.Equal("coal 0.8441", Linhas("LM_EmissionsCosts.inc")(10))
+        Assert.Equal("Offshore 25", Linhas("LM_UnitsLiftime.inc")(6))
+        Assert.Equal({"2014 8400", "2023 9196.1"}, {Linhas("LM_AnnualPeakLoad.inc").First(), Linhas("LM_AnnualPeakLoad.inc").Last()})
+        Assert.Equal({"2014 2475", "2023 2731"}, {Linhas("LM_SRPInstalledPower.inc").First(), Linhas("LM_SRPInstalledPower.inc").Last()})
+        Assert.Equal("0.05" & vbLf, Ler("LM_DiscountRate.inc"))
+        Assert.Equal("22.253542" & vbLf, Ler("LM_EmissionsAllowanceCosts.inc"))
+        Assert.Equal("110000000" & vbLf, Ler("LM_EmissionsValue.inc"))
+        Assert.Equal("0.39" & vbLf, Ler("LM_MinRunofRiverInstalledPower.inc"))
+        Assert.Equal("0.45" & vbLf, Ler("LM_MinRenewableProduction.inc"))
+        Assert.Equal({"4646", "4429", "1100"}, {"Hydro", "Onshore", "Offshore"}.Select(Function(p) Ler("LM_" & p & "Potential.inc").Trim()))
+        Assert.Equal({"nlhydro_pumping 1.5", "elhydro_pumping 1.5"}, Linhas("LM_PumpingCosts.inc"))
+        Assert.Equal({"3500000", "2445000", "1000000", "240000", "489000"}, {"MaxHydroReservoir", "InitialReserveHydro", "MaxPumpingReservoir", "MinPumpingReservoir", "InitialReservePumping"}.Select(Function(p) Ler("LM_" & p & ".inc").Trim()))
+        Assert.Equal(10 * 16, Linhas("LM_FuelCosts.inc").Length)
+        Assert.Equal(12 * 16, Linhas("LM_MonthAvailability.inc").Length)
+        Assert.Equal(10 * 6, Linhas("LM_AllInstalledCapacity.inc").Length)
+    End Sub
+
 End Class
