@@ -354,6 +354,7 @@ Public Class LongMTests
                      Dim f = Abrir()
                      Clicar(f.btn_LMReferenceMargin)
                      Dim r = Forms.Form_ReferenceMargin
+                     r.btn_LMReferenceMarginClearData.PerformClick()
                      r.btn_LMReferenceMarginDataExample.PerformClick()
                      margem = f.txt_LMReferenceMargin.Text
                      r.btn_FormRMSave.PerformClick()
@@ -440,6 +441,47 @@ Public Class LongMTests
         Assert.Equal(10 * 16, Linhas("LM_FuelCosts.inc").Length)
         Assert.Equal(12 * 16, Linhas("LM_MonthAvailability.inc").Length)
         Assert.Equal(10 * 6, Linhas("LM_AllInstalledCapacity.inc").Length)
+    End Sub
+
+    <Fact>
+    Public Sub Run_with_onshore_wind_and_emissions_cap_lists_the_saved_inputs_of_that_model()
+        Dim lst = Path.Combine(Projdir, "LongTermModel_WindVariations_Onshore_CO2_GraphicalInterface.lst")
+        File.Delete(lst)
+        NaJanela(Sub() Clicar(CasoDeEstudo().rb_LMOnshore))
+        Responder("OK", Sub() Clicar(Forms.Form_LongM.rdb_LMEmissionsVariations))
+        NaJanela(Sub()
+                     Dim f = Forms.Form_LongM
+                     GuardarTudo(f)
+                     Clicar(f.btn_LMReferenceMargin)
+                     Forms.Form_ReferenceMargin.btn_LMReferenceMarginDataExample.PerformClick()
+                     Forms.Form_ReferenceMargin.btn_FormRMSave.PerformClick()
+                     Forms.Form_ReferenceMargin.btn_LMFormRMBack.PerformClick()
+                     Clicar(f.btn_LMGamsRun)
+                 End Sub)
+        Dim listagem = File.ReadAllText(lst).Split({vbLf}, StringSplitOptions.None)
+        Assert.Matches("^\*\*\*\* 65 files read, \d+ lines read, 0 include files missing$", listagem.Last(Function(l) l <> ""))
+        Assert.Equal({"INCLUDE    LM_OnshorePotential.inc", "4429"}, listagem.SkipWhile(Function(l) Not l.Contains("LM_OnshorePotential")).Take(2))
+        Assert.Equal({"INCLUDE    LM_EmissionsValue.inc", "110000000"}, listagem.SkipWhile(Function(l) Not l.Contains("LM_EmissionsValue")).Take(2))
+        Assert.DoesNotContain(listagem, Function(l) l.Contains("LM_OffshorePotential"))
+        Assert.Contains("coal_a 1576975.29", listagem)
+        Assert.Contains("LossHydroGroups", String.Join(" ", listagem))
+    End Sub
+
+    <Fact>
+    Public Sub Run_with_an_input_never_saved_leaves_a_listing_naming_it()
+        For Each f In Directory.GetFiles(Projdir, "LM_*.inc").Concat(Directory.GetFiles(Projdir, "*.lst"))
+            File.Delete(f)
+        Next
+        Dim mensagens = NaJanela(Sub()
+                                     Dim f = Abrir()
+                                     Clicar(f.btn_LMHorizontimeSave)
+                                     Clicar(f.btn_LMGamsRun)
+                                     Assert.True(f.Visible)
+                                 End Sub)
+        Dim listagem = File.ReadAllText(Path.Combine(Projdir, "LongTermModel_GraphicalInterface.lst"))
+        Assert.Contains("INCLUDE    LM_HorizonTime.inc" & vbLf & "2014" & vbLf, listagem)
+        Assert.Contains("*** Error: could not open include file LM_NewThermalUnits.inc", listagem)
+        Assert.Equal({"Include (.inc) file(s) successfully saved."}, mensagens.Skip(1))
     End Sub
 
 End Class
