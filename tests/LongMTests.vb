@@ -34,20 +34,16 @@ Public Class LongMTests
         botao.PerformClick()
     End Sub
 
-    ' Runs the action on the UI thread answering each message box with the button named resposta
-    ' (or its only button), and returns their texts. It runs outside NaJanela, whose own timer
-    ' would answer Cancel first.
-    Private Function Responder(resposta As String, acao As Action) As List(Of String)
+    ' Runs the action on the UI thread answering its message box with the button named resposta.
+    ' It runs outside NaJanela, whose own timer would answer Cancel first.
+    Private Sub Responder(resposta As String, acao As Action)
         Dim menu As Form = Nothing
-        Dim mensagens As New List(Of String)
         NaJanela(Sub() menu = Forms.Form_MainMenu)
         menu.Invoke(Sub()
                         Dim relogio As New System.Windows.Forms.Timer With {.Interval = 1}
                         AddHandler relogio.Tick, Sub()
                                                      For Each caixa In Application.OpenForms.Cast(Of Form).Where(Function(f) f.GetType().Name = "MessageBoxForm").ToList()
-                                                         mensagens.Add(CStr(caixa.GetType().GetField("msgbox_text", Privado).GetValue(caixa)))
-                                                         Dim botoes = caixa.Controls.OfType(Of Button)()
-                                                         If botoes.Any(Function(b) b.Text = resposta) Then botoes.First(Function(b) b.Text = resposta).PerformClick() Else botoes.First().PerformClick()
+                                                         caixa.Controls.OfType(Of Button)().First(Function(b) b.Text = resposta).PerformClick()
                                                      Next
                                                  End Sub
                         relogio.Start()
@@ -58,8 +54,7 @@ Public Class LongMTests
                             relogio.Dispose()
                         End Try
                     End Sub)
-        Return mensagens
-    End Function
+    End Sub
 
     ' Types the text into a cell and ends the edit (CellEndEdit).
     Private Sub Escrever(dgv As DataGridView, coluna As Integer, linha As Integer, texto As String)
@@ -104,8 +99,8 @@ Public Class LongMTests
     Public Sub Horizon_raised_moves_the_grids_and_its_save_writes_the_years()
         NaJanela(Sub()
                      Dim f = Abrir()
-                     f.NumericLMHorizonEnd.Value = 2024
-                     f.NumericLMHorizonStart.Value = 2015
+                     f.NumericLMHorizonEnd.UpButton()
+                     f.NumericLMHorizonStart.UpButton()
                      Assert.Equal("10", f.TextBox1.Text)
                      For Each g In {f.dgv_LMPeakLoad, f.dgv_LMSRPInstalledPower, f.dgv_LMAnnualDemand, f.dgv_LMInflows, f.dgv_LMDemand, f.dgv_LMSRP}
                          Assert.Equal("2015 2016 2017 2018 2019 2020 2021 2022 2023 2024", Anos(g))
@@ -121,10 +116,10 @@ Public Class LongMTests
     Public Sub Horizon_lowered_takes_the_years_back_out_of_the_grids()
         NaJanela(Sub()
                      Dim f = Abrir()
-                     f.NumericLMHorizonStart.Value = 2015
-                     f.NumericLMHorizonEnd.Value = 2024
-                     f.NumericLMHorizonStart.Value = 2014
-                     f.NumericLMHorizonEnd.Value = 2023
+                     f.NumericLMHorizonStart.UpButton()
+                     f.NumericLMHorizonEnd.UpButton()
+                     f.NumericLMHorizonStart.DownButton()
+                     f.NumericLMHorizonEnd.DownButton()
                      For Each g In {f.dgv_LMPeakLoad, f.dgv_LMSRP}
                          Assert.Equal("2014 2015 2016 2017 2018 2019 2020 2021 2022 2023", Anos(g))
                      Next
