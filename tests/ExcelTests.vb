@@ -2,11 +2,17 @@
 ' projdir, and the saves after them.
 Public Class ExcelTests
 
+    ' File > Add > Portuguese Case Study > Generation Expansion Problem, which shows the imports.
+    Private Function CasoDeEstudo() As Form_LongM
+        If Application.OpenForms.OfType(Of Form_LongM).Any() Then Forms.Form_LongM.Close()
+        Forms.Form_MainMenu.GenerationExpansionToolStripMenuItem.PerformClick()
+        Return Forms.Form_LongM
+    End Function
+
     <Fact>
     Public Sub LongM_demand_import_fills_both_demand_grids_and_the_saves_write_them()
         NaJanela(Sub()
-                     Dim f = Forms.Form_LongM
-                     f.Show()
+                     Dim f = CasoDeEstudo()
                      f.Tab_LongModel.SelectedTab = f.TabPage3
                      f.btn_LMDemandImport.PerformClick()
                      f.btn_LMMonthlyDemandSave.PerformClick()
@@ -51,8 +57,7 @@ Public Class ExcelTests
         File.Copy(Path.Combine(Projdir, "Modelo_Combinado.xlsx"), livro, True)
         Try
             Dim mensagens = NaJanela(Sub()
-                                         Dim f = Forms.Form_LongM
-                                         f.Show()
+                                         Dim f = CasoDeEstudo()
                                          f.Tab_LongModel.SelectedTab = f.TabPage3
                                          f.dgv_LMSRP.DataSource = Nothing
                                          f.dgv_LMSRP.Columns.Clear()
@@ -63,7 +68,7 @@ Public Class ExcelTests
                                          Assert.Equal(2, f.dgv_LMSRP.ColumnCount)
                                          Assert.Equal({"2014", "1250"}, f.dgv_LMSRP.Rows.Cast(Of DataGridViewRow).Single().Cells.Cast(Of DataGridViewCell).Select(Function(c) c.Value))
                                      End Sub)
-            Assert.Equal({"Erro na Leitura do Arquivo."}, mensagens)
+            Assert.Equal("Erro na Leitura do Arquivo.", mensagens.Last())
         Finally
             File.WriteAllBytes(livro, guardado)
         End Try

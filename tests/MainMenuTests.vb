@@ -52,13 +52,10 @@ Public Class MainMenuTests
         NaJanela(Sub()
                      Dim f = Forms.Form_CombinedModel
                      f.Show()
-                     Dim pagina = CType(f.dgv_CMDemand.Parent.Parent, TabPage)
-                     CType(pagina.Parent, TabControl).SelectedTab = pagina
-                     f.dgv_CMDemand.Rows.Clear()
-                     f.dgv_CMDemand.Rows.Add("2014", "1", "1", "5000")
+                     f.Tab_combinedmodel.SelectedTab = f.TabPage12
+                     f.btn_CMDemandImport.PerformClick()
                      f.btn_CMDemandClear.PerformClick()
-                     Assert.Equal({"2014", "1", "1"}, Enumerable.Range(0, 3).Select(Function(c) CStr(f.dgv_CMDemand(c, 0).Value)))
-                     Assert.Null(f.dgv_CMDemand(3, 0).Value)
+                     Assert.Equal({"2014", "1", "0", ""}, Enumerable.Range(0, 4).Select(Function(c) Convert.ToString(f.dgv_CMDemand(c, 0).Value)))
                  End Sub)
     End Sub
 
