@@ -350,4 +350,69 @@ Partial Public Class Form_CombinedModel
     End Sub
 
 
+    Private Sub Button4_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button4.Click
+        ' Choosing OK shows the main menu and closes this form, which discards everything entered.
+        ' Choosing Cancel keeps the form open.
+        Select Case MsgBox("All inserted data will be lost. Do you want to proceed to MainMenu?", MsgBoxStyle.OkCancel, "Return MainMenu")
+
+            Case MsgBoxResult.Ok
+                Form_MainMenu.Show()
+                Me.Close()
+
+            Case MsgBoxResult.Cancel
+                Me.Focus()
+
+        End Select
+
+    End Sub
+
+    ''' <summary>
+    ''' The year grids open on the horizon that the start and end controls show; from then on the
+    ''' handler below keeps them in step with those controls.
+    ''' </summary>
+    Private Sub Form_CombinedModel_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+
+        Call HorizonTime.horizon_time_change(dgv_CMPeakLoad, NumericCMHorizonStart, NumericCMHorizonEnd)
+        Call HorizonTime.horizon_time_change(dgv_CMSRPInstalledPower, NumericCMHorizonStart, NumericCMHorizonEnd)
+        Call NumericCMHorizon_ValueChanged(sender, e)
+
+    End Sub
+
+    ''' <summary>
+    ''' Serves both the start and the end control. The CMnumeric routines act only on the control
+    ''' whose Text still holds its previous value, so each call below changes the grids only for
+    ''' the control that moved.
+    ''' </summary>
+    Private Sub NumericCMHorizon_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumericCMHorizonStart.ValueChanged, NumericCMHorizonEnd.ValueChanged
+
+        Dim HorStart As String = NumericCMHorizonStart.Value
+        Dim HorEnd As String = NumericCMHorizonEnd.Value
+        Dim k As Integer
+
+        ' The years are counted with both ends included, so 2014 to 2023 gives 10.
+        txt_CombinedModelHorizon.Text = HorEnd - HorStart + 1
+
+        With dgv_CMCorrYears
+            .Columns.Clear()
+            .Columns.Add("Years", "Year")
+            .Columns.Add("CorrectionIndex", "Correction Index")
+            For k = HorStart To HorEnd
+                ' The correction index is the year's position in the horizon, so the start year gets 1.
+                .Rows.Add(k, k - HorStart + 1)
+            Next
+        End With
+
+        HorizonTime.CMnumericstart_change(dgv_CMPeakLoad, NumericCMHorizonStart)
+        HorizonTime.CMnumericend_change(dgv_CMPeakLoad, NumericCMHorizonEnd)
+        HorizonTime.CMnumericstart_change(dgv_CMSRPInstalledPower, NumericCMHorizonStart)
+        HorizonTime.CMnumericend_change(dgv_CMSRPInstalledPower, NumericCMHorizonEnd)
+        ' Inflows, demand and SRP are rebuilt whole, so the values they held are dropped.
+        HorizonTime.HorizonTime2_change(dgv_CMInflows, Combo_CMHorizonTime, NumericCMHorizonStart, NumericCMHorizonEnd)
+        HorizonTime.HorizonTime3_change(dgv_CMDemand, Combo_CMHorizonTime, NumericCMHorizonStart, NumericCMHorizonEnd)
+        HorizonTime.HorizonTime3_change(dgv_CMSRP, Combo_CMHorizonTime, NumericCMHorizonStart, NumericCMHorizonEnd)
+
+        Me.txt_CMSubset.Text = NumericCMHorizonStart.Value
+
+    End Sub
+
 End Class

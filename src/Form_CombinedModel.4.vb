@@ -355,7 +355,24 @@ Partial Public Class Form_CombinedModel
     End Sub
 
     Private Sub btn_CMSRPClear_Click(sender As System.Object, e As System.EventArgs) Handles btn_CMSRPClear.Click
-        Call DatagridviewClear.Datagridview_ColumnClear_Choice(dgv_CMDemand, 3)
+        Call DatagridviewClear.Datagridview_ColumnClear_Choice(dgv_CMSRP, 3)
+    End Sub
+
+    Private Sub btn_CMECoalClear_Click(sender As System.Object, e As System.EventArgs) Handles btn_CMECoalClear.Click
+        ' The unit-name grids lose all their rows; a new validation then empties the tables built from them.
+        Call DatagridviewClear.Datagridview_Clear(dgv_CMECoal)
+    End Sub
+
+    Private Sub btn_CMEGasClear_Click(sender As System.Object, e As System.EventArgs) Handles btn_CMEGasClear.Click
+        Call DatagridviewClear.Datagridview_Clear(dgv_CMEGas)
+    End Sub
+
+    Private Sub btn_CMNCoalClear_Click(sender As System.Object, e As System.EventArgs) Handles btn_CMNCoalClear.Click
+        Call DatagridviewClear.Datagridview_Clear(dgv_CMNCoal)
+    End Sub
+
+    Private Sub btn_CMNGasClear_Click(sender As System.Object, e As System.EventArgs) Handles btn_CMNGasClear.Click
+        Call DatagridviewClear.Datagridview_Clear(dgv_CMNGas)
     End Sub
 
     Private Sub btn_CMEHydroInstalledCapacityClear_Click(sender As System.Object, e As System.EventArgs) Handles btn_CMEHydroInstalledCapacityClear.Click
@@ -451,6 +468,39 @@ Partial Public Class Form_CombinedModel
 
     Private Sub dgv_CMInflows_CellValueChanged(sender As System.Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgv_CMInflows.CellValueChanged
 
+    End Sub
+    '=============================================================================================
+    ''' <summary>
+    ''' The same numeric check as the grids below, for every other grid of the screen: the grid is
+    ''' the sender.
+    ''' </summary>
+    Private Sub dgv_CMGrids_CellEndEdit(sender As System.Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgv_CMDemand.CellEndEdit, dgv_CMSRP.CellEndEdit,
+            dgv_CMPeakLoad.CellEndEdit, dgv_CMSRPInstalledPower.CellEndEdit, dgv_CMRoRAvailability.CellEndEdit, dgv_CMWindAvailability.CellEndEdit,
+            dgv_CMELargeHydroVOMCosts.CellEndEdit, dgv_CMERunofriverVOMCosts.CellEndEdit, dgv_CMEPumpingVOMCosts.CellEndEdit, dgv_CMEWindVOMCosts.CellEndEdit,
+            dgv_CMHydroInstalledCapacity.CellEndEdit, dgv_CMRunofRiverInstalledCapacity.CellEndEdit, dgv_CMPumpingInstalledCapacity.CellEndEdit, dgv_CMWindInstalledCapacity.CellEndEdit,
+            dgv_CMNCoalLifetime.CellEndEdit, dgv_CMNGasLifetime.CellEndEdit, dgv_CMNHydroLifetime.CellEndEdit, dgv_CMNRunofriverLifetime.CellEndEdit, dgv_CMNPumpingLifetime.CellEndEdit, dgv_CMNWindLifetime.CellEndEdit,
+            dgv_CMNLargeHydroInvestmentCosts.CellEndEdit, dgv_CMNRunofriverInvestmentCosts.CellEndEdit, dgv_CMNPumpingInvestmentCosts.CellEndEdit, dgv_CMNWindInvestmentCosts.CellEndEdit,
+            dgv_CMNLargeHydroFOMCosts.CellEndEdit, dgv_CMNRunofriverFOMCosts.CellEndEdit, dgv_CMNPumpingFOMCosts.CellEndEdit, dgv_CMNWindFOMCosts.CellEndEdit,
+            dgv_CMNLargeHydroVOMCosts.CellEndEdit, dgv_CMNRunofriverVOMCosts.CellEndEdit, dgv_CMNPumpingVOMCosts.CellEndEdit, dgv_CMNWindVOMCosts.CellEndEdit
+        Dim dgv As DataGridView = sender
+        'Elimina qualquer valor não numérico nas células do datagridview
+        If Not IsNumeric(dgv.Item(e.ColumnIndex, e.RowIndex).Value) = True Then
+            dgv.Item(e.ColumnIndex, e.RowIndex).Value = ""
+        End If
+    End Sub
+
+    Private Sub dgv_CMGrids_KeyDown(sender As System.Object, e As System.Windows.Forms.KeyEventArgs) Handles dgv_CMDemand.KeyDown, dgv_CMSRP.KeyDown, dgv_CMInflows.KeyDown,
+            dgv_CMPeakLoad.KeyDown, dgv_CMSRPInstalledPower.KeyDown, dgv_CMRoRAvailability.KeyDown, dgv_CMWindAvailability.KeyDown,
+            dgv_CMELargeHydroVOMCosts.KeyDown, dgv_CMERunofriverVOMCosts.KeyDown, dgv_CMEPumpingVOMCosts.KeyDown, dgv_CMEWindVOMCosts.KeyDown,
+            dgv_CMHydroInstalledCapacity.KeyDown, dgv_CMRunofRiverInstalledCapacity.KeyDown, dgv_CMPumpingInstalledCapacity.KeyDown, dgv_CMWindInstalledCapacity.KeyDown,
+            dgv_CMNCoalLifetime.KeyDown, dgv_CMNGasLifetime.KeyDown, dgv_CMNHydroLifetime.KeyDown, dgv_CMNRunofriverLifetime.KeyDown, dgv_CMNPumpingLifetime.KeyDown, dgv_CMNWindLifetime.KeyDown,
+            dgv_CMNLargeHydroInvestmentCosts.KeyDown, dgv_CMNRunofriverInvestmentCosts.KeyDown, dgv_CMNPumpingInvestmentCosts.KeyDown, dgv_CMNWindInvestmentCosts.KeyDown,
+            dgv_CMNLargeHydroFOMCosts.KeyDown, dgv_CMNRunofriverFOMCosts.KeyDown, dgv_CMNPumpingFOMCosts.KeyDown, dgv_CMNWindFOMCosts.KeyDown,
+            dgv_CMNLargeHydroVOMCosts.KeyDown, dgv_CMNRunofriverVOMCosts.KeyDown, dgv_CMNPumpingVOMCosts.KeyDown, dgv_CMNWindVOMCosts.KeyDown
+        'Perform a paste operation if the user does a Ctrl-V
+        If (e.Control And e.KeyCode = Keys.V) Then
+            CopyPaste.pastefromclipboardtodatagridview(sender)
+        End If
     End Sub
     '=============================================================================================
     Private Sub dgv_CMNCoalInvestmentcosts_CellEndEdit(sender As System.Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgv_CMNCoalInvestmentcosts.CellEndEdit

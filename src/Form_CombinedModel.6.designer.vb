@@ -95,6 +95,7 @@ Partial Class Form_CombinedModel
         'Combo_CMHorizonTime
         '
         Me.Combo_CMHorizonTime.FormattingEnabled = True
+        Me.Combo_CMHorizonTime.Items.AddRange(New Object() {"24", "168"})
         Me.Combo_CMHorizonTime.Location = New System.Drawing.Point(148, 58)
         Me.Combo_CMHorizonTime.Name = "Combo_CMHorizonTime"
         Me.Combo_CMHorizonTime.Size = New System.Drawing.Size(121, 21)

@@ -78,6 +78,9 @@ Partial Public Class Form_MainMenu
         Form_CombinedModel.NumericCMHorizonStart.Enabled = False
         Form_CombinedModel.NumericCMHorizonEnd.Enabled = False
         Form_CombinedModel.Combo_CMHorizonTime.Enabled = False
+        ' The case study is hourly: choosing "24" builds the 24-hour grids that the availability
+        ' rows below replace.
+        Form_CombinedModel.Combo_CMHorizonTime.SelectedItem = "24"
         Form_CombinedModel.txt_CMSubset.Enabled = False
         Form_CombinedModel.btn_CMExistentUnitsValidation.Enabled = False
         Form_CombinedModel.btn_CMNewUnitsValidation.Enabled = False
