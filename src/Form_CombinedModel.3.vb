@@ -385,6 +385,10 @@ Partial Public Class Form_CombinedModel
     ''' </summary>
     Private Sub NumericCMHorizon_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumericCMHorizonStart.ValueChanged, NumericCMHorizonEnd.ValueChanged
 
+        ' The designer's Minimum settings already move the values before the form is made; Load
+        ' builds the grids once it is.
+        If Not Me.IsHandleCreated Then Exit Sub
+
         Dim HorStart As String = NumericCMHorizonStart.Value
         Dim HorEnd As String = NumericCMHorizonEnd.Value
         Dim k As Integer

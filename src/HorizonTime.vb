@@ -346,7 +346,7 @@ Module HorizonTime
             ' Same rules as numericstart_change: Text must hold the previous value, and the start
             ' moves by one.
             If Convert.ToInt32(numericstar.Text) < numericstar.Value Then
-                If numericstar.Value = dgv.Rows(row.Index).Cells(0).Value Then dgv.Rows.RemoveAt(row.Index - 1) 'Remove previous row
+                If numericstar.Value = dgv.Rows(row.Index).Cells(0).Value Then dgv.Rows.RemoveAt(row.Index - 1) : Exit For 'Remove previous row
 
             End If
         Next
@@ -384,7 +384,7 @@ Module HorizonTime
 
         For Each row As DataGridViewRow In dgv.Rows 'Search in the dgv 
             If Convert.ToInt32(numericend.Text) > numericend.Value Then
-                If numericend.Value = dgv.Rows(row.Index).Cells(0).Value Then dgv.Rows.RemoveAt(row.Index + 1) 'Remove previous row
+                If numericend.Value = dgv.Rows(row.Index).Cells(0).Value Then dgv.Rows.RemoveAt(row.Index + 1) : Exit For 'Remove previous row
             End If
         Next
 
