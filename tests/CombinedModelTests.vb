@@ -4,19 +4,19 @@ Imports System.Reflection
 ' menu through their own buttons, grids and boxes; each test reads the .inc files written.
 Public Class CombinedModelTests
 
-    ' The screen as File > New > Integrated Problem opens it from the program's start (new instances).
-    Private Shared Function Abrir() As Aplicação_gráfica.Form_CombinedModel
+    ' The screen as File > New > Integrated Problem opens it, or as File > Add > Portuguese Case
+    ' Study > Integrated Model fills it, from the program's start: new forms, no CM file or listing.
+    Private Shared Function Abrir(Optional casoDeEstudo As Boolean = False) As Aplicação_gráfica.Form_CombinedModel
         Forms.Form_CombinedModel = Nothing
         Forms.Form_ReferenceMarginCombinedModel = Nothing
-        Forms.Form_MainMenu.IntegratedProblemToolStripMenuItem.PerformClick()
-        Return Forms.Form_CombinedModel
-    End Function
-
-    ' The screen filled by File > Add > Portuguese Case Study > Integrated Model, on a new instance.
-    Private Shared Function CasoDeEstudo() As Aplicação_gráfica.Form_CombinedModel
-        Forms.Form_CombinedModel = Nothing
-        Forms.Form_ReferenceMarginCombinedModel = Nothing
-        Forms.Form_MainMenu.IntegratedModelToolStripMenuItem.PerformClick()
+        For Each p In Directory.GetFiles(Projdir, "CM_*.inc").Concat(Directory.GetFiles(Projdir, "*.lst"))
+            File.Delete(p)
+        Next
+        If casoDeEstudo Then
+            Forms.Form_MainMenu.IntegratedModelToolStripMenuItem.PerformClick()
+        Else
+            Forms.Form_MainMenu.IntegratedProblemToolStripMenuItem.PerformClick()
+        End If
         Return Forms.Form_CombinedModel
     End Function
 
@@ -36,6 +36,10 @@ Public Class CombinedModelTests
 
     Private Shared Function Botoes(c As Control, texto As String) As IEnumerable(Of Button)
         Return c.Controls.Cast(Of Control).SelectMany(Function(f) If(TypeOf f Is Button AndAlso f.Text = texto, {CType(f, Button)}, Botoes(f, texto)))
+    End Function
+
+    Private Shared Function Todos(c As Control) As IEnumerable(Of Control)
+        Return c.Controls.Cast(Of Control).SelectMany(Function(f) {f}.Concat(Todos(f)))
     End Function
 
     ' Every Save button the screen has, as the user would click them one by one.
@@ -89,10 +93,13 @@ Public Class CombinedModelTests
     Public Sub Unidades_limpas_escritas_validadas_e_gravadas()
         NaJanela(Sub()
                      Dim f = Abrir()
+                     For Each d In {f.dgv_CMECoal, f.dgv_CMEGas, f.dgv_CMNCoal, f.dgv_CMNGas}
+                         d.Rows.Add("engano")
+                     Next
                      For Each b In {f.btn_CMECoalClear, f.btn_CMEGasClear, f.btn_CMNCoalClear, f.btn_CMNGasClear}
                          Clicar(b)
                      Next
-                     Assert.All({f.dgv_CMECoal, f.dgv_CMEGas, f.dgv_CMNCoal, f.dgv_CMNGas}, Sub(d) Assert.Equal(1, d.RowCount))
+                     Assert.All({f.dgv_CMECoal, f.dgv_CMEGas, f.dgv_CMNCoal, f.dgv_CMNGas}, Sub(d) Assert.True(d.Rows(0).IsNewRow))
                      f.dgv_CMECoal.Rows.Add("Sines1")
                      f.dgv_CMECoal.Rows.Add("Pego1")
                      f.dgv_CMEGas.Rows.Add("Tapada1")
@@ -115,12 +122,11 @@ Public Class CombinedModelTests
 
     <Fact>
     Public Sub Todas_as_outras_gravacoes_escrevem_o_que_foi_escrito()
-        Dim textos As New List(Of String)
+        Dim ficheiros As New List(Of String)
         NaJanela(Sub()
                      Dim f = Abrir()
                      For Each d In {f.dgv_CMECoal, f.dgv_CMEGas, f.dgv_CMEHydro, f.dgv_CMERunofriver, f.dgv_CMEPumping, f.dgv_CMEWind,
                                     f.dgv_CMNCoal, f.dgv_CMNGas, f.dgv_CMNHydro, f.dgv_CMNRunofriver, f.dgv_CMNPumping, f.dgv_CMNWind}
-                         d.Rows.Clear()
                          d.Rows.Add("u1")
                      Next
                      Clicar(f.btn_CMExistentUnitsValidation)
@@ -136,16 +142,13 @@ Public Class CombinedModelTests
                      For Each t In Todos(f).OfType(Of TextBox)().Where(Function(c) c.Name.StartsWith("txt_CM") AndAlso c IsNot f.txt_CMSubset)
                          t.Text = "5"
                      Next
-                     For Each p In Directory.GetFiles(Projdir, "CM_*.inc")
-                         File.Delete(p)
-                     Next
                      GravarTudo(f)
                      f.rbtn_CMOriginalConsiderations.Checked = True
                      Clicar(f.btn_CMEGasFuelCostsSave)
                      Clicar(f.btn_CMNGasFuelCostsSave)
-                     textos.AddRange(Directory.GetFiles(Projdir, "CM_*.inc").Select(Function(p) Path.GetFileName(p)))
+                     ficheiros.AddRange(Directory.GetFiles(Projdir, "CM_*.inc").Select(Function(p) Path.GetFileName(p)))
                  End Sub)
-        Assert.Equal(88, textos.Count)
+        Assert.Equal(88, ficheiros.Count)
         Assert.Equal("u1 7" & vbLf, Ler("CM_NewWindFOMCosts.inc"))
         Assert.Equal("u1 7" & vbLf, Ler("CM_ExistentGasFuelCost.inc"))
         Assert.StartsWith("1.0 7" & vbLf & "1.1 7" & vbLf, Ler("CM_RoRAvailability.inc"))
@@ -154,10 +157,6 @@ Public Class CombinedModelTests
         Assert.All({"CM_PeakLoad.inc", "CM_SRPInstalledPower.inc", "CM_Inflows.inc", "CM_Demand.inc", "CM_SRP.inc", "CM_CoalInstalledCapacity.inc", "CM_GasModularCapacity.inc"},
                    Sub(n) Assert.All(Ler(n).TrimEnd(vbLf).Split(vbLf), Sub(l) Assert.EndsWith(" 7", l)))
     End Sub
-
-    Private Shared Function Todos(c As Control) As IEnumerable(Of Control)
-        Return c.Controls.Cast(Of Control).SelectMany(Function(f) {f}.Concat(Todos(f)))
-    End Function
 
     <Fact>
     Public Sub Limpar_colar_e_celula_nao_numerica_nas_grelhas()
@@ -209,9 +208,7 @@ Public Class CombinedModelTests
                  End Sub)
         ' System capacity 5585 + 4539 + 3378 + 1375 = 14877; unavailable 0.73 × 3378 + 0.3 × 4539 + 0.5 × 1375 + 350 + 450 = 5315.14.
         Assert.Equal((14877 - 5315.14 - 9400) / 14877, Double.Parse(margem), 9)
-        Assert.Equal(13, Directory.GetFiles(Projdir, "CM_*.inc").Select(Function(p) Path.GetFileName(p)).Intersect({"CM_LossHydroGroups.inc", "CM_LackHydro.inc", "CM_LackWind.inc", "CM_LackSRP.inc",
-            "CM_LossThermalGroups.inc", "CM_SystemCapacity.inc", "CM_ReferenceMarginPeakLoad.inc", "CM_ThermalCapacity.inc", "CM_HydroCapacity.inc", "CM_WindCapacity.inc", "CM_SRPCapacity.inc",
-            "CM_UnabalableCapacity.inc", "CM_ReferenceMargin.inc"}).Count())
+        Assert.Equal(13, Directory.GetFiles(Projdir, "CM_*.inc").Length)
         Assert.Equal({"350", "0.3", "0.73", "14877", "9400", margem},
                      {"CM_LossHydroGroups.inc", "CM_LackHydro.inc", "CM_LackWind.inc", "CM_SystemCapacity.inc", "CM_ReferenceMarginPeakLoad.inc", "CM_ReferenceMargin.inc"}.Select(Function(n) Ler(n).Trim()))
         Assert.Equal(5315.14, Double.Parse(Ler("CM_UnabalableCapacity.inc")), 6)
@@ -252,7 +249,7 @@ Public Class CombinedModelTests
     <Fact>
     Public Sub Caso_de_estudo_gravado()
         NaJanela(Sub()
-                     Dim f = CasoDeEstudo()
+                     Dim f = Abrir(casoDeEstudo:=True)
                      GravarTudo(f)
                  End Sub)
         Assert.Equal("Sines1 Sines2 Sines3 Sines4 Pego1 Pego2 Pego3 Pego4", Ler("CM_ExistentCoalUnits.inc").Trim().Replace(vbLf, " "))
@@ -270,7 +267,7 @@ Public Class CombinedModelTests
     <Fact>
     Public Sub Correr_resolve_o_modelo_escolhido_com_os_valores_gravados()
         NaJanela(Sub()
-                     Dim f = CasoDeEstudo()
+                     Dim f = Abrir(casoDeEstudo:=True)
                      f.rb_CMOnshore.Checked = True
                      f.rdb_CMEmissionsVariations.Checked = True
                      GravarTudo(f)
@@ -292,9 +289,6 @@ Public Class CombinedModelTests
         Dim listagens As New List(Of String)
         NaJanela(Sub()
                      Dim f = Abrir()
-                     For Each p In Directory.GetFiles(Projdir, "*.lst")
-                         File.Delete(p)
-                     Next
                      f.Combo_CMHorizonTime.SelectedIndex = -1
                      Clicar(f.btn_CMGamsRun)
                      f.rb_CMOffshore.Checked = True
