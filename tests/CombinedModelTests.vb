@@ -20,20 +20,6 @@ Public Class CombinedModelTests
         Return Forms.Form_CombinedModel
     End Function
 
-    ' Brings forward the tabs that hold the control, as the user does before using it.
-    Private Shared Sub Mostrar(c As Control)
-        Dim p = c.Parent
-        While p IsNot Nothing
-            If TypeOf p Is TabPage Then CType(p.Parent, TabControl).SelectedTab = CType(p, TabPage)
-            p = p.Parent
-        End While
-    End Sub
-
-    Private Shared Sub Clicar(b As Button)
-        Mostrar(b)
-        b.PerformClick()
-    End Sub
-
     Private Shared Function Botoes(c As Control, texto As String) As IEnumerable(Of Button)
         Return c.Controls.Cast(Of Control).SelectMany(Function(f) If(TypeOf f Is Button AndAlso f.Text = texto, {CType(f, Button)}, Botoes(f, texto)))
     End Function
@@ -45,7 +31,8 @@ Public Class CombinedModelTests
     ' Every Save button the screen has, as the user would click them one by one.
     Private Shared Sub GravarTudo(f As Aplicação_gráfica.Form_CombinedModel)
         For Each b In Botoes(f, "Save").ToList()
-            Clicar(b)
+            Mostrar(b)
+            b.PerformClick()
         Next
     End Sub
 

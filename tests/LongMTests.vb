@@ -20,20 +20,6 @@ Public Class LongMTests
         Return Forms.Form_LongM
     End Function
 
-    ' Brings forward the tab that holds the control, as the user does before using it.
-    Private Sub Mostrar(controlo As Control)
-        Dim c = controlo
-        While c IsNot Nothing
-            If TypeOf c Is TabPage Then CType(c.Parent, TabControl).SelectedTab = CType(c, TabPage)
-            c = c.Parent
-        End While
-    End Sub
-
-    Private Sub Clicar(botao As Object)
-        Mostrar(botao)
-        botao.PerformClick()
-    End Sub
-
     ' Runs the action on the UI thread answering its message box with the button named resposta.
     ' It runs outside NaJanela, whose own timer would answer Cancel first.
     Private Sub Responder(resposta As String, acao As Action)

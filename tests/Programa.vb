@@ -22,6 +22,24 @@ Friend Module Programa
         Return File.ReadAllText(Path.Combine(Projdir, ficheiro)).Replace(vbCrLf, vbLf)
     End Function
 
+    ' Brings forward the tab pages that hold the control, as the user does before using it.
+    Public Sub Mostrar(controlo As Control)
+        Dim c = controlo
+        While c IsNot Nothing
+            If TypeOf c Is TabPage Then CType(c.Parent, TabControl).SelectedTab = CType(c, TabPage)
+            c = c.Parent
+        End While
+    End Sub
+
+    ' Clicks each button or radio button as the user does, on its tab, which must let it be clicked.
+    Public Sub Clicar(ParamArray botoes As Object())
+        For Each b In botoes
+            Mostrar(b)
+            Assert.True(b.CanSelect, b.Name)
+            b.PerformClick()
+        Next
+    End Sub
+
     Private janela As Form
 
     Private Sub Iniciar()
@@ -73,6 +91,11 @@ Friend Module Programa
                           Finally
                               relogio.Stop()
                               relogio.Dispose()
+                              ' Under Mono, fonts finalized on the finalizer thread while the UI
+                              ' thread draws can crash libgdiplus: they are finalized here instead,
+                              ' while the UI thread waits.
+                              GC.Collect()
+                              GC.WaitForPendingFinalizers()
                           End Try
                       End Sub)
         If erro IsNot Nothing Then Throw New Exception(erro.ToString(), erro)

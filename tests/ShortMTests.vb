@@ -13,23 +13,6 @@ Public Class ShortMTests
         Return Forms.Form_ShortM
     End Function
 
-    ' Brings the control's tab pages to the front, as the user does before using it.
-    Private Shared Sub Mostrar(c As Control)
-        Dim pai As Control = c
-        While pai IsNot Nothing
-            If TypeOf pai Is TabPage Then CType(pai.Parent, TabControl).SelectedTab = CType(pai, TabPage)
-            pai = pai.Parent
-        End While
-    End Sub
-
-    Private Shared Sub Clicar(ParamArray botoes As Button())
-        For Each b In botoes
-            Mostrar(b)
-            Assert.True(b.CanSelect, b.Name)
-            b.PerformClick()
-        Next
-    End Sub
-
     ' Raises a protected On... event method of a control, as the control does for the user's keys.
     Private Shared Sub Disparar(c As Control, metodo As String, e As EventArgs)
         c.GetType().GetMethod(metodo, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance, Nothing, {e.GetType()}, Nothing).Invoke(c, {e})
