@@ -16,6 +16,9 @@ Module CopyPaste
 
     Private Sub Colar(ByVal dgv As DataGridView, ByVal soColuna As Boolean)
         If dgv.CurrentCell Is Nothing Then Exit Sub
+        ' Under Mono the Ctrl+V keystroke begins an edit of the current cell, whose editor pastes the
+        ' whole text, before the grid's KeyDown runs: that edit is dropped, or it would overwrite the cell.
+        If dgv.IsCurrentCellInEditMode Then dgv.CancelEdit() : dgv.EndEdit()
         Dim texto As String = Clipboard.GetText().TrimEnd(ControlChars.Cr, ControlChars.Lf)
         If texto = "" Then Exit Sub
         Dim linha As Integer = dgv.CurrentCell.RowIndex

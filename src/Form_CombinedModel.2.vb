@@ -580,11 +580,8 @@ Partial Public Class Form_CombinedModel
 
     Private Sub btn_CMDemandImport_Click(sender As Object, e As EventArgs) Handles btn_CMDemandImport.Click
 
-        Dim folha As New DataGridView
-        ExceltoDatagrid.EXCEL_TO_DATAGRIDVIEW1(folha, "Folha1$", Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments) & "\gamsdir\projdir\Modelo_Combinado.xlsx")
-        If folha.DataSource Is Nothing Then Exit Sub
         dgv_CMDemand.Columns.Clear()
-        dgv_CMDemand.DataSource = folha.DataSource
+        ExceltoDatagrid.EXCEL_TO_DATAGRIDVIEW1(dgv_CMDemand, "Folha1$", Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments) & "\gamsdir\projdir\Modelo_Combinado.xlsx")
         dgv_CMDemand.Columns(0).HeaderText = "Year"
         dgv_CMDemand.Columns(1).HeaderText = "Trimester"
         dgv_CMDemand.Columns(2).HeaderText = "Hour"
@@ -594,11 +591,8 @@ Partial Public Class Form_CombinedModel
 
     Private Sub btn_CMSRPImport_Click(sender As Object, e As EventArgs) Handles btn_CMSRPImport.Click
 
-        Dim folha As New DataGridView
-        ExceltoDatagrid.EXCEL_TO_DATAGRIDVIEW1(folha, "Folha2$", Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments) & "\gamsdir\projdir\Modelo_Combinado.xlsx")
-        If folha.DataSource Is Nothing Then Exit Sub
         dgv_CMSRP.Columns.Clear()
-        dgv_CMSRP.DataSource = folha.DataSource
+        ExceltoDatagrid.EXCEL_TO_DATAGRIDVIEW1(dgv_CMSRP, "Folha2$", Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments) & "\gamsdir\projdir\Modelo_Combinado.xlsx")
         dgv_CMSRP.Columns(0).HeaderText = "Year"
         dgv_CMSRP.Columns(1).HeaderText = "Trimester"
         dgv_CMSRP.Columns(2).HeaderText = "Hour"

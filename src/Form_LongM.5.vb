@@ -452,17 +452,12 @@ Partial Public Class Form_LongM
 
     Private Sub btn_LMInflowsImport_Click(sender As System.Object, e As System.EventArgs) Handles btn_LMInflowsImport.Click
 
-        ' The sheet is read first, so a workbook that cannot be read (LerExcel shows its message)
-        ' leaves the grid as it was. Columns.Clear then drops the previous layout so the import
-        ' rebuilds the grid from the sheet.
+        ' Columns.Clear drops the previous layout so the import rebuilds the grid from the sheet.
         ' The headers below are set by position, not read from the sheet. Folha1 must have at
         ' least 13 columns, in the order Year, January to December, or Columns(n) throws
         ' ArgumentOutOfRangeException. A sheet with its columns reordered is relabelled silently.
-        Dim folha As New DataGridView
-        ExceltoDatagrid.EXCEL_TO_DATAGRIDVIEW1(folha, "Folha1$", Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments) & "\gamsdir\projdir\Modelo_Longo_Prazo.xlsx")
-        If folha.DataSource Is Nothing Then Exit Sub
         dgv_LMInflows.Columns.Clear()
-        dgv_LMInflows.DataSource = folha.DataSource
+        ExceltoDatagrid.EXCEL_TO_DATAGRIDVIEW1(dgv_LMInflows, "Folha1$", Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments) & "\gamsdir\projdir\Modelo_Longo_Prazo.xlsx")
         dgv_LMInflows.Columns(0).HeaderText = "Year"
         dgv_LMInflows.Columns(1).HeaderText = "January"
         dgv_LMInflows.Columns(2).HeaderText = "February"
@@ -481,14 +476,11 @@ Partial Public Class Form_LongM
 
     Private Sub btn_LMMonthlyAvailabilityImport_Click(sender As System.Object, e As System.EventArgs) Handles btn_LMMonthlyAvailabilityImport.Click
 
-        Dim folha As New DataGridView
-        ExceltoDatagrid.EXCEL_TO_DATAGRIDVIEW1(folha, "Folha2$", Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments) & "\gamsdir\projdir\Modelo_Longo_Prazo.xlsx")
-        If folha.DataSource Is Nothing Then Exit Sub
         dgv_LMMonthAvailability.Columns.Clear()
         ' This import clears the rows as well as the columns before refilling the grid. The other
         ' imports only clear the columns.
         dgv_LMMonthAvailability.Rows.Clear()
-        dgv_LMMonthAvailability.DataSource = folha.DataSource
+        ExceltoDatagrid.EXCEL_TO_DATAGRIDVIEW1(dgv_LMMonthAvailability, "Folha2$", Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments) & "\gamsdir\projdir\Modelo_Longo_Prazo.xlsx")
         ' Month, then sixteen technologies. The fuel cost import below labels its columns with the
         ' same sixteen names in the same order, so Folha2 and Folha4 must keep the same column
         ' order to stay consistent.
@@ -514,11 +506,8 @@ Partial Public Class Form_LongM
 
     Private Sub btn_LMInstalledCapacityImport_Click(sender As System.Object, e As System.EventArgs) Handles btn_LMInstalledCapacityImport.Click
 
-        Dim folha As New DataGridView
-        ExceltoDatagrid.EXCEL_TO_DATAGRIDVIEW1(folha, "Folha3$", Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments) & "\gamsdir\projdir\Modelo_Longo_Prazo.xlsx")
-        If folha.DataSource Is Nothing Then Exit Sub
         dgv_LMAllInstalledCapacity.Columns.Clear()
-        dgv_LMAllInstalledCapacity.DataSource = folha.DataSource
+        ExceltoDatagrid.EXCEL_TO_DATAGRIDVIEW1(dgv_LMAllInstalledCapacity, "Folha3$", Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments) & "\gamsdir\projdir\Modelo_Longo_Prazo.xlsx")
         ' Only seven columns here, Year and six technologies, unlike the seventeen used for
         ' availability and fuel costs. Folha3 must follow this shorter order.
         dgv_LMAllInstalledCapacity.Columns(0).HeaderText = "Year"
@@ -533,11 +522,8 @@ Partial Public Class Form_LongM
 
     Private Sub btn_LMFuelCostsImport_Click(sender As System.Object, e As System.EventArgs) Handles btn_LMFuelCostsImport.Click
 
-        Dim folha As New DataGridView
-        ExceltoDatagrid.EXCEL_TO_DATAGRIDVIEW1(folha, "Folha4$", Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments) & "\gamsdir\projdir\Modelo_Longo_Prazo.xlsx")
-        If folha.DataSource Is Nothing Then Exit Sub
         dgv_LMFuelCosts.Columns.Clear()
-        dgv_LMFuelCosts.DataSource = folha.DataSource
+        ExceltoDatagrid.EXCEL_TO_DATAGRIDVIEW1(dgv_LMFuelCosts, "Folha4$", Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments) & "\gamsdir\projdir\Modelo_Longo_Prazo.xlsx")
         dgv_LMFuelCosts.Columns(0).HeaderText = "Year"
         dgv_LMFuelCosts.Columns(1).HeaderText = "coal_a"
         dgv_LMFuelCosts.Columns(2).HeaderText = "coal_b"
@@ -560,11 +546,8 @@ Partial Public Class Form_LongM
 
     Private Sub btn_LMDemandImport_Click(sender As System.Object, e As System.EventArgs) Handles btn_LMDemandImport.Click
 
-        Dim folha As New DataGridView
-        ExceltoDatagrid.EXCEL_TO_DATAGRIDVIEW1(folha, "Folha5$", Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments) & "\gamsdir\projdir\Modelo_Longo_Prazo.xlsx")
-        If folha.DataSource Is Nothing Then Exit Sub
         dgv_LMDemand.Columns.Clear()
-        dgv_LMDemand.DataSource = folha.DataSource
+        ExceltoDatagrid.EXCEL_TO_DATAGRIDVIEW1(dgv_LMDemand, "Folha5$", Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments) & "\gamsdir\projdir\Modelo_Longo_Prazo.xlsx")
         dgv_LMDemand.Columns(0).HeaderText = "Year"
         dgv_LMDemand.Columns(1).HeaderText = "January"
         dgv_LMDemand.Columns(2).HeaderText = "February"
@@ -581,11 +564,8 @@ Partial Public Class Form_LongM
 
         ' The same click also reloads the annual demand grid from Folha7, so both demand tables
         ' are replaced together. Folha7 needs at least two columns, Year then MW.
-        folha = New DataGridView
-        ExceltoDatagrid.EXCEL_TO_DATAGRIDVIEW1(folha, "Folha7$", Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments) & "\gamsdir\projdir\Modelo_Longo_Prazo.xlsx")
-        If folha.DataSource Is Nothing Then Exit Sub
         dgv_LMAnnualDemand.Columns.Clear()
-        dgv_LMAnnualDemand.DataSource = folha.DataSource
+        ExceltoDatagrid.EXCEL_TO_DATAGRIDVIEW1(dgv_LMAnnualDemand, "Folha7$", Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments) & "\gamsdir\projdir\Modelo_Longo_Prazo.xlsx")
         dgv_LMAnnualDemand.Columns(0).HeaderText = "Year"
         dgv_LMAnnualDemand.Columns(1).HeaderText = "MW"
 
@@ -593,13 +573,10 @@ Partial Public Class Form_LongM
 
     Private Sub btn_LMSRPImport_Click(sender As System.Object, e As System.EventArgs) Handles btn_LMSRPImport.Click
 
+        dgv_LMSRP.Columns.Clear()
         ' The reserve grid comes from Folha6. The workbook sheets do not follow the button order:
         ' annual demand is on Folha7 and is loaded by the demand import.
-        Dim folha As New DataGridView
-        ExceltoDatagrid.EXCEL_TO_DATAGRIDVIEW1(folha, "Folha6$", Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments) & "\gamsdir\projdir\Modelo_Longo_Prazo.xlsx")
-        If folha.DataSource Is Nothing Then Exit Sub
-        dgv_LMSRP.Columns.Clear()
-        dgv_LMSRP.DataSource = folha.DataSource
+        ExceltoDatagrid.EXCEL_TO_DATAGRIDVIEW1(dgv_LMSRP, "Folha6$", Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments) & "\gamsdir\projdir\Modelo_Longo_Prazo.xlsx")
         dgv_LMSRP.Columns(0).HeaderText = "Year"
         dgv_LMSRP.Columns(1).HeaderText = "January"
         dgv_LMSRP.Columns(2).HeaderText = "February"

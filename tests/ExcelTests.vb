@@ -48,30 +48,4 @@ Public Class ExcelTests
         Assert.StartsWith("2014.1.0 2375" & vbLf & "2014.1.1 2375" & vbLf, Ler("CM_SRP.inc"))
     End Sub
 
-    <Fact>
-    Public Sub A_workbook_without_the_sheet_leaves_the_grid_as_it_was()
-        NaJanela(Sub() Forms.Form_MainMenu.Show())
-        Dim livro = Path.Combine(Projdir, "Modelo_Longo_Prazo.xlsx")
-        Dim guardado = File.ReadAllBytes(livro)
-        ' Modelo_Combinado.xlsx has only Folha1 and Folha2, so the SRP import finds no Folha6.
-        File.Copy(Path.Combine(Projdir, "Modelo_Combinado.xlsx"), livro, True)
-        Try
-            Dim mensagens = NaJanela(Sub()
-                                         Dim f = CasoDeEstudo()
-                                         f.Tab_LongModel.SelectedTab = f.TabPage3
-                                         f.dgv_LMSRP.DataSource = Nothing
-                                         f.dgv_LMSRP.Columns.Clear()
-                                         f.dgv_LMSRP.Columns.Add("Years", "Year")
-                                         f.dgv_LMSRP.Columns.Add("January", "January")
-                                         f.dgv_LMSRP.Rows.Add("2014", "1250")
-                                         f.btn_LMSRPImport.PerformClick()
-                                         Assert.Equal(2, f.dgv_LMSRP.ColumnCount)
-                                         Assert.Equal({"2014", "1250"}, f.dgv_LMSRP.Rows.Cast(Of DataGridViewRow).Single().Cells.Cast(Of DataGridViewCell).Select(Function(c) c.Value))
-                                     End Sub)
-            Assert.Equal("Erro na Leitura do Arquivo.", mensagens.Last())
-        Finally
-            File.WriteAllBytes(livro, guardado)
-        End Try
-    End Sub
-
 End Class

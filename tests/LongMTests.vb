@@ -52,12 +52,16 @@ Public Class LongMTests
         dgv.EndEdit()
     End Sub
 
-    ' Ctrl+V on the grid with the text on the clipboard, from the given cell.
+    ' Ctrl+V on the grid with the text on the clipboard, from the given cell. As under Mono, the
+    ' keystroke first begins an edit of that cell whose editor takes the whole text; it ends after.
     Private Sub Colar(dgv As DataGridView, coluna As Integer, linha As Integer, texto As String)
         Clipboard.SetText(texto)
         Mostrar(dgv)
         dgv.CurrentCell = dgv(coluna, linha)
+        dgv.BeginEdit(True)
+        dgv.EditingControl.Text = texto
         GetType(Control).GetMethod("OnKeyDown", Privado).Invoke(dgv, {New KeyEventArgs(Keys.Control Or Keys.V)})
+        dgv.EndEdit()
     End Sub
 
     ' Types the characters into the box; the box keeps those its KeyPress lets through.
