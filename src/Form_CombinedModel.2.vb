@@ -556,7 +556,7 @@ Partial Public Class Form_CombinedModel
 
     Private Sub btn_CMNPumpingLifetimeSave_Click(sender As Object, e As EventArgs) Handles btn_CMNPumpingLifetimeSave.Click
 
-        Call DgvtoTxt.Guardar_dgvmultiplecolumns_TXT_sem_opendialog(System.Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments) &
+        Call DgvtoTxt.Guardar_dgvmultiplecolumns_TXT_sem_opendialog_virgula_por_ponto(System.Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments) &
                                                                                        "\gamsdir\projdir\CM_PumpingLifetime.inc", ".", " ", Me.dgv_CMNPumpingLifetime)
 
     End Sub
