@@ -460,10 +460,10 @@ Partial Public Class Form_CombinedModel
         With dgv_CMECoal
             'Clear rows'contents to update them constantly and dynamically
             dgv_CMECoalVOMcosts.Rows.Clear()
-            ' Unlike the validation button, this loop runs to the last row, so the VOM table also
-            ' gets a row for the grid's trailing row; with 4 grid rows it gets 4 rows.
+            ' Unlike the validation button, this loop runs to the last row but skips the new-row
+            ' entry line, so the VOM table gets one row per unit and no row for that placeholder.
             For i = 0 To dgv_CMECoal.Rows.Count - 1
-                dgv_CMECoalVOMcosts.Rows.Add(dgv_CMECoal.Rows(i).Cells(0).Value)
+                If Not dgv_CMECoal.Rows(i).IsNewRow Then dgv_CMECoalVOMcosts.Rows.Add(dgv_CMECoal.Rows(i).Cells(0).Value)
 
 
             Next
@@ -478,10 +478,11 @@ Partial Public Class Form_CombinedModel
 
             'Clear rows'contents to update them constantly and dynamically
             dgv_CMEGasVOMcosts.Rows.Clear()
-            ' Both gas tables are cleared and refilled together, so they keep the same row count
-            ' as the grid.
+            ' Both gas tables are cleared and refilled together, so they keep one row per unit
+            ' of the grid, without the new-row entry line.
             dgv_CMEGasFuelCost.Rows.Clear()
             For i = 0 To dgv_CMEGas.Rows.Count - 1
+                If dgv_CMEGas.Rows(i).IsNewRow Then Continue For
                 dgv_CMEGasVOMcosts.Rows.Add(dgv_CMEGas.Rows(i).Cells(0).Value)
                 dgv_CMEGasFuelCost.Rows.Add(dgv_CMEGas.Rows(i).Cells(0).Value)
             Next
