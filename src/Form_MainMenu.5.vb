@@ -13,6 +13,7 @@ Partial Public Class Form_MainMenu
         'Original Parameters Load
         'Original Power Units
         'Coal Units
+        Form_ShortM.dgv_CoalUnits.Rows.Clear()
         Form_ShortM.dgv_CoalUnits.Rows.Add()
         Form_ShortM.dgv_CoalUnits.Rows.Add()
         ' Rows are added blank and named by index afterwards. The number of Add calls and the
@@ -35,6 +36,7 @@ Partial Public Class Form_MainMenu
         Form_ShortM.dgv_CoalUnits.Rows(6).Cells(0).Value = "Pego3"
         Form_ShortM.dgv_CoalUnits.Rows(7).Cells(0).Value = "Pego4"
         'Gas Units
+        Form_ShortM.dgv_GasUnits.Rows.Clear()
         Form_ShortM.dgv_GasUnits.Rows.Add()
         Form_ShortM.dgv_GasUnits.Rows.Add()
         ' Gas rows are also added blank first and named by index below, so the count of Add calls
@@ -77,6 +79,7 @@ Partial Public Class Form_MainMenu
         Form_ShortM.txt_SMSpinReserve.Text = "10"
 
         'Original Max Power Coal
+        Form_ShortM.dgv_SMCoalUnitsCapacity.Rows.Clear()
         Form_ShortM.dgv_SMCoalUnitsCapacity.Rows.Add("Sines1", "298")
         ' Rows.Add(name, value) puts the unit name in column 0 and its value in column 1. Each
         ' grid holds its own copy of every name, so renaming a unit means changing it in every
@@ -90,6 +93,7 @@ Partial Public Class Form_MainMenu
         Form_ShortM.dgv_SMCoalUnitsCapacity.Rows.Add("Pego4", "157")
 
         'Original Max Power Gas
+        Form_ShortM.dgv_SMGasUnitsCapacity.Rows.Clear()
         Form_ShortM.dgv_SMGasUnitsCapacity.Rows.Add("Carrico", "30")
         ' Units with equal ratings share one value, for example the three Ribatejo units at 392.
         Form_ShortM.dgv_SMGasUnitsCapacity.Rows.Add("FigueiraFoz", "34.31")
@@ -109,6 +113,7 @@ Partial Public Class Form_MainMenu
 
 
         'Original Min Power Coal
+        Form_ShortM.dgv_SMCoalUnitsMinCapacity.Rows.Clear()
         Form_ShortM.dgv_SMCoalUnitsMinCapacity.Rows.Add("Sines1", "149")
         ' Every coal minimum is exactly half the maximum above: Sines 298 → 149, Pego 157 → 78.5.
         Form_ShortM.dgv_SMCoalUnitsMinCapacity.Rows.Add("Sines2", "149")
@@ -120,6 +125,7 @@ Partial Public Class Form_MainMenu
         Form_ShortM.dgv_SMCoalUnitsMinCapacity.Rows.Add("Pego4", "78.5")
 
         'Original Min Power Gas
+        Form_ShortM.dgv_SMGasUnitsMinCapacity.Rows.Clear()
         Form_ShortM.dgv_SMGasUnitsMinCapacity.Rows.Add("Carrico", "15")
         ' Gas minimums follow the same half-of-maximum rule, for example FigueiraFoz 34.31 →
         ' 17.155 and Energin 43.7 → 21.85. When either value changes, the other must be kept in
@@ -157,6 +163,7 @@ Partial Public Class Form_MainMenu
         Form_ShortM.Combo_Horizontime.Enabled = False
 
         'Original TotalThermalUnits
+        Form_ShortM.dgv_TotalThermalUnits.Rows.Clear()
         Form_ShortM.dgv_TotalThermalUnits.Rows.Add()
         ' This combined list holds the coal names in rows 0–7 and the gas names in rows 8–22, the
         ' same order as the per-unit cost grids.
@@ -276,6 +283,7 @@ Partial Public Class Form_MainMenu
         Next
 
         'Original Startup Costs Coal
+        Form_ShortM.dgv_SMCoalHotStartup.Rows.Clear()
         Form_ShortM.dgv_SMCoalHotStartup.Rows.Add("Sines1", "2947.3")
         ' Each coal cold startup value in the next block is about twice the hot value here: 2947.3
         ' → 5894.5 and 1552.7 → 3105.5.
@@ -288,6 +296,7 @@ Partial Public Class Form_MainMenu
         Form_ShortM.dgv_SMCoalHotStartup.Rows.Add("Pego4", "1552.7")
 
         'Original Startup Costs Calor
+        Form_ShortM.dgv_SMCoalColdStartup.Rows.Clear()
         Form_ShortM.dgv_SMCoalColdStartup.Rows.Add("Sines1", "5894.5")
         Form_ShortM.dgv_SMCoalColdStartup.Rows.Add("Sines2", "5894.5")
         Form_ShortM.dgv_SMCoalColdStartup.Rows.Add("Sines3", "5894.5")
@@ -298,6 +307,7 @@ Partial Public Class Form_MainMenu
         Form_ShortM.dgv_SMCoalColdStartup.Rows.Add("Pego4", "3105.5")
 
         'Original Shutdown Costs Coal
+        Form_ShortM.dgv_SMCoalShutdown.Rows.Clear()
         Form_ShortM.dgv_SMCoalShutdown.Rows.Add("Sines1", "5894.5")
         ' Coal shutdown costs equal the coal cold startup costs row for row.
         Form_ShortM.dgv_SMCoalShutdown.Rows.Add("Sines2", "5894.5")
@@ -309,6 +319,7 @@ Partial Public Class Form_MainMenu
         Form_ShortM.dgv_SMCoalShutdown.Rows.Add("Pego4", "3105.5")
 
         'Original Startup Costs  Gas
+        Form_ShortM.dgv_SMGasHotStartup.Rows.Clear()
         Form_ShortM.dgv_SMGasHotStartup.Rows.Add("Carrico", "126.9")
         ' Each gas cold startup value is exactly twice the hot value here: 126.9 → 253.8, 1658.5 →
         ' 3316.9.
@@ -328,6 +339,7 @@ Partial Public Class Form_MainMenu
         Form_ShortM.dgv_SMGasHotStartup.Rows.Add("PegoCC2", "1755.8")
 
         'Original Start Up Costs  Gas
+        Form_ShortM.dgv_SMGasColdStartup.Rows.Clear()
         Form_ShortM.dgv_SMGasColdStartup.Rows.Add("Carrico", "253.8")
         Form_ShortM.dgv_SMGasColdStartup.Rows.Add("FigueiraFoz", "290.3")
         Form_ShortM.dgv_SMGasColdStartup.Rows.Add("Ribatejo1", "3316.9")
@@ -345,6 +357,7 @@ Partial Public Class Form_MainMenu
         Form_ShortM.dgv_SMGasColdStartup.Rows.Add("PegoCC2", "3511.5")
 
         'Original Shutdown Costs  Gas
+        Form_ShortM.dgv_SMGasShutdown.Rows.Clear()
         Form_ShortM.dgv_SMGasShutdown.Rows.Add("Carrico", "253.8")
         ' Gas shutdown costs repeat the gas cold startup costs row for row.
         Form_ShortM.dgv_SMGasShutdown.Rows.Add("FigueiraFoz", "290.3")
@@ -381,6 +394,7 @@ Partial Public Class Form_MainMenu
         Form_ShortM.NumericMinUpTimeGas.Value = ("4")
 
         'Original Ramp Up(MW/H)
+        Form_Ramps.dgv_SMRampUp.Rows.Clear()
         Form_Ramps.dgv_SMRampUp.Rows.Add("Sines1", "60.8")
         ' The ramp grids list coal and gas units together, coal first, in the same order as
         ' dgv_TotalThermalUnits.
@@ -409,6 +423,7 @@ Partial Public Class Form_MainMenu
 
 
         'Original Ramp Down(MW/H)
+        Form_Ramps.dgv_SMRampDown.Rows.Clear()
         Form_Ramps.dgv_SMRampDown.Rows.Add("Sines1", "50.7")
         ' Ramp-down is lower than ramp-up for every unit, for example Sines 50.7 against 60.8.
         Form_Ramps.dgv_SMRampDown.Rows.Add("Sines2", "50.7")
@@ -435,6 +450,7 @@ Partial Public Class Form_MainMenu
         Form_Ramps.dgv_SMRampDown.Rows.Add("PegoCC2", "70.6")
 
         'Original Startup Ramp(MW/H)
+        Form_Ramps.dgv_SMStartupRamp.Rows.Clear()
         Form_Ramps.dgv_SMStartupRamp.Rows.Add("Sines1", "172.3")
         ' Each startup ramp is above that unit's minimum power, for example Sines 172.3 against
         ' 149 and Carrico 17.3 against 15.
@@ -462,6 +478,7 @@ Partial Public Class Form_MainMenu
         Form_Ramps.dgv_SMStartupRamp.Rows.Add("PegoCC2", "239.9")
 
         'Original Shutdown Ramp(MW/H)
+        Form_Ramps.dgv_SMShutdownRamp.Rows.Clear()
         Form_Ramps.dgv_SMShutdownRamp.Rows.Add("Sines1", "162.2")
         ' Each shutdown ramp is also above the unit's minimum power, for example Pego 85.4 against
         ' 78.5 and Tapada 179.6 against 165.
