@@ -4,12 +4,56 @@ Partial Public Class Form_MainMenu
     ''' <summary>
     ''' Fills the default Form_CombinedModel instance with the built-in data set and shows it. Every
     ''' value goes in as a string with "." as the decimal separator, so whatever reads the cells
-    ''' later has to parse them in that form. Only the peak-load, installed-power, availability and
-    ''' inflow grids are emptied before filling. Every other Rows.Add appends after the rows that
-    ''' grid already holds, so clicking again on the same open instance adds another copy of those
-    ''' rows.
+    ''' later has to parse them in that form. Every grid is emptied before filling, so clicking
+    ''' again on the same open instance replaces the rows instead of adding another copy.
     ''' </summary>
     Private Sub IntegratedModelToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles IntegratedModelToolStripMenuItem.Click
+
+        ' Empty the grids that are not cleared further down, so each click leaves one set of rows.
+        Form_CombinedModel.dgv_CMECoal.Rows.Clear()
+        Form_CombinedModel.dgv_CMEGas.Rows.Clear()
+        Form_CombinedModel.dgv_CMNCoal.Rows.Clear()
+        Form_CombinedModel.dgv_CMNGas.Rows.Clear()
+        Form_CombinedModel.dgv_CMNCoalInvestmentcosts.Rows.Clear()
+        Form_CombinedModel.dgv_CMNGasInvestmentcosts.Rows.Clear()
+        Form_CombinedModel.dgv_CMNCoalVOMcosts.Rows.Clear()
+        Form_CombinedModel.dgv_CMNGasVOMcosts.Rows.Clear()
+        Form_CombinedModel.dgv_CMNCoalFOMcosts.Rows.Clear()
+        Form_CombinedModel.dgv_CMNGasFOMcosts.Rows.Clear()
+        Form_CombinedModel.dgv_CMECoalVOMcosts.Rows.Clear()
+        Form_CombinedModel.dgv_CMEGasVOMcosts.Rows.Clear()
+        Form_CombinedModel.dgv_CMCoalInstalledCapacity.Rows.Clear()
+        Form_CombinedModel.dgv_CMGasInstalledCapacity.Rows.Clear()
+        Form_CombinedModel.dgv_CMCoalModularCapacity.Rows.Clear()
+        Form_CombinedModel.dgv_CMGasModularCapacity.Rows.Clear()
+        Form_CombinedModel.dgv_CMEGasFuelCost.Rows.Clear()
+        Form_CombinedModel.dgv_CMNGasFuelCost.Rows.Clear()
+        Form_CombinedModel.dgv_CMNCoalLifetime.Rows.Clear()
+        Form_CombinedModel.dgv_CMNGasLifetime.Rows.Clear()
+        Form_CombinedModel.dgv_CMNLargeHydroInvestmentCosts.Rows.Clear()
+        Form_CombinedModel.dgv_CMNRunofriverInvestmentCosts.Rows.Clear()
+        Form_CombinedModel.dgv_CMNPumpingInvestmentCosts.Rows.Clear()
+        Form_CombinedModel.dgv_CMNWindInvestmentCosts.Rows.Clear()
+        Form_CombinedModel.dgv_CMNLargeHydroVOMCosts.Rows.Clear()
+        Form_CombinedModel.dgv_CMNRunofriverVOMCosts.Rows.Clear()
+        Form_CombinedModel.dgv_CMNPumpingVOMCosts.Rows.Clear()
+        Form_CombinedModel.dgv_CMNWindVOMCosts.Rows.Clear()
+        Form_CombinedModel.dgv_CMNLargeHydroFOMCosts.Rows.Clear()
+        Form_CombinedModel.dgv_CMNRunofriverFOMCosts.Rows.Clear()
+        Form_CombinedModel.dgv_CMNPumpingFOMCosts.Rows.Clear()
+        Form_CombinedModel.dgv_CMNWindFOMCosts.Rows.Clear()
+        Form_CombinedModel.dgv_CMELargeHydroVOMCosts.Rows.Clear()
+        Form_CombinedModel.dgv_CMERunofriverVOMCosts.Rows.Clear()
+        Form_CombinedModel.dgv_CMEPumpingVOMCosts.Rows.Clear()
+        Form_CombinedModel.dgv_CMEWindVOMCosts.Rows.Clear()
+        Form_CombinedModel.dgv_CMHydroInstalledCapacity.Rows.Clear()
+        Form_CombinedModel.dgv_CMRunofRiverInstalledCapacity.Rows.Clear()
+        Form_CombinedModel.dgv_CMPumpingInstalledCapacity.Rows.Clear()
+        Form_CombinedModel.dgv_CMWindInstalledCapacity.Rows.Clear()
+        Form_CombinedModel.dgv_CMNHydroLifetime.Rows.Clear()
+        Form_CombinedModel.dgv_CMNRunofriverLifetime.Rows.Clear()
+        Form_CombinedModel.dgv_CMNPumpingLifetime.Rows.Clear()
+        Form_CombinedModel.dgv_CMNWindLifetime.Rows.Clear()
 
         ' Existing coal units. Each name is repeated verbatim as the key in dgv_CMECoalVOMcosts
         ' and dgv_CMCoalInstalledCapacity. Renaming or adding a unit here means making the same
