@@ -264,31 +264,34 @@ Public Class Form_ReferenceMarginCombinedModel
     End Sub
 
     Private Sub txt_CMLH_Leave(sender As Object, e As System.EventArgs) Handles txt_CMLH.Leave
-        ' An empty box is skipped. Otherwise, with at most three digits, the conversion cannot
-        ' overflow. A value over 100 is cleared rather than clamped, which fires TextChanged and
-        ' recalculates, and focus returns to the box for re-entry.
-        If txt_CMLH.Text <> "" AndAlso (Convert.ToInt32(txt_CMLH.Text)) > 100 Then
+        ' An empty box is skipped. Text that is not a whole number, or a value over 100, is cleared
+        ' rather than clamped, which fires TextChanged and recalculates, and focus returns to the
+        ' box for re-entry.
+        Dim value As Integer
+        If txt_CMLH.Text <> "" AndAlso (Not Integer.TryParse(txt_CMLH.Text, value) OrElse value > 100) Then
             MsgBox("An invalid number was inserted! Please note that maximum value allowed is 100. Please proceed to the alteration.")
             txt_CMLH.Clear()
-            txt_CMLH.Focus()
+            Me.BeginInvoke(New System.Windows.Forms.MethodInvoker(Sub() txt_CMLH.Focus()))
         End If
 
     End Sub
 
     Private Sub txt_CMLW_Leave(sender As Object, e As System.EventArgs) Handles txt_CMLW.Leave
-        If txt_CMLW.Text <> "" AndAlso (Convert.ToInt32(txt_CMLW.Text)) > 100 Then
+        Dim value As Integer
+        If txt_CMLW.Text <> "" AndAlso (Not Integer.TryParse(txt_CMLW.Text, value) OrElse value > 100) Then
             MsgBox("An invalid number was inserted! Please note that maximum value allowed is 100. Please proceed to the alteration.")
             txt_CMLW.Clear()
-            txt_CMLW.Focus()
+            Me.BeginInvoke(New System.Windows.Forms.MethodInvoker(Sub() txt_CMLW.Focus()))
         End If
 
     End Sub
 
     Private Sub txt_CMLSRP_Leave(sender As Object, e As System.EventArgs) Handles txt_CMLSRP.Leave
-        If txt_CMLSRP.Text <> "" AndAlso (Convert.ToInt32(txt_CMLSRP.Text)) > 100 Then
+        Dim value As Integer
+        If txt_CMLSRP.Text <> "" AndAlso (Not Integer.TryParse(txt_CMLSRP.Text, value) OrElse value > 100) Then
             MsgBox("An invalid number was inserted! Please note that maximum value allowed is 100. Please proceed to the alteration.")
             txt_CMLSRP.Clear()
-            txt_CMLSRP.Focus()
+            Me.BeginInvoke(New System.Windows.Forms.MethodInvoker(Sub() txt_CMLSRP.Focus()))
         End If
     End Sub
 End Class
