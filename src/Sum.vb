@@ -22,7 +22,7 @@ Module Sum
             Try
                 ' Column 0 is never summed, so it can hold row labels.
                 For i = 1 To dgv.ColumnCount - 1
-                    generationsum += IIf(dgv.Rows(0).Cells(i).Value <> " ", dgv.Rows(0).Cells(i).Value, "0,0")
+                    generationsum += IIf(dgv.Rows(0).Cells(i).Value <> Nothing, dgv.Rows(0).Cells(i).Value, "0,0")
                     thermalsum += IIf(dgv.Rows(1).Cells(i).Value <> Nothing, dgv.Rows(1).Cells(i).Value, "0,0")
                     SRPsum += IIf(dgv.Rows(2).Cells(i).Value <> Nothing, dgv.Rows(2).Cells(i).Value, "0,0")
                     waterlinkssum += IIf(dgv.Rows(3).Cells(i).Value <> Nothing, dgv.Rows(3).Cells(i).Value, "0,0")
