@@ -6,6 +6,7 @@ Partial Public Class Form_MainMenu
 
         'Long term model
         'List all the thermal units that can be chosen to be built and the ones that are assumed to exist
+        Form_LongM.dgv_LMNewThermalUnits.Rows.Clear()
         Form_LongM.dgv_LMNewThermalUnits.Rows.Add()
         Form_LongM.dgv_LMNewThermalUnits.Rows.Add()
         Form_LongM.dgv_LMNewThermalUnits.Rows.Add()
@@ -19,6 +20,7 @@ Partial Public Class Form_MainMenu
         Form_LongM.dgv_LMNewThermalUnits.Rows(3).Cells(1).Value = "ccgt_a"
         Form_LongM.dgv_LMNewThermalUnits.Rows(4).Cells(1).Value = "ccgt_b"
 
+        Form_LongM.dgv_LMExistentThermalUnits.Rows.Clear()
         Form_LongM.dgv_LMExistentThermalUnits.Rows.Add()
         Form_LongM.dgv_LMExistentThermalUnits.Rows.Add()
         Form_LongM.dgv_LMExistentThermalUnits.Rows(0).Cells(1).Value = "coal"
@@ -26,6 +28,7 @@ Partial Public Class Form_MainMenu
 
 
         'List all power units (new and already existing)
+        Form_LongM.dgv_LMAllUnits.Rows.Clear()
         Form_LongM.dgv_LMAllUnits.Rows.Add()
         Form_LongM.dgv_LMAllUnits.Rows.Add()
         Form_LongM.dgv_LMAllUnits.Rows.Add()
@@ -66,6 +69,7 @@ Partial Public Class Form_MainMenu
 
 
         'List all existing power units to be considered in the model as constraints
+        Form_LongM.dgv_LMExistentUnits.Rows.Clear()
         Form_LongM.dgv_LMExistentUnits.Rows.Add()
         Form_LongM.dgv_LMExistentUnits.Rows.Add()
         Form_LongM.dgv_LMExistentUnits.Rows.Add()
@@ -83,6 +87,7 @@ Partial Public Class Form_MainMenu
 
 
         'List all Hydro Power plants to be constructed
+        Form_LongM.dgv_LMAllNewHydroUnits.Rows.Clear()
         Form_LongM.dgv_LMAllNewHydroUnits.Rows.Add()
         Form_LongM.dgv_LMAllNewHydroUnits.Rows.Add()
         Form_LongM.dgv_LMAllNewHydroUnits.Rows.Add()
@@ -93,6 +98,7 @@ Partial Public Class Form_MainMenu
         Form_LongM.dgv_LMAllNewHydroUnits.Rows(2).Cells(0).Value = "nlhydro_pumping"
 
         'List all existent hydro power plants to be considered in the model as a particular case
+        Form_LongM.dgv_LMAllExistentHydroUnits.Rows.Clear()
         Form_LongM.dgv_LMAllExistentHydroUnits.Rows.Add()
         Form_LongM.dgv_LMAllExistentHydroUnits.Rows.Add()
         Form_LongM.dgv_LMAllExistentHydroUnits.Rows.Add()
@@ -103,6 +109,7 @@ Partial Public Class Form_MainMenu
         Form_LongM.dgv_LMAllExistentHydroUnits.Rows(2).Cells(0).Value = "elhydro_pumping"
 
         'List all power units that can pump water
+        Form_LongM.dgv_LMExpumpingUnits.Rows.Clear()
         Form_LongM.dgv_LMExpumpingUnits.Rows.Add()
         Form_LongM.dgv_LMExpumpingUnits.Rows.Add()
         Form_LongM.dgv_LMExpumpingUnits.Rows.Add()
@@ -137,6 +144,7 @@ Partial Public Class Form_MainMenu
         Form_LongM.dgv_LMExpumpingUnits.Rows(12).Cells(0).Value = "nlhydro_fa"
         Form_LongM.dgv_LMExpumpingUnits.Rows(13).Cells(0).Value = "elhydro_fa"
 
+        Form_LongM.dgv_LMNewUnits.Rows.Clear()
         Form_LongM.dgv_LMNewUnits.Rows.Add()
         Form_LongM.dgv_LMNewUnits.Rows.Add()
         Form_LongM.dgv_LMNewUnits.Rows.Add()
@@ -166,6 +174,7 @@ Partial Public Class Form_MainMenu
         Form_LongM.btn_LMAllUnitsSave.Enabled = True
 
         'Enter the lifetime in years of all the power units considered in the long term model
+        Form_LongM.dgv_LMlifetimeYears.Rows.Clear()
         Form_LongM.dgv_LMlifetimeYears.Rows.Add(New String() {"coal_a", "40"})
         Form_LongM.dgv_LMlifetimeYears.Rows.Add(New String() {"coal_b", "40"})
         Form_LongM.dgv_LMlifetimeYears.Rows.Add(New String() {"coal_c", "40"})
@@ -181,6 +190,7 @@ Partial Public Class Form_MainMenu
 
 
         'Inserting Investment Costs
+        Form_LongM.dgv_LMInvestmentCosts.Rows.Clear()
         Form_LongM.dgv_LMInvestmentCosts.Rows.Add(New String() {"coal_a", "1576975.29"})
         Form_LongM.dgv_LMInvestmentCosts.Rows.Add(New String() {"coal_b", "1576975.29"})
         Form_LongM.dgv_LMInvestmentCosts.Rows.Add(New String() {"coal_c", "1576975.29"})
@@ -195,6 +205,7 @@ Partial Public Class Form_MainMenu
 
 
         'Inserting of FOeM Costs
+        Form_LongM.dgv_LMFOeMCosts.Rows.Clear()
         Form_LongM.dgv_LMFOeMCosts.Rows.Add(New String() {"coal_a", "42600"})
         Form_LongM.dgv_LMFOeMCosts.Rows.Add(New String() {"coal_b", "42600"})
         Form_LongM.dgv_LMFOeMCosts.Rows.Add(New String() {"coal_c", "42600"})
@@ -208,6 +219,7 @@ Partial Public Class Form_MainMenu
 
 
         'Inserting VOeM Costs
+        Form_LongM.dgv_LMVOeMCosts.Rows.Clear()
         Form_LongM.dgv_LMVOeMCosts.Rows.Add(New String() {"coal_a", "2"})
         Form_LongM.dgv_LMVOeMCosts.Rows.Add(New String() {"coal_b", "2"})
         Form_LongM.dgv_LMVOeMCosts.Rows.Add(New String() {"coal_c", "2"})
@@ -229,6 +241,7 @@ Partial Public Class Form_MainMenu
 
 
         'Inserting CO2 Costs
+        Form_LongM.dgv_LMCO2Costs.Rows.Clear()
         Form_LongM.dgv_LMCO2Costs.Rows.Add(New String() {"coal_a", "0.677"})
         Form_LongM.dgv_LMCO2Costs.Rows.Add(New String() {"coal_b", "0.677"})
         Form_LongM.dgv_LMCO2Costs.Rows.Add(New String() {"coal_c", "0.677"})

@@ -15,6 +15,7 @@ Partial Public Class Form_MainMenu
 
         ' Eight rows are added for the eight names written below, up to Rows(7). The grid keeps its
         ' new-row entry after them while AllowUserToAddRows is True.
+        Form_ShortM.dgv_CoalUnits.Rows.Clear()
         Form_ShortM.dgv_CoalUnits.Rows.Add()
         Form_ShortM.dgv_CoalUnits.Rows.Add()
         Form_ShortM.dgv_CoalUnits.Rows.Add()
@@ -35,6 +36,7 @@ Partial Public Class Form_MainMenu
         Form_ShortM.dgv_CoalUnits.Rows(7).Cells(0).Value = "Pego4"
 
         ' Fifteen rows are added for the fifteen names written, up to Rows(14).
+        Form_ShortM.dgv_GasUnits.Rows.Clear()
         Form_ShortM.dgv_GasUnits.Rows.Add()
         Form_ShortM.dgv_GasUnits.Rows.Add()
         Form_ShortM.dgv_GasUnits.Rows.Add()
@@ -71,8 +73,9 @@ Partial Public Class Form_MainMenu
         Form_ShortM.txt_SMSpinReserve.Text = "10"
 
         ' These name/value grids are typed out in full rather than copied from the unit grids. A
-        ' renamed or added unit must be changed in each list separately. They are not cleared
-        ' first, so running this handler again appends a second set of rows.
+        ' renamed or added unit must be changed in each list separately. Each is cleared first, so
+        ' running this handler again replaces its rows instead of appending a second set.
+        Form_ShortM.dgv_SMCoalUnitsCapacity.Rows.Clear()
         Form_ShortM.dgv_SMCoalUnitsCapacity.Rows.Add("Sines1", "298")
         Form_ShortM.dgv_SMCoalUnitsCapacity.Rows.Add("Sines2", "298")
         Form_ShortM.dgv_SMCoalUnitsCapacity.Rows.Add("Sines3", "298")
@@ -82,6 +85,7 @@ Partial Public Class Form_MainMenu
         Form_ShortM.dgv_SMCoalUnitsCapacity.Rows.Add("Pego3", "157")
         Form_ShortM.dgv_SMCoalUnitsCapacity.Rows.Add("Pego4", "157")
 
+        Form_ShortM.dgv_SMGasUnitsCapacity.Rows.Clear()
         Form_ShortM.dgv_SMGasUnitsCapacity.Rows.Add("Carrico", "30")
         Form_ShortM.dgv_SMGasUnitsCapacity.Rows.Add("FigueiraFoz", "34.31")
         Form_ShortM.dgv_SMGasUnitsCapacity.Rows.Add("Ribatejo1", "392")
@@ -101,6 +105,7 @@ Partial Public Class Form_MainMenu
         ' Each minimum is exactly half the capacity listed above: Sines 298 gives 149, Pego 157
         ' gives 78.5, FigueiraFoz 34.31 gives 17.155. The two lists are separate entries, so
         ' editing one leaves the other unchanged.
+        Form_ShortM.dgv_SMCoalUnitsMinCapacity.Rows.Clear()
         Form_ShortM.dgv_SMCoalUnitsMinCapacity.Rows.Add("Sines1", "149")
         Form_ShortM.dgv_SMCoalUnitsMinCapacity.Rows.Add("Sines2", "149")
         Form_ShortM.dgv_SMCoalUnitsMinCapacity.Rows.Add("Sines3", "149")
@@ -110,6 +115,7 @@ Partial Public Class Form_MainMenu
         Form_ShortM.dgv_SMCoalUnitsMinCapacity.Rows.Add("Pego3", "78.5")
         Form_ShortM.dgv_SMCoalUnitsMinCapacity.Rows.Add("Pego4", "78.5")
 
+        Form_ShortM.dgv_SMGasUnitsMinCapacity.Rows.Clear()
         Form_ShortM.dgv_SMGasUnitsMinCapacity.Rows.Add("Carrico", "15")
         Form_ShortM.dgv_SMGasUnitsMinCapacity.Rows.Add("FigueiraFoz", "17.155")
         Form_ShortM.dgv_SMGasUnitsMinCapacity.Rows.Add("Ribatejo1", "196")
@@ -148,6 +154,7 @@ Partial Public Class Form_MainMenu
 
         ' Twenty-three rows are added for the twenty-three names written below: 8 coal plus 15
         ' gas, in the same order as the unit grids.
+        Form_ShortM.dgv_TotalThermalUnits.Rows.Clear()
         Form_ShortM.dgv_TotalThermalUnits.Rows.Add()
         Form_ShortM.dgv_TotalThermalUnits.Rows.Add()
         Form_ShortM.dgv_TotalThermalUnits.Rows.Add()
@@ -262,6 +269,7 @@ Partial Public Class Form_MainMenu
 
         ' Coal hot start-up costs. The cold start-up figures that follow are about twice these,
         ' for example Sines 2947.3 against 5894.5.
+        Form_ShortM.dgv_SMCoalHotStartup.Rows.Clear()
         Form_ShortM.dgv_SMCoalHotStartup.Rows.Add("Sines1", "2947.3")
         Form_ShortM.dgv_SMCoalHotStartup.Rows.Add("Sines2", "2947.3")
         Form_ShortM.dgv_SMCoalHotStartup.Rows.Add("Sines3", "2947.3")
@@ -271,6 +279,7 @@ Partial Public Class Form_MainMenu
         Form_ShortM.dgv_SMCoalHotStartup.Rows.Add("Pego3", "1552.7")
         Form_ShortM.dgv_SMCoalHotStartup.Rows.Add("Pego4", "1552.7")
 
+        Form_ShortM.dgv_SMCoalColdStartup.Rows.Clear()
         Form_ShortM.dgv_SMCoalColdStartup.Rows.Add("Sines1", "5894.5")
         Form_ShortM.dgv_SMCoalColdStartup.Rows.Add("Sines2", "5894.5")
         Form_ShortM.dgv_SMCoalColdStartup.Rows.Add("Sines3", "5894.5")
@@ -283,6 +292,7 @@ Partial Public Class Form_MainMenu
         ' Shutdown costs repeat the cold start-up figures exactly, for coal here and for gas
         ' below. They are separate entries, so changing a cold start-up cost does not change the
         ' matching shutdown cost.
+        Form_ShortM.dgv_SMCoalShutdown.Rows.Clear()
         Form_ShortM.dgv_SMCoalShutdown.Rows.Add("Sines1", "5894.5")
         Form_ShortM.dgv_SMCoalShutdown.Rows.Add("Sines2", "5894.5")
         Form_ShortM.dgv_SMCoalShutdown.Rows.Add("Sines3", "5894.5")
@@ -294,6 +304,7 @@ Partial Public Class Form_MainMenu
 
         ' Gas cold start-up costs below are about twice these hot ones, for example Carrico 126.9
         ' against 253.8.
+        Form_ShortM.dgv_SMGasHotStartup.Rows.Clear()
         Form_ShortM.dgv_SMGasHotStartup.Rows.Add("Carrico", "126.9")
         Form_ShortM.dgv_SMGasHotStartup.Rows.Add("FigueiraFoz", "145.2")
         Form_ShortM.dgv_SMGasHotStartup.Rows.Add("Ribatejo1", "1658.5")
@@ -310,6 +321,7 @@ Partial Public Class Form_MainMenu
         Form_ShortM.dgv_SMGasHotStartup.Rows.Add("PegoCC1", "1755.8")
         Form_ShortM.dgv_SMGasHotStartup.Rows.Add("PegoCC2", "1755.8")
 
+        Form_ShortM.dgv_SMGasColdStartup.Rows.Clear()
         Form_ShortM.dgv_SMGasColdStartup.Rows.Add("Carrico", "253.8")
         Form_ShortM.dgv_SMGasColdStartup.Rows.Add("FigueiraFoz", "290.3")
         Form_ShortM.dgv_SMGasColdStartup.Rows.Add("Ribatejo1", "3316.9")
@@ -326,6 +338,7 @@ Partial Public Class Form_MainMenu
         Form_ShortM.dgv_SMGasColdStartup.Rows.Add("PegoCC1", "3511.5")
         Form_ShortM.dgv_SMGasColdStartup.Rows.Add("PegoCC2", "3511.5")
 
+        Form_ShortM.dgv_SMGasShutdown.Rows.Clear()
         Form_ShortM.dgv_SMGasShutdown.Rows.Add("Carrico", "253.8")
         Form_ShortM.dgv_SMGasShutdown.Rows.Add("FigueiraFoz", "290.3")
         Form_ShortM.dgv_SMGasShutdown.Rows.Add("Ribatejo1", "3316.9")
@@ -356,8 +369,9 @@ Partial Public Class Form_MainMenu
         Form_ShortM.NumericMinUpTimeGas.Value = "4"
 
         ' Form_Ramps is filled through its default instance but is not shown here. Its rows follow
-        ' the same 23-unit order, coal first. They are added without clearing, so a second run
-        ' appends duplicates.
+        ' the same 23-unit order, coal first. Each grid is cleared first, so a second run does not
+        ' append duplicates.
+        Form_Ramps.dgv_SMRampUp.Rows.Clear()
         Form_Ramps.dgv_SMRampUp.Rows.Add("Sines1", "60.8")
         Form_Ramps.dgv_SMRampUp.Rows.Add("Sines2", "60.8")
         Form_Ramps.dgv_SMRampUp.Rows.Add("Sines3", "60.8")
@@ -383,6 +397,7 @@ Partial Public Class Form_MainMenu
         Form_Ramps.dgv_SMRampUp.Rows.Add("PegoCC2", "84.7")
 
 
+        Form_Ramps.dgv_SMRampDown.Rows.Clear()
         Form_Ramps.dgv_SMRampDown.Rows.Add("Sines1", "50.7")
         Form_Ramps.dgv_SMRampDown.Rows.Add("Sines2", "50.7")
         Form_Ramps.dgv_SMRampDown.Rows.Add("Sines3", "50.7")
@@ -407,6 +422,7 @@ Partial Public Class Form_MainMenu
         Form_Ramps.dgv_SMRampDown.Rows.Add("PegoCC1", "70.6")
         Form_Ramps.dgv_SMRampDown.Rows.Add("PegoCC2", "70.6")
 
+        Form_Ramps.dgv_SMStartupRamp.Rows.Clear()
         Form_Ramps.dgv_SMStartupRamp.Rows.Add("Sines1", "172.3")
         Form_Ramps.dgv_SMStartupRamp.Rows.Add("Sines2", "172.3")
         Form_Ramps.dgv_SMStartupRamp.Rows.Add("Sines3", "172.3")
@@ -431,6 +447,7 @@ Partial Public Class Form_MainMenu
         Form_Ramps.dgv_SMStartupRamp.Rows.Add("PegoCC1", "239.9")
         Form_Ramps.dgv_SMStartupRamp.Rows.Add("PegoCC2", "239.9")
 
+        Form_Ramps.dgv_SMShutdownRamp.Rows.Clear()
         Form_Ramps.dgv_SMShutdownRamp.Rows.Add("Sines1", "162.2")
         Form_Ramps.dgv_SMShutdownRamp.Rows.Add("Sines2", "162.2")
         Form_Ramps.dgv_SMShutdownRamp.Rows.Add("Sines3", "162.2")
