@@ -24,10 +24,10 @@ Partial Public Class Form_CombinedModel
         Me.dgv_CMNGasLifetime.Rows.Clear()
         Me.dgv_CMNGasFuelCost.Rows.Clear()
 
-        ' Rows.Count counts the grid's new-row placeholder when adding rows is allowed. With 3
-        ' named units and a placeholder row, each of the six grids gets 4 rows, the last with an
-        ' empty name.
+        ' Rows.Count counts the grid's new-row placeholder when adding rows is allowed. That row
+        ' is skipped, so with 3 named units each of the six grids gets 3 rows.
         For i As Integer = 0 To dgv_CMNGas.Rows.Count - 1
+            If dgv_CMNGas.Rows(i).IsNewRow Then Continue For
 
             ' Only the unit name is placed, in the first cell of each new row. The remaining cells
             ' start empty until the user fills them in.
