@@ -257,21 +257,23 @@ Public Class Form_ReferenceMargin
     End Sub
 
     Private Sub txt_LMLH_Leave(sender As Object, e As EventArgs) Handles txt_LMLH.Leave
-        ' AndAlso skips the conversion when the box is empty, so an empty field never reaches
-        ' Convert.ToInt32. A value above 100 is cleared, and focus is sent back to the box.
-        If (txt_LMLH.Text <> "" AndAlso Convert.ToInt32(txt_LMLH.Text) > 100) Then
+        ' AndAlso skips the conversion when the box is empty. A value that is not a whole number,
+        ' or is above 100, is cleared, and focus is sent back to the box.
+        Dim value As Integer
+        If (txt_LMLH.Text <> "" AndAlso (Not Integer.TryParse(txt_LMLH.Text, value) OrElse value > 100)) Then
             MsgBox("An invalid number was inserted! Please note that maximum value allowed is 100. Please proceed to the alteration.")
             txt_LMLH.Clear()
             ' Clear fires TextChanged, so UCcalculation reruns with the field empty.
-            txt_LMLH.Focus()
+            Me.BeginInvoke(New System.Windows.Forms.MethodInvoker(Sub() txt_LMLH.Focus()))
         End If
     End Sub
 
     Private Sub txt_LMLW_Leave(sender As Object, e As EventArgs) Handles txt_LMLW.Leave
-        If (txt_LMLW.Text <> "" AndAlso Convert.ToInt32(txt_LMLW.Text) > 100) Then
+        Dim value As Integer
+        If (txt_LMLW.Text <> "" AndAlso (Not Integer.TryParse(txt_LMLW.Text, value) OrElse value > 100)) Then
             MsgBox("An invalid number was inserted! Please note that maximum value allowed is 100. Please proceed to the alteration.")
             txt_LMLW.Clear()
-            txt_LMLW.Focus()
+            Me.BeginInvoke(New System.Windows.Forms.MethodInvoker(Sub() txt_LMLW.Focus()))
         End If
     End Sub
 
@@ -279,10 +281,11 @@ Public Class Form_ReferenceMargin
     ''' The Handles clause binds this to txt_LMLSRP, whatever the method name says.
     ''' </summary>
     Private Sub txt_CMLSRP_Leave(sender As Object, e As EventArgs) Handles txt_LMLSRP.Leave
-        If (txt_LMLSRP.Text <> "" AndAlso Convert.ToInt32(txt_LMLSRP.Text) > 100) Then
+        Dim value As Integer
+        If (txt_LMLSRP.Text <> "" AndAlso (Not Integer.TryParse(txt_LMLSRP.Text, value) OrElse value > 100)) Then
             MsgBox("An invalid number was inserted! Please note that maximum value allowed is 100. Please proceed to the alteration.")
             txt_LMLSRP.Clear()
-            txt_LMLSRP.Focus()
+            Me.BeginInvoke(New System.Windows.Forms.MethodInvoker(Sub() txt_LMLSRP.Focus()))
         End If
     End Sub
 
