@@ -92,6 +92,15 @@ Public Class CombinedModelTests
                      f.dgv_CMEGas.Rows.Add("Tapada1")
                      f.dgv_CMNCoal.Rows.Add("coal_a1")
                      f.dgv_CMNGas.Rows.Add("ccgt_a1")
+                     ' Moving from cell to cell lists the units in their cost grids, the new-row entry left out.
+                     For Each d In {f.dgv_CMECoal, f.dgv_CMEGas, f.dgv_CMNGas}
+                         Mostrar(d)
+                         d.CurrentCell = d(0, 0)
+                         d.CurrentCell = d(0, 1)
+                     Next
+                     Assert.Equal({"Sines1", "Pego1"}, f.dgv_CMECoalVOMcosts.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells(0).Value))
+                     Assert.Equal({"Tapada1"}, f.dgv_CMEGasFuelCost.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells(0).Value))
+                     Assert.Equal({"ccgt_a1"}, f.dgv_CMNGasLifetime.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells(0).Value))
                      Clicar(f.btn_CMExistentUnitsValidation)
                      Clicar(f.btn_CMNewUnitsValidation)
                      Assert.Equal({"Sines1", "Pego1"}, f.dgv_CMECoalVOMcosts.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells(0).Value))
@@ -125,6 +134,7 @@ Public Class CombinedModelTests
                              If Not r.IsNewRow Then r.Cells(d.Columns.Count - 1).Value = "7"
                          Next
                      Next
+                     f.dgv_CMNPumpingLifetime(1, 0).Value = "7,5"
                      f.rbtn_CMOtherConsiderations.Checked = True
                      For Each t In Todos(f).OfType(Of TextBox)().Where(Function(c) c.Name.StartsWith("txt_CM") AndAlso c IsNot f.txt_CMSubset)
                          t.Text = "5"
@@ -137,6 +147,7 @@ Public Class CombinedModelTests
                  End Sub)
         Assert.Equal(88, ficheiros.Count)
         Assert.Equal("u1 7" & vbLf, Ler("CM_NewWindFOMCosts.inc"))
+        Assert.Equal("u1 7.5" & vbLf, Ler("CM_PumpingLifetime.inc"))
         Assert.Equal("u1 7" & vbLf, Ler("CM_ExistentGasFuelCost.inc"))
         Assert.StartsWith("1.0 7" & vbLf & "1.1 7" & vbLf, Ler("CM_RoRAvailability.inc"))
         Assert.Equal("5" & vbLf, Ler("CM_CMCoalFuelCoeficientC.inc"))
@@ -186,6 +197,10 @@ Public Class CombinedModelTests
                      Dim f = Abrir()
                      Clicar(f.btn_CMReferenceMarginCalculation)
                      Dim rm = Forms.Form_ReferenceMarginCombinedModel
+                     ' Pasted text that is no whole number is cleared when its percentage box is left.
+                     rm.txt_CMLW.Text = "7a"
+                     Tecla(rm.txt_CMLW, "OnLeave", EventArgs.Empty)
+                     Assert.Equal("", rm.txt_CMLW.Text)
                      rm.btn_CMReferenceMarginDataExample.PerformClick()
                      margem = rm.txt_CMReferenceMarginSolution.Text
                      rm.btn_FormRMCMSave.PerformClick()
@@ -237,6 +252,8 @@ Public Class CombinedModelTests
     Public Sub Caso_de_estudo_gravado()
         NaJanela(Sub()
                      Dim f = Abrir(casoDeEstudo:=True)
+                     ' Clicked again on the open screen, the fill replaces its rows.
+                     Forms.Form_MainMenu.IntegratedModelToolStripMenuItem.PerformClick()
                      GravarTudo(f)
                  End Sub)
         Assert.Equal("Sines1 Sines2 Sines3 Sines4 Pego1 Pego2 Pego3 Pego4", Ler("CM_ExistentCoalUnits.inc").Trim().Replace(vbLf, " "))

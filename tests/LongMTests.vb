@@ -239,6 +239,7 @@ Public Class LongMTests
                      Escrever(f.dgv_LMSRPInstalledPower, 1, 9, "2731")
                      Escrever(f.dgv_LMDemand, 1, 0, "4000")
                      Escrever(f.dgv_LMDemand, 12, 0, "4100.5")
+                     Escrever(f.dgv_LMDemand, 2, 0, "abc")
                      Validar(f.dgv_LMDemand)
                      Escrever(f.dgv_LMSRP, 2, 1, "700")
                      Escrever(f.dgv_LMInflows, 3, 9, "1.25")
@@ -358,6 +359,10 @@ Public Class LongMTests
                      r.btn_LMReferenceMarginClearData.PerformClick()
                      Teclar(r.txt_LMLBHG, "30")
                      Teclar(r.txt_LMLH, "20")
+                     ' Pasted text that is no whole number is cleared when its percentage box is left.
+                     r.txt_LMLW.Text = "8a"
+                     GetType(Control).GetMethod("OnLeave", Privado).Invoke(r.txt_LMLW, {EventArgs.Empty})
+                     Assert.Equal("", r.txt_LMLW.Text)
                      Teclar(r.txt_LMLW, "80")
                      Teclar(r.txt_LMLSRP, "50")
                      Teclar(r.txt_LMLBTG, "40")
@@ -399,7 +404,12 @@ Public Class LongMTests
 
     <Fact>
     Public Sub Case_study_fill_then_every_save_writes_its_values()
-        NaJanela(Sub() GuardarTudo(CasoDeEstudo()))
+        NaJanela(Sub()
+                     Dim f = CasoDeEstudo()
+                     ' Clicked again on the open screen, the fill replaces its rows.
+                     Forms.Form_MainMenu.GenerationExpansionToolStripMenuItem.PerformClick()
+                     GuardarTudo(f)
+                 End Sub)
         Assert.Equal({"coal_a", "coal_b", "coal_c", "ccgt_a", "ccgt_b", "coal", "ccgt", "Onshore", "Offshore", "Wind", "nlhydro", "elhydro", "nlhydro_fa", "elhydro_fa", "nlhydro_pumping", "elhydro_pumping"}, Linhas("LM_AllUnits.inc"))
         Assert.Equal("2014 2015 2016 2017 2018 2019 2020 2021 2022 2023", String.Join(" ", Linhas("LM_HorizonTime.inc")))
         Assert.Equal({"coal_a", "coal_b", "coal_c", "ccgt_a", "ccgt_b"}, Linhas("LM_NewThermalUnits.inc"))

@@ -309,6 +309,8 @@ Public Class ShortMTests
     Public Sub Original_version_fill_is_saved_in_full_and_run()
         Dim mensagens = NaJanela(Sub()
                                      Dim f = Abrir(Forms.Form_MainMenu.OrignalVersionToolStripMenuItem)
+                                     ' Clicked again on the open screen, the fill replaces its rows.
+                                     Forms.Form_MainMenu.OrignalVersionToolStripMenuItem.PerformClick()
                                      GravarTudo(f)
                                      Clicar(f.btn_SMGamsRun)
                                  End Sub)
@@ -348,6 +350,7 @@ Public Class ShortMTests
     Public Sub Simplified_version_fill_is_saved_in_full_and_run()
         Dim mensagens = NaJanela(Sub()
                                      Dim f = Abrir(Forms.Form_MainMenu.SimplifiedVersionToolStripMenuItem)
+                                     Forms.Form_MainMenu.SimplifiedVersionToolStripMenuItem.PerformClick()
                                      Assert.True(f.rb_SimplifiedModel.Checked)
                                      GravarTudo(f)
                                      Clicar(f.btn_SMGamsRun)
