@@ -216,7 +216,7 @@ Partial Public Class Form_CombinedModel
     ''' The modal MsgBox has to be dismissed before the reference-margin form appears. That form is
     ''' opened modelessly through its default instance, so this screen stays usable.
     ''' </summary>
-    Private Sub Button13_Click_1(sender As Object, e As EventArgs) Handles btn_CMReferenceMarginCalculation.Click
+    Private Sub btn_CMReferenceMarginCalculation_Click(sender As Object, e As EventArgs) Handles btn_CMReferenceMarginCalculation.Click
 
         MsgBox("For the Reference Margin calculation, data for a reference year must be used", MsgBoxStyle.Information, "Info.")
 

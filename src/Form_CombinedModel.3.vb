@@ -55,10 +55,7 @@ Partial Public Class Form_CombinedModel
 
     End Sub
 
-    ''' <summary>
-    ''' The Handles clause, not the method name, ties this handler to btn_CMInflowsSave.
-    ''' </summary>
-    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_CMInflowsSave.Click
+    Private Sub btn_CMInflowsSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_CMInflowsSave.Click
 
         Dim Ficheiro As String
         Ficheiro = System.Environment.GetFolderPath(System.Environment.SpecialFolder.MyDocuments) + "\gamsdir\projdir\CM_Inflows.inc"

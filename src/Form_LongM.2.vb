@@ -45,7 +45,7 @@ Partial Public Class Form_LongM
 
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_LMReferenceMargin.Click
+    Private Sub btn_LMReferenceMargin_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_LMReferenceMargin.Click
 
         ' MsgBox is modal, so the reference margin form opens only after the message is closed.
         MsgBox("For the Reference Margin calculation, data for a reference year must be used", MsgBoxStyle.Information, "Info.")

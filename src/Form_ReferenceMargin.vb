@@ -277,10 +277,7 @@ Public Class Form_ReferenceMargin
         End If
     End Sub
 
-    ''' <summary>
-    ''' The Handles clause binds this to txt_LMLSRP, whatever the method name says.
-    ''' </summary>
-    Private Sub txt_CMLSRP_Leave(sender As Object, e As EventArgs) Handles txt_LMLSRP.Leave
+    Private Sub txt_LMLSRP_Leave(sender As Object, e As EventArgs) Handles txt_LMLSRP.Leave
         Dim value As Integer
         If (txt_LMLSRP.Text <> "" AndAlso (Not Integer.TryParse(txt_LMLSRP.Text, value) OrElse value > 100)) Then
             MsgBox("An invalid number was inserted! Please note that maximum value allowed is 100. Please proceed to the alteration.")
