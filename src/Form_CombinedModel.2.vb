@@ -9,10 +9,6 @@ Partial Public Class Form_CombinedModel
     ''' </summary>
     Private Sub dgv_CMNGas_CellLeave(sender As Object, e As DataGridViewCellEventArgs) Handles dgv_CMNGas.CellLeave
 
-        ' This local has the same name as the field and refers to the same grid. The loop bound
-        ' reads the local and the loop body reads Me, so both refer to one object.
-        Dim dgv_CMNGas As DataGridView = Me.dgv_CMNGas
-
         ' Clearing first keeps exactly one row per unit. Without it, every cell leave would append
         ' another full copy of the unit list. It also discards any costs, capacities, lifetimes or
         ' fuel costs already typed into these grids, so unsaved values are lost once focus leaves

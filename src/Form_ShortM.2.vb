@@ -249,13 +249,6 @@ Partial Public Class Form_ShortM
 
     Private Sub Combo_Horizontime_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles Combo_Horizontime.SelectedIndexChanged
         Dim hora As String = Combo_Horizontime.Text
-        Dim dgv_demand As DataGridView, dgv_srp As DataGridView, dgv_inflows As DataGridView, dgv_windA As DataGridView, dgv_hydroA As DataGridView
-        dgv_demand = dgv_SMDemand
-        dgv_srp = dgv_SMSRP
-        dgv_inflows = dgv_SMInflows
-        dgv_windA = dgv_SMWindAvailability
-        dgv_hydroA = dgv_SMHydroAvailability
-
 
         ' Changing the horizon empties all five time-series grids first, so any profile data
         ' already entered is discarded.
@@ -274,11 +267,6 @@ Partial Public Class Form_ShortM
             dgv_SMHydroAvailability.Rows.Add(CStr(i))
 
         Next
-        dgv_hydroA = Nothing
-        dgv_windA = Nothing
-        dgv_inflows = Nothing
-        dgv_srp = Nothing
-        dgv_demand = Nothing
     End Sub
 
     Private Sub btn_ClearVariableCosts_Click(sender As System.Object, e As System.EventArgs) Handles btn_ClearVariableCosts.Click
@@ -483,9 +471,6 @@ Partial Public Class Form_ShortM
     ''' are lost.
     ''' </summary>
     Private Sub dgv_TotalThermalUnits_CellLeave(sender As System.Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgv_TotalThermalUnits.CellLeave
-        Dim dgv As DataGridView
-        dgv = dgv_TotalThermalUnits
-
 
         dgv_SMFuelCosts.Rows.Clear()
         dgv_SMThermalVariableCosts.Rows.Clear()
@@ -510,8 +495,6 @@ Partial Public Class Form_ShortM
             Form_Ramps.dgv_SMStartupRamp.Rows.Add(dgv_TotalThermalUnits.Rows(i).Cells(0).Value)
             Form_Ramps.dgv_SMShutdownRamp.Rows.Add(dgv_TotalThermalUnits.Rows(i).Cells(0).Value)
         Next
-
-        dgv = Nothing
 
     End Sub
 
