@@ -5,7 +5,7 @@ Partial Class Form_CombinedModel
     'Pode ser modificado usando o Windows Form Designer.  
     'Não o modifique usando o editor de códigos.
     <System.Diagnostics.DebuggerStepThrough()> _
-Private Sub InitializeComponentPart3()
+Private Sub InitializeCoefficientsAndRenewableCostsLayout()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Form_CombinedModel))
         '
         'Panel14

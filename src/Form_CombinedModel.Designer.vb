@@ -944,10 +944,10 @@ Partial Class Form_CombinedModel
         Me.dgv_CMNCoalInvestmentcosts.Location = New System.Drawing.Point(12, 41)
         Me.dgv_CMNCoalInvestmentcosts.Name = "dgv_CMNCoalInvestmentcosts"
         Me.dgv_CMNCoalInvestmentcosts.RowHeadersVisible = False
-        Me.InitializeComponentPart2()
-        Me.InitializeComponentPart3()
-        Me.InitializeComponentPart4()
-        Me.InitializeComponentPart5()
-        Me.InitializeComponentPart6()
+        Me.InitializeThermalCapacityAndFuelLayout()
+        Me.InitializeCoefficientsAndRenewableCostsLayout()
+        Me.InitializeRenewableCapacityLayout()
+        Me.InitializeGeneralSettingsAndUnitsLayout()
+        Me.InitializeHorizonAndTabsLayout()
     End Sub
 End Class

@@ -2,7 +2,7 @@ Partial Class Form_CombinedModel
     Inherits System.Windows.Forms.Form
 
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponentPart6()
+    Private Sub InitializeHorizonAndTabsLayout()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Form_CombinedModel))
 
         DataGridViewTextBoxColumn6.Name = "DataGridViewTextBoxColumn6"

@@ -5,7 +5,7 @@ Partial Class Form_CombinedModel
     'It can be modified using the Windows Form Designer.  
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponentPart2()
+    Private Sub InitializeThermalCapacityAndFuelLayout()
         Me.dgv_CMNCoalInvestmentcosts.Size = New System.Drawing.Size(244, 177)
         Me.dgv_CMNCoalInvestmentcosts.TabIndex = 0
         Me.Column2.HeaderText = "Name"
