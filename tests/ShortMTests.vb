@@ -80,42 +80,42 @@ Public Class ShortMTests
     <Fact>
     Public Sub Model_choice_switches_panels_and_rebuilds_the_cost_grids()
         Dim mensagens = NaJanela(Sub()
-                                                     Dim f = Abrir()
-                                                     f.dgv_CoalUnits.Rows.Add("C1")
-                                                     f.dgv_GasUnits.Rows.Add("G1")
-                                                     Assert.True(f.rb_SimplifiedModel.Checked)
-                                                     Assert.False(f.Panel1.Enabled)
-                                                     f.rb_OriginalModel.Checked = True
-                                                     Assert.True(f.Panel1.Enabled And f.btn_SMRamps.Enabled And f.TabPage10.Enabled And f.dgv_SMCO2Emissions.Enabled And Not f.panel_ThermalCoefficients.Enabled)
-                                                     Assert.Equal({"C1", "G1"}, f.dgv_SMFuelCosts.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells(0).Value)).ToArray())
-                                                     Assert.Equal("Fuel Costs (€/MWh)", f.dgv_SMFuelCosts.Columns(1).HeaderText)
-                                                     f.rb_SimplifiedModel.Checked = True
-                                                     Assert.False(f.Panel1.Enabled Or f.btn_SMRamps.Enabled Or f.TabPage10.Enabled Or f.dgv_SMCO2Emissions.Enabled)
-                                                     Assert.True(f.panel_ThermalCoefficients.Enabled)
-                                                     Assert.Equal({"G1"}, f.dgv_SMFuelCosts.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells(0).Value)).ToArray())
-                                                     Assert.Equal("Fuel Costs (€/m3)", f.dgv_SMFuelCosts.Columns(1).HeaderText)
-                                                 End Sub)
-                        Assert.Contains(mensagens, Function(m) m.Contains("complete model can increse"))
-                    End Sub
-                
-                    <Fact>
-                    Public Sub Coefficient_options_lock_the_original_values_or_save_the_typed_ones()
-                        NaJanela(Sub()
                                      Dim f = Abrir()
-                                     Assert.Equal("0.10329", f.txt_SMCoalFuelCoeficientA.Text)
-                                     Assert.Equal("1.8236", f.txt_SMCoalEmissionsCoeficientA.Text)
-                                     Assert.True(f.txt_SMGasFuelCoeficientC.ReadOnly)
-                                     Assert.False(f.btn_FuelCoefficientsSave.Enabled Or f.btn_EmissionsCoefficientsSave.Enabled)
-                                     f.rbtn_SMFuelOtherConsiderations.Checked = True
-                                     f.rbtn_SMEmissionsOtherConsiderations.Checked = True
-                                     Assert.Equal("", f.txt_SMCoalFuelCoeficientA.Text)
-                                     Assert.False(f.txt_SMGasEmissionsCoeficientC.ReadOnly)
-                                     f.txt_SMCoalFuelCoeficientA.Text = "0.2"
-                                     f.txt_SMGasFuelCoeficientC.Text = "-400"
-                                     f.txt_SMCoalEmissionsCoeficientB.Text = "-3.5"
-                                     f.txt_SMGasEmissionsCoeficientA.Text = "0.9"
-                                     Clicar(f.btn_FuelCoefficientsSave, f.btn_EmissionsCoefficientsSave)
+                                     f.dgv_CoalUnits.Rows.Add("C1")
+                                     f.dgv_GasUnits.Rows.Add("G1")
+                                     Assert.True(f.rb_SimplifiedModel.Checked)
+                                     Assert.False(f.Panel1.Enabled)
+                                     f.rb_OriginalModel.Checked = True
+                                     Assert.True(f.Panel1.Enabled And f.btn_SMRamps.Enabled And f.TabPage10.Enabled And f.dgv_SMCO2Emissions.Enabled And Not f.panel_ThermalCoefficients.Enabled)
+                                     Assert.Equal({"C1", "G1"}, f.dgv_SMFuelCosts.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells(0).Value)).ToArray())
+                                     Assert.Equal("Fuel Costs (€/MWh)", f.dgv_SMFuelCosts.Columns(1).HeaderText)
+                                     f.rb_SimplifiedModel.Checked = True
+                                     Assert.False(f.Panel1.Enabled Or f.btn_SMRamps.Enabled Or f.TabPage10.Enabled Or f.dgv_SMCO2Emissions.Enabled)
+                                     Assert.True(f.panel_ThermalCoefficients.Enabled)
+                                     Assert.Equal({"G1"}, f.dgv_SMFuelCosts.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells(0).Value)).ToArray())
+                                     Assert.Equal("Fuel Costs (€/m3)", f.dgv_SMFuelCosts.Columns(1).HeaderText)
                                  End Sub)
+        Assert.Contains(mensagens, Function(m) m.Contains("complete model can increse"))
+    End Sub
+
+    <Fact>
+    Public Sub Coefficient_options_lock_the_original_values_or_save_the_typed_ones()
+        NaJanela(Sub()
+                     Dim f = Abrir()
+                     Assert.Equal("0.10329", f.txt_SMCoalFuelCoeficientA.Text)
+                     Assert.Equal("1.8236", f.txt_SMCoalEmissionsCoeficientA.Text)
+                     Assert.True(f.txt_SMGasFuelCoeficientC.ReadOnly)
+                     Assert.False(f.btn_FuelCoefficientsSave.Enabled Or f.btn_EmissionsCoefficientsSave.Enabled)
+                     f.rbtn_SMFuelOtherConsiderations.Checked = True
+                     f.rbtn_SMEmissionsOtherConsiderations.Checked = True
+                     Assert.Equal("", f.txt_SMCoalFuelCoeficientA.Text)
+                     Assert.False(f.txt_SMGasEmissionsCoeficientC.ReadOnly)
+                     f.txt_SMCoalFuelCoeficientA.Text = "0.2"
+                     f.txt_SMGasFuelCoeficientC.Text = "-400"
+                     f.txt_SMCoalEmissionsCoeficientB.Text = "-3.5"
+                     f.txt_SMGasEmissionsCoeficientA.Text = "0.9"
+                     Clicar(f.btn_FuelCoefficientsSave, f.btn_EmissionsCoefficientsSave)
+                 End Sub)
         Assert.Equal({"0.2", "-400", "-3.5", "0.9", ""}, {"CoalFuelCoeficientA", "GasFuelCoeficientC", "CoalEmissionsCoeficientB", "GasEmissionsCoeficientA", "GasFuelCoeficientB"}.Select(Function(n) Ler("SM_" & n & ".inc").TrimEnd()).ToArray())
     End Sub
 
@@ -196,45 +196,45 @@ Public Class ShortMTests
     <Fact>
     Public Sub Digits_only_boxes_refuse_letters()
         Dim mensagens = NaJanela(Sub()
-                                                     Dim f = Abrir()
-                                                     f.rbtn_SMFuelOtherConsiderations.Checked = True
-                                                     f.rbtn_SMEmissionsOtherConsiderations.Checked = True
-                                                     Dim caixas = {f.txt_WindVariableOMcosts, f.txt_DamsVariableOMcosts, f.txt_PumpingVariableOMcosts, f.txt_RunofriverVariableOMcosts,
-                                                                   f.txt_WindCapacity, f.txt_DamsCapacity, f.txt_RunofriverCapacity, f.txt_PumpingCapacity, f.txt_DamsMaxReservoirLevel,
-                                                                   f.txt_PumpingMinimumReservoirLevel, f.txt_DamsInicialReservoirLevel, f.txt_PumpingInicialReservoirLevel, f.txt_PumpingMaxReservoirLevel,
-                                                                   f.txt_Pumpingcosts, f.txt_SMCoalFuelCoeficientA, f.txt_SMCoalFuelCoeficientB, f.txt_SMCoalFuelCoeficientC,
-                                                                   f.txt_SMGasFuelCoeficientA, f.txt_SMGasFuelCoeficientB, f.txt_SMGasFuelCoeficientC, f.txt_SMCoalEmissionsCoeficientA,
-                                                                   f.txt_SMCoalEmissionsCoeficientB, f.txt_SMCoalEmissionsCoeficientC, f.txt_SMGasEmissionsCoeficientA,
-                                                                   f.txt_SMGasEmissionsCoeficientB, f.txt_SMGasEmissionsCoeficientC}
-                                                     For Each c In caixas
-                                                         Dim letra As New KeyPressEventArgs("a"c), digito As New KeyPressEventArgs("5"c), ponto As New KeyPressEventArgs("."c)
-                                                         Disparar(c, "OnKeyPress", letra)
-                                                         Disparar(c, "OnKeyPress", digito)
-                                                         Disparar(c, "OnKeyPress", ponto)
-                                                         Assert.True(letra.Handled And Not digito.Handled And Not ponto.Handled, c.Name)
-                                                     Next
-                                                 End Sub)
-                        Assert.Equal(26, mensagens.Where(Function(m) m = "Only numbers are allowed").Count())
-                    End Sub
-                
-                    <Fact>
-                    Public Sub Ramps_form_pastes_saves_its_four_grids_and_goes_back()
-                        NaJanela(Sub()
                                      Dim f = Abrir()
-                                     f.dgv_CoalUnits.Rows.Add("C1")
-                                     f.dgv_GasUnits.Rows.Add("G1")
-                                     f.rb_OriginalModel.Checked = True
-                                     Clicar(f.btn_SMUnitsValidation, f.btn_SMRamps)
-                                     Dim r = Forms.Form_Ramps
-                                     Assert.True(r.Visible)
-                                     For Each g In {r.dgv_SMRampUp, r.dgv_SMRampDown, r.dgv_SMStartupRamp, r.dgv_SMShutdownRamp}
-                                         Clipboard.SetText(g.Name.Length & vbCrLf & "2,5")
-                                         g.CurrentCell = g(1, 0)
-                                         Disparar(g, "OnKeyDown", New KeyEventArgs(Keys.Control Or Keys.V))
+                                     f.rbtn_SMFuelOtherConsiderations.Checked = True
+                                     f.rbtn_SMEmissionsOtherConsiderations.Checked = True
+                                     Dim caixas = {f.txt_WindVariableOMcosts, f.txt_DamsVariableOMcosts, f.txt_PumpingVariableOMcosts, f.txt_RunofriverVariableOMcosts,
+                                                   f.txt_WindCapacity, f.txt_DamsCapacity, f.txt_RunofriverCapacity, f.txt_PumpingCapacity, f.txt_DamsMaxReservoirLevel,
+                                                   f.txt_PumpingMinimumReservoirLevel, f.txt_DamsInicialReservoirLevel, f.txt_PumpingInicialReservoirLevel, f.txt_PumpingMaxReservoirLevel,
+                                                   f.txt_Pumpingcosts, f.txt_SMCoalFuelCoeficientA, f.txt_SMCoalFuelCoeficientB, f.txt_SMCoalFuelCoeficientC,
+                                                   f.txt_SMGasFuelCoeficientA, f.txt_SMGasFuelCoeficientB, f.txt_SMGasFuelCoeficientC, f.txt_SMCoalEmissionsCoeficientA,
+                                                   f.txt_SMCoalEmissionsCoeficientB, f.txt_SMCoalEmissionsCoeficientC, f.txt_SMGasEmissionsCoeficientA,
+                                                   f.txt_SMGasEmissionsCoeficientB, f.txt_SMGasEmissionsCoeficientC}
+                                     For Each c In caixas
+                                         Dim letra As New KeyPressEventArgs("a"c), digito As New KeyPressEventArgs("5"c), ponto As New KeyPressEventArgs("."c)
+                                         Disparar(c, "OnKeyPress", letra)
+                                         Disparar(c, "OnKeyPress", digito)
+                                         Disparar(c, "OnKeyPress", ponto)
+                                         Assert.True(letra.Handled And Not digito.Handled And Not ponto.Handled, c.Name)
                                      Next
-                                     Clicar(r.btn_SaveRampUp, r.btn_SaveRampDown, r.btn_SaveStartUpRamp, r.btn_SaveShutDownRamp, r.Button1)
-                                     Assert.False(r.Visible)
                                  End Sub)
+        Assert.Equal(26, mensagens.Where(Function(m) m = "Only numbers are allowed").Count())
+    End Sub
+
+    <Fact>
+    Public Sub Ramps_form_pastes_saves_its_four_grids_and_goes_back()
+        NaJanela(Sub()
+                     Dim f = Abrir()
+                     f.dgv_CoalUnits.Rows.Add("C1")
+                     f.dgv_GasUnits.Rows.Add("G1")
+                     f.rb_OriginalModel.Checked = True
+                     Clicar(f.btn_SMUnitsValidation, f.btn_SMRamps)
+                     Dim r = Forms.Form_Ramps
+                     Assert.True(r.Visible)
+                     For Each g In {r.dgv_SMRampUp, r.dgv_SMRampDown, r.dgv_SMStartupRamp, r.dgv_SMShutdownRamp}
+                         Clipboard.SetText(g.Name.Length & vbCrLf & "2,5")
+                         g.CurrentCell = g(1, 0)
+                         Disparar(g, "OnKeyDown", New KeyEventArgs(Keys.Control Or Keys.V))
+                     Next
+                     Clicar(r.btn_SaveRampUp, r.btn_SaveRampDown, r.btn_SaveStartUpRamp, r.btn_SaveShutDownRamp, r.Button1)
+                     Assert.False(r.Visible)
+                 End Sub)
         ' The ramp grids end with the row where the user may add a unit.
         Assert.Equal(Linhas("C1 12", "G1 2.5", " "), Ler("SM_RampUp.inc"))
         Assert.Equal(Linhas("C1 14", "G1 2.5", " "), Ler("SM_RampDown.inc"))
