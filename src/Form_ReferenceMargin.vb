@@ -264,7 +264,7 @@ Public Class Form_ReferenceMargin
             MsgBox("An invalid number was inserted! Please note that maximum value allowed is 100. Please proceed to the alteration.")
             txt_LMLH.Clear()
             ' Clear fires TextChanged, so UCcalculation reruns with the field empty.
-            Me.BeginInvoke(New System.Windows.Forms.MethodInvoker(Sub() txt_LMLH.Focus()))
+            Me.BeginInvoke(New MethodInvoker(Sub() txt_LMLH.Focus()))
         End If
     End Sub
 
@@ -273,7 +273,7 @@ Public Class Form_ReferenceMargin
         If (txt_LMLW.Text <> "" AndAlso (Not Integer.TryParse(txt_LMLW.Text, value) OrElse value > 100)) Then
             MsgBox("An invalid number was inserted! Please note that maximum value allowed is 100. Please proceed to the alteration.")
             txt_LMLW.Clear()
-            Me.BeginInvoke(New System.Windows.Forms.MethodInvoker(Sub() txt_LMLW.Focus()))
+            Me.BeginInvoke(New MethodInvoker(Sub() txt_LMLW.Focus()))
         End If
     End Sub
 
@@ -282,7 +282,7 @@ Public Class Form_ReferenceMargin
         If (txt_LMLSRP.Text <> "" AndAlso (Not Integer.TryParse(txt_LMLSRP.Text, value) OrElse value > 100)) Then
             MsgBox("An invalid number was inserted! Please note that maximum value allowed is 100. Please proceed to the alteration.")
             txt_LMLSRP.Clear()
-            Me.BeginInvoke(New System.Windows.Forms.MethodInvoker(Sub() txt_LMLSRP.Focus()))
+            Me.BeginInvoke(New MethodInvoker(Sub() txt_LMLSRP.Focus()))
         End If
     End Sub
 

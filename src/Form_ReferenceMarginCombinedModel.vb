@@ -271,7 +271,7 @@ Public Class Form_ReferenceMarginCombinedModel
         If txt_CMLH.Text <> "" AndAlso (Not Integer.TryParse(txt_CMLH.Text, value) OrElse value > 100) Then
             MsgBox("An invalid number was inserted! Please note that maximum value allowed is 100. Please proceed to the alteration.")
             txt_CMLH.Clear()
-            Me.BeginInvoke(New System.Windows.Forms.MethodInvoker(Sub() txt_CMLH.Focus()))
+            Me.BeginInvoke(New MethodInvoker(Sub() txt_CMLH.Focus()))
         End If
 
     End Sub
@@ -281,7 +281,7 @@ Public Class Form_ReferenceMarginCombinedModel
         If txt_CMLW.Text <> "" AndAlso (Not Integer.TryParse(txt_CMLW.Text, value) OrElse value > 100) Then
             MsgBox("An invalid number was inserted! Please note that maximum value allowed is 100. Please proceed to the alteration.")
             txt_CMLW.Clear()
-            Me.BeginInvoke(New System.Windows.Forms.MethodInvoker(Sub() txt_CMLW.Focus()))
+            Me.BeginInvoke(New MethodInvoker(Sub() txt_CMLW.Focus()))
         End If
 
     End Sub
@@ -291,7 +291,7 @@ Public Class Form_ReferenceMarginCombinedModel
         If txt_CMLSRP.Text <> "" AndAlso (Not Integer.TryParse(txt_CMLSRP.Text, value) OrElse value > 100) Then
             MsgBox("An invalid number was inserted! Please note that maximum value allowed is 100. Please proceed to the alteration.")
             txt_CMLSRP.Clear()
-            Me.BeginInvoke(New System.Windows.Forms.MethodInvoker(Sub() txt_CMLSRP.Focus()))
+            Me.BeginInvoke(New MethodInvoker(Sub() txt_CMLSRP.Focus()))
         End If
     End Sub
 End Class
