@@ -23,4 +23,14 @@ Module DatagridviewClear
         dgv.Rows.Clear()
     End Sub
 
+    ' The value of each row of a name and value table, by name, read before the table is rebuilt
+    ' from its unit list, so that each unit that stays keeps the value typed for it.
+    Public Function Datagridview_ValuesByName(ByVal dgv As DataGridView) As Func(Of Object, Object)
+        Dim valores As New Dictionary(Of String, Object)
+        For Each linha As DataGridViewRow In dgv.Rows
+            If Not linha.IsNewRow Then valores(CStr(linha.Cells(0).Value)) = linha.Cells(1).Value
+        Next
+        Return Function(nome) If(valores.ContainsKey(CStr(nome)), valores(CStr(nome)), Nothing)
+    End Function
+
 End Module

@@ -52,14 +52,14 @@ Module DgvtoTxt
                             For contadorLinha = 0 To .Rows.Count - 2
 
                                 For contadorColuna = 0 To .Columns.Count - 1
-                                    ' The emptiness tests read the grid's CurrentRow, not row
-                                    ' contadorLinha. An empty first cell there ends the whole
-                                    ' export through FimEscrita, and the rows already written stay
-                                    ' in the file. A Value of Nothing makes ToString throw, which
-                                    ' lands in the Catch below and shows the error message.
-                                    If (contadorColuna = 0 And .CurrentRow.Cells(contadorColuna).Value.ToString() = Nothing) Then
+                                    ' The emptiness tests read row contadorLinha. An empty first
+                                    ' cell there ends the whole export through FimEscrita, and the
+                                    ' rows already written stay in the file. A Value of Nothing
+                                    ' makes ToString throw, which lands in the Catch below and shows
+                                    ' the error message.
+                                    If (contadorColuna = 0 And .Rows(contadorLinha).Cells(contadorColuna).Value.ToString() = Nothing) Then
                                         GoTo FimEscrita
-                                    ElseIf .CurrentRow.Cells(contadorColuna).Value.ToString() <> Nothing Then
+                                    ElseIf .Rows(contadorLinha).Cells(contadorColuna).Value.ToString() <> Nothing Then
                                         ' The last column gets no separator, the one before it
                                         ' gets Separador2 and all others get Separador. Cells x,
                                         ' y, z with Separador "." and Separador2 " " give "x.y z".

@@ -10,9 +10,10 @@ Partial Public Class Form_CombinedModel
     Private Sub dgv_CMNGas_CellLeave(sender As Object, e As DataGridViewCellEventArgs) Handles dgv_CMNGas.CellLeave
 
         ' Clearing first keeps exactly one row per unit. Without it, every cell leave would append
-        ' another full copy of the unit list. It also discards any costs, capacities, lifetimes or
-        ' fuel costs already typed into these grids, so unsaved values are lost once focus leaves
-        ' a cell in dgv_CMNGas.
+        ' another full copy of the unit list. The costs, capacities, lifetimes and fuel costs already
+        ' typed into these grids are read first, and each unit that stays gets its own back.
+        Dim investimento = Datagridview_ValuesByName(Me.dgv_CMNGasInvestmentcosts), vom = Datagridview_ValuesByName(Me.dgv_CMNGasVOMcosts), fom = Datagridview_ValuesByName(Me.dgv_CMNGasFOMcosts)
+        Dim modular = Datagridview_ValuesByName(Me.dgv_CMGasModularCapacity), vida = Datagridview_ValuesByName(Me.dgv_CMNGasLifetime), combustivel = Datagridview_ValuesByName(Me.dgv_CMNGasFuelCost)
         Me.dgv_CMNGasInvestmentcosts.Rows.Clear()
         Me.dgv_CMNGasVOMcosts.Rows.Clear()
         Me.dgv_CMNGasFOMcosts.Rows.Clear()
@@ -25,14 +26,14 @@ Partial Public Class Form_CombinedModel
         For i As Integer = 0 To dgv_CMNGas.Rows.Count - 1
             If dgv_CMNGas.Rows(i).IsNewRow Then Continue For
 
-            ' Only the unit name is placed, in the first cell of each new row. The remaining cells
-            ' start empty until the user fills them in.
-            Me.dgv_CMNGasInvestmentcosts.Rows.Add(Me.dgv_CMNGas.Rows(i).Cells(0).Value)
-            Me.dgv_CMNGasVOMcosts.Rows.Add(Me.dgv_CMNGas.Rows(i).Cells(0).Value)
-            Me.dgv_CMNGasFOMcosts.Rows.Add(Me.dgv_CMNGas.Rows(i).Cells(0).Value)
-            Me.dgv_CMGasModularCapacity.Rows.Add(Me.dgv_CMNGas.Rows(i).Cells(0).Value)
-            Me.dgv_CMNGasLifetime.Rows.Add(Me.dgv_CMNGas.Rows(i).Cells(0).Value)
-            Me.dgv_CMNGasFuelCost.Rows.Add(Me.dgv_CMNGas.Rows(i).Cells(0).Value)
+            ' The unit name goes in the first cell of each new row, with the value typed for that
+            ' unit before; a new unit's value cell starts empty until the user fills it in.
+            Me.dgv_CMNGasInvestmentcosts.Rows.Add(Me.dgv_CMNGas.Rows(i).Cells(0).Value, investimento(Me.dgv_CMNGas.Rows(i).Cells(0).Value))
+            Me.dgv_CMNGasVOMcosts.Rows.Add(Me.dgv_CMNGas.Rows(i).Cells(0).Value, vom(Me.dgv_CMNGas.Rows(i).Cells(0).Value))
+            Me.dgv_CMNGasFOMcosts.Rows.Add(Me.dgv_CMNGas.Rows(i).Cells(0).Value, fom(Me.dgv_CMNGas.Rows(i).Cells(0).Value))
+            Me.dgv_CMGasModularCapacity.Rows.Add(Me.dgv_CMNGas.Rows(i).Cells(0).Value, modular(Me.dgv_CMNGas.Rows(i).Cells(0).Value))
+            Me.dgv_CMNGasLifetime.Rows.Add(Me.dgv_CMNGas.Rows(i).Cells(0).Value, vida(Me.dgv_CMNGas.Rows(i).Cells(0).Value))
+            Me.dgv_CMNGasFuelCost.Rows.Add(Me.dgv_CMNGas.Rows(i).Cells(0).Value, combustivel(Me.dgv_CMNGas.Rows(i).Cells(0).Value))
 
         Next
 

@@ -453,17 +453,18 @@ Partial Public Class Form_CombinedModel
 
     ''' <summary>
     ''' This runs each time the user leaves any cell of the existing coal grid, so the VOM table is
-    ''' rebuilt from scratch on every move and loses any VOM values entered since.
+    ''' rebuilt on every move; each unit that stays keeps the VOM value entered for it.
     ''' </summary>
     Private Sub dgv_CMECoal_CellLeave(sender As Object, e As DataGridViewCellEventArgs) Handles dgv_CMECoal.CellLeave
         ' delimits the rows in which dgv_CMECoalVOMcosts will be added
         With dgv_CMECoal
+            Dim vom = Datagridview_ValuesByName(dgv_CMECoalVOMcosts)
             'Clear rows'contents to update them constantly and dynamically
             dgv_CMECoalVOMcosts.Rows.Clear()
             ' Unlike the validation button, this loop runs to the last row but skips the new-row
             ' entry line, so the VOM table gets one row per unit and no row for that placeholder.
             For i = 0 To dgv_CMECoal.Rows.Count - 1
-                If Not dgv_CMECoal.Rows(i).IsNewRow Then dgv_CMECoalVOMcosts.Rows.Add(dgv_CMECoal.Rows(i).Cells(0).Value)
+                If Not dgv_CMECoal.Rows(i).IsNewRow Then dgv_CMECoalVOMcosts.Rows.Add(dgv_CMECoal.Rows(i).Cells(0).Value, vom(dgv_CMECoal.Rows(i).Cells(0).Value))
 
 
             Next
@@ -476,6 +477,7 @@ Partial Public Class Form_CombinedModel
         ' delimits the rows in which dgv_CMEGasVOMcosts will be added
         With dgv_CMEGas
 
+            Dim vom = Datagridview_ValuesByName(dgv_CMEGasVOMcosts), combustivel = Datagridview_ValuesByName(dgv_CMEGasFuelCost)
             'Clear rows'contents to update them constantly and dynamically
             dgv_CMEGasVOMcosts.Rows.Clear()
             ' Both gas tables are cleared and refilled together, so they keep one row per unit
@@ -483,8 +485,8 @@ Partial Public Class Form_CombinedModel
             dgv_CMEGasFuelCost.Rows.Clear()
             For i = 0 To dgv_CMEGas.Rows.Count - 1
                 If dgv_CMEGas.Rows(i).IsNewRow Then Continue For
-                dgv_CMEGasVOMcosts.Rows.Add(dgv_CMEGas.Rows(i).Cells(0).Value)
-                dgv_CMEGasFuelCost.Rows.Add(dgv_CMEGas.Rows(i).Cells(0).Value)
+                dgv_CMEGasVOMcosts.Rows.Add(dgv_CMEGas.Rows(i).Cells(0).Value, vom(dgv_CMEGas.Rows(i).Cells(0).Value))
+                dgv_CMEGasFuelCost.Rows.Add(dgv_CMEGas.Rows(i).Cells(0).Value, combustivel(dgv_CMEGas.Rows(i).Cells(0).Value))
             Next
         End With
 

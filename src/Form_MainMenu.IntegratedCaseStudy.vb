@@ -15,21 +15,12 @@ Partial Public Class Form_MainMenu
         Form_CombinedModel.dgv_CMNCoal.Rows.Clear()
         Form_CombinedModel.dgv_CMNGas.Rows.Clear()
         Form_CombinedModel.dgv_CMNCoalInvestmentcosts.Rows.Clear()
-        Form_CombinedModel.dgv_CMNGasInvestmentcosts.Rows.Clear()
         Form_CombinedModel.dgv_CMNCoalVOMcosts.Rows.Clear()
-        Form_CombinedModel.dgv_CMNGasVOMcosts.Rows.Clear()
         Form_CombinedModel.dgv_CMNCoalFOMcosts.Rows.Clear()
-        Form_CombinedModel.dgv_CMNGasFOMcosts.Rows.Clear()
-        Form_CombinedModel.dgv_CMECoalVOMcosts.Rows.Clear()
-        Form_CombinedModel.dgv_CMEGasVOMcosts.Rows.Clear()
         Form_CombinedModel.dgv_CMCoalInstalledCapacity.Rows.Clear()
         Form_CombinedModel.dgv_CMGasInstalledCapacity.Rows.Clear()
         Form_CombinedModel.dgv_CMCoalModularCapacity.Rows.Clear()
-        Form_CombinedModel.dgv_CMGasModularCapacity.Rows.Clear()
-        Form_CombinedModel.dgv_CMEGasFuelCost.Rows.Clear()
-        Form_CombinedModel.dgv_CMNGasFuelCost.Rows.Clear()
         Form_CombinedModel.dgv_CMNCoalLifetime.Rows.Clear()
-        Form_CombinedModel.dgv_CMNGasLifetime.Rows.Clear()
         Form_CombinedModel.dgv_CMNLargeHydroInvestmentCosts.Rows.Clear()
         Form_CombinedModel.dgv_CMNRunofriverInvestmentCosts.Rows.Clear()
         Form_CombinedModel.dgv_CMNPumpingInvestmentCosts.Rows.Clear()
@@ -116,6 +107,18 @@ Partial Public Class Form_MainMenu
         ' unit names above are already written without accents ("Carrico"), following this rule.
         ' Any name added to these defaults has to follow it too.
         MsgBox("No special characters are authorized. Errors may occur. Example for a power units name: Replace carriço by carrico.", MsgBoxStyle.Information)
+
+        ' The tables that a cell leave in the unit grids rebuilds are emptied only now: that
+        ' rebuild can already run while the form is shown and the message is open.
+        Form_CombinedModel.dgv_CMNGasInvestmentcosts.Rows.Clear()
+        Form_CombinedModel.dgv_CMNGasVOMcosts.Rows.Clear()
+        Form_CombinedModel.dgv_CMNGasFOMcosts.Rows.Clear()
+        Form_CombinedModel.dgv_CMECoalVOMcosts.Rows.Clear()
+        Form_CombinedModel.dgv_CMEGasVOMcosts.Rows.Clear()
+        Form_CombinedModel.dgv_CMGasModularCapacity.Rows.Clear()
+        Form_CombinedModel.dgv_CMEGasFuelCost.Rows.Clear()
+        Form_CombinedModel.dgv_CMNGasFuelCost.Rows.Clear()
+        Form_CombinedModel.dgv_CMNGasLifetime.Rows.Clear()
 
         ' These controls start disabled. Every year-indexed default below covers only 2014 to
         ' 2023, with ten rows per unit or season.

@@ -467,10 +467,14 @@ Partial Public Class Form_ShortM
 
     ''' <summary>
     ''' This runs each time any cell is left, not only after an edit. All seven cost, emission and
-    ''' ramp grids are cleared and rebuilt with one row per thermal unit, so values typed into them
-    ''' are lost.
+    ''' ramp grids are cleared and rebuilt with one row per thermal unit; each unit that stays keeps
+    ''' the values typed for it.
     ''' </summary>
     Private Sub dgv_TotalThermalUnits_CellLeave(sender As System.Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgv_TotalThermalUnits.CellLeave
+
+        Dim combustivel = Datagridview_ValuesByName(dgv_SMFuelCosts), variaveis = Datagridview_ValuesByName(dgv_SMThermalVariableCosts), emissoes = Datagridview_ValuesByName(dgv_SMCO2Emissions)
+        Dim subida = Datagridview_ValuesByName(Form_Ramps.dgv_SMRampUp), descida = Datagridview_ValuesByName(Form_Ramps.dgv_SMRampDown)
+        Dim arranque = Datagridview_ValuesByName(Form_Ramps.dgv_SMStartupRamp), paragem = Datagridview_ValuesByName(Form_Ramps.dgv_SMShutdownRamp)
 
         dgv_SMFuelCosts.Rows.Clear()
         dgv_SMThermalVariableCosts.Rows.Clear()
@@ -486,14 +490,14 @@ Partial Public Class Form_ShortM
         ' This loop runs to Rows.Count - 1, so every row of dgv_TotalThermalUnits is copied,
         ' including a trailing new-row entry if that grid has one.
         For i As Integer = 0 To dgv_TotalThermalUnits.Rows.Count - 1
-            dgv_SMFuelCosts.Rows.Add(dgv_TotalThermalUnits.Rows(i).Cells(0).Value)
-            dgv_SMThermalVariableCosts.Rows.Add(dgv_TotalThermalUnits.Rows(i).Cells(0).Value)
-            dgv_SMCO2Emissions.Rows.Add(dgv_TotalThermalUnits.Rows(i).Cells(0).Value)
+            dgv_SMFuelCosts.Rows.Add(dgv_TotalThermalUnits.Rows(i).Cells(0).Value, combustivel(dgv_TotalThermalUnits.Rows(i).Cells(0).Value))
+            dgv_SMThermalVariableCosts.Rows.Add(dgv_TotalThermalUnits.Rows(i).Cells(0).Value, variaveis(dgv_TotalThermalUnits.Rows(i).Cells(0).Value))
+            dgv_SMCO2Emissions.Rows.Add(dgv_TotalThermalUnits.Rows(i).Cells(0).Value, emissoes(dgv_TotalThermalUnits.Rows(i).Cells(0).Value))
 
-            Form_Ramps.dgv_SMRampUp.Rows.Add(dgv_TotalThermalUnits.Rows(i).Cells(0).Value)
-            Form_Ramps.dgv_SMRampDown.Rows.Add(dgv_TotalThermalUnits.Rows(i).Cells(0).Value)
-            Form_Ramps.dgv_SMStartupRamp.Rows.Add(dgv_TotalThermalUnits.Rows(i).Cells(0).Value)
-            Form_Ramps.dgv_SMShutdownRamp.Rows.Add(dgv_TotalThermalUnits.Rows(i).Cells(0).Value)
+            Form_Ramps.dgv_SMRampUp.Rows.Add(dgv_TotalThermalUnits.Rows(i).Cells(0).Value, subida(dgv_TotalThermalUnits.Rows(i).Cells(0).Value))
+            Form_Ramps.dgv_SMRampDown.Rows.Add(dgv_TotalThermalUnits.Rows(i).Cells(0).Value, descida(dgv_TotalThermalUnits.Rows(i).Cells(0).Value))
+            Form_Ramps.dgv_SMStartupRamp.Rows.Add(dgv_TotalThermalUnits.Rows(i).Cells(0).Value, arranque(dgv_TotalThermalUnits.Rows(i).Cells(0).Value))
+            Form_Ramps.dgv_SMShutdownRamp.Rows.Add(dgv_TotalThermalUnits.Rows(i).Cells(0).Value, paragem(dgv_TotalThermalUnits.Rows(i).Cells(0).Value))
         Next
 
     End Sub

@@ -101,6 +101,15 @@ Public Class CombinedModelTests
                      Assert.Equal({"Sines1", "Pego1"}, f.dgv_CMECoalVOMcosts.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells(0).Value))
                      Assert.Equal({"Tapada1"}, f.dgv_CMEGasFuelCost.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells(0).Value))
                      Assert.Equal({"ccgt_a1"}, f.dgv_CMNGasLifetime.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells(0).Value))
+                     ' What was typed for a unit stays when the units' cells are moved through again.
+                     Escrever(f.dgv_CMECoalVOMcosts, 1, 1, "2.2")
+                     Escrever(f.dgv_CMEGasFuelCost, 1, 0, "0.2")
+                     Escrever(f.dgv_CMNGasLifetime, 1, 0, "25")
+                     For Each d In {f.dgv_CMECoal, f.dgv_CMEGas, f.dgv_CMNGas}
+                         Mostrar(d)
+                         d.CurrentCell = d(0, 0)
+                     Next
+                     Assert.Equal({"2.2", "0.2", "25"}, {f.dgv_CMECoalVOMcosts(1, 1).Value, f.dgv_CMEGasFuelCost(1, 0).Value, f.dgv_CMNGasLifetime(1, 0).Value})
                      Clicar(f.btn_CMExistentUnitsValidation)
                      Clicar(f.btn_CMNewUnitsValidation)
                      Assert.Equal({"Sines1", "Pego1"}, f.dgv_CMECoalVOMcosts.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells(0).Value))

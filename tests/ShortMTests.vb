@@ -66,6 +66,13 @@ Public Class ShortMTests
                      For Each g In {f.dgv_TotalThermalUnits, f.dgv_SMThermalVariableCosts, f.dgv_SMCO2Emissions, f.dgv_SMUptime, Forms.Form_Ramps.dgv_SMRampUp}
                          Assert.Equal({"C1", "C2", "G1"}, g.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).Select(Function(r) CStr(r.Cells(0).Value)).ToArray())
                      Next
+                     ' A value typed for a unit stays when the user moves through the units' cells.
+                     f.dgv_SMThermalVariableCosts(1, 1).Value = "3"
+                     Forms.Form_Ramps.dgv_SMRampUp(1, 2).Value = "40"
+                     Mostrar(f.dgv_TotalThermalUnits)
+                     f.dgv_TotalThermalUnits.CurrentCell = f.dgv_TotalThermalUnits(0, 1)
+                     f.dgv_TotalThermalUnits.CurrentCell = f.dgv_TotalThermalUnits(0, 0)
+                     Assert.Equal({"3", "40"}, {f.dgv_SMThermalVariableCosts(1, 1).Value, Forms.Form_Ramps.dgv_SMRampUp(1, 2).Value})
                      Assert.Equal(2, f.dgv_SMCoalUnitsMinCapacity.RowCount)
                      Assert.Equal(1, f.dgv_SMGasUnitsCapacity.RowCount)
                      Clicar(f.btn_saveCoalUnits, f.btn_saveGasUnits, f.btn_saveThermalUnits, f.btn_saveRenewableUnits)
